@@ -1,0 +1,55 @@
+Partial Class ObdeRaMainForm
+    Inherits Telerik.WinControls.UI.ShapedForm
+
+    Friend WithEvents btnStart As Telerik.WinControls.UI.RadButton
+    Friend WithEvents btnStop As Telerik.WinControls.UI.RadButton
+    Friend WithEvents dattimStaffStop As Telerik.WinControls.UI.RadDateTimePicker
+    Friend WithEvents dattimStaffStart As Telerik.WinControls.UI.RadDateTimePicker
+    Friend WithEvents RadMenuSeparatorItem2 As Telerik.WinControls.UI.RadMenuSeparatorItem
+    Friend WithEvents mnuViewControl As Telerik.WinControls.UI.RadMenuItem
+    Friend WithEvents mnuViewSummary As Telerik.WinControls.UI.RadMenuItem
+    Friend WithEvents BreezeTheme1 As Telerik.WinControls.Themes.BreezeTheme
+    Friend WithEvents mnuEditThemes As Telerik.WinControls.UI.RadMenuItem
+    Friend WithEvents AquaTheme1 As Telerik.WinControls.Themes.AquaTheme
+    Friend WithEvents DesertTheme1 As Telerik.WinControls.Themes.DesertTheme
+    Friend WithEvents Office2007BlackTheme1 As Telerik.WinControls.Themes.Office2007BlackTheme
+    Friend WithEvents Office2007SilverTheme1 As Telerik.WinControls.Themes.Office2007SilverTheme
+    Friend WithEvents Office2010BlackTheme1 As Telerik.WinControls.Themes.Office2010BlackTheme
+    Friend WithEvents Office2010BlueTheme1 As Telerik.WinControls.Themes.Office2010BlueTheme
+    Friend WithEvents Office2010SilverTheme1 As Telerik.WinControls.Themes.Office2010SilverTheme
+    Friend WithEvents TelerikMetroTheme1 As Telerik.WinControls.Themes.TelerikMetroTheme
+    Friend WithEvents TelerikMetroBlueTheme1 As Telerik.WinControls.Themes.TelerikMetroBlueTheme
+    Friend WithEvents TelerikMetroTouchTheme1 As Telerik.WinControls.Themes.TelerikMetroTouchTheme
+    Friend WithEvents VisualStudio2012DarkTheme1 As Telerik.WinControls.Themes.VisualStudio2012DarkTheme
+    Friend WithEvents VisualStudio2012LightTheme1 As Telerik.WinControls.Themes.VisualStudio2012LightTheme
+    Friend WithEvents Windows7Theme1 As Telerik.WinControls.Themes.Windows7Theme
+    Friend WithEvents mnuEditThemesAqua As Telerik.WinControls.UI.RadMenuItem
+    Friend WithEvents mnuEditThemesBreeze As Telerik.WinControls.UI.RadMenuItem
+    Friend WithEvents mnuEditThemesDesert As Telerik.WinControls.UI.RadMenuItem
+    Friend WithEvents mnuEditThemesOffice2007Black As Telerik.WinControls.UI.RadMenuItem
+    Friend WithEvents mnuEditThemesOffice2007Silver As Telerik.WinControls.UI.RadMenuItem
+    Friend WithEvents mnuEditThemesOffice2010Black As Telerik.WinControls.UI.RadMenuItem
+    Friend WithEvents mnuEditThemesOffice2010Blue As Telerik.WinControls.UI.RadMenuItem
+    Friend WithEvents mnuEditThemesOffice2010Silver As Telerik.WinControls.UI.RadMenuItem
+    Friend WithEvents mnuEditThemesMetro As Telerik.WinControls.UI.RadMenuItem
+    Friend WithEvents mnuEditThemesMetroBlue As Telerik.WinControls.UI.RadMenuItem
+    Friend WithEvents mnuEditThemesMetroTouch As Telerik.WinControls.UI.RadMenuItem
+    Friend WithEvents mnuEditThemesVisualStudio2012Dark As Telerik.WinControls.UI.RadMenuItem
+    Friend WithEvents mnuEditThemesVisualStudio2012Light As Telerik.WinControls.UI.RadMenuItem
+    Friend WithEvents mnuEditThemesWindows7 As Telerik.WinControls.UI.RadMenuItem
+    Friend WithEvents RadMenuSeparatorItem3 As Telerik.WinControls.UI.RadMenuSeparatorItem
+    Friend WithEvents RadMenuSeparatorItem4 As Telerik.WinControls.UI.RadMenuSeparatorItem
+    Friend WithEvents RadMenuSeparatorItem5 As Telerik.WinControls.UI.RadMenuSeparatorItem
+    Friend WithEvents RadMenuSeparatorItem6 As Telerik.WinControls.UI.RadMenuSeparatorItem
+    Friend WithEvents mnuEditThemesDefault As Telerik.WinControls.UI.RadMenuItem
+    Friend WithEvents lblStop As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents lblStart As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents RadSplitContainer2 As Telerik.WinControls.UI.RadSplitContainer
+    Friend WithEvents SplitPanel1 As Telerik.WinControls.UI.SplitPanel
+    Friend WithEvents SplitPanel2 As Telerik.WinControls.UI.SplitPanel
+    Friend WithEvents lblStatusPort As Telerik.WinControls.UI.RadLabelElement
+    Friend WithEvents CommandBarSeparator3 As Telerik.WinControls.UI.CommandBarSeparator
+    Friend WithEvents TimerPort As System.Windows.Forms.Timer
+    Friend WithEvents RadMenuSeparatorItem7 As Telerik.WinControls.UI.RadMenuSeparatorItem
+    Friend WithEvents mnuEditPort As Telerik.WinControls.UI.RadMenuItem
+End Class
