@@ -1,0 +1,12 @@
+#!/bin/bash
+# Starts ObdeRa: installs what is missing, builds when needed, then runs it under Mono
+# (inside a virtual X server when there is no display).
+set -e
+cd "$(dirname "$0")/.."
+bash scripts/setup.sh
+dotnet build src/ObdeRa.vbproj -v q -nologo
+if [ -n "$DISPLAY" ]; then
+    exec mono src/bin/Debug/net48/ObdeRa.exe
+else
+    exec xvfb-run -a mono src/bin/Debug/net48/ObdeRa.exe
+fi
