@@ -1,0 +1,45 @@
+' Stand-in for the System.Management device query, whose ManagementObjectSearcher.Get() throws
+' NotImplementedException under Mono. Written for this project from its callers in src/: the
+' devices listed are the USB devices of this machine (/sys/bus/usb/devices), each named by its
+' manufacturer and product as the kernel reports them.
+Imports System.IO
+
+Namespace System.Management
+
+    Public Class PropertyData
+        Public Property Name As String
+        Public Property Value As Object
+    End Class
+
+    Public Class ManagementObject
+        Public ReadOnly Property Properties As New Dictionary(Of String, PropertyData)
+    End Class
+
+    Public Class ManagementObjectCollection
+        Inherits List(Of ManagementObject)
+    End Class
+
+    Public Class ManagementObjectSearcher
+        Private Const UsbDevices = "/sys/bus/usb/devices"
+
+        Public Sub New(query As String)
+        End Sub
+
+        ''' <summary>One object per USB device that names its product; none when the machine has no USB bus.</summary>
+        Public Function [Get]() As ManagementObjectCollection
+            Dim found As New ManagementObjectCollection
+            If Not Directory.Exists(UsbDevices) Then Return found
+            For Each dev In Directory.GetDirectories(UsbDevices).OrderBy(Function(d) d)
+                Dim product = Path.Combine(dev, "product"), maker = Path.Combine(dev, "manufacturer")
+                If Not File.Exists(product) Then Continue For
+                Dim name = File.ReadAllText(product).Trim()
+                If File.Exists(maker) Then name = File.ReadAllText(maker).Trim() & " " & name
+                Dim obj As New ManagementObject
+                obj.Properties("Name") = New PropertyData With {.Name = "Name", .Value = name}
+                found.Add(obj)
+            Next
+            Return found
+        End Function
+    End Class
+
+End Namespace
