@@ -5,6 +5,7 @@ set -e
 cd "$(dirname "$0")/.."
 bash scripts/setup.sh
 dotnet build src/ObdeRa.vbproj -v q -nologo
+bash stubs/make-trader.sh /srv/obdera/shop
 if [ -n "$DISPLAY" ]; then
     exec mono src/bin/Debug/net48/ObdeRa.exe
 else
