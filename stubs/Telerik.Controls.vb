@@ -211,6 +211,7 @@ Namespace Telerik.WinControls.UI
     Public Class RadDropDownList
         Inherits RadControl
         Private ReadOnly box As New ComboBox With {.Dock = DockStyle.Fill}
+        Private shownText As String = ""
         Public ReadOnly Property Items As RadListDataItemCollection
         Public Event SelectedIndexChanged(sender As Object, e As Data.PositionChangedEventArgs)
         Public Event SelectedValueChanged As EventHandler
@@ -219,14 +220,22 @@ Namespace Telerik.WinControls.UI
             Items = New RadListDataItemCollection(box)
             Controls.Add(box)
             Size = New Size(125, box.Height)
-            AddHandler box.TextChanged, Sub(s, e) OnTextChanged(e)
+            AddHandler box.TextChanged, Sub(s, e) TextMaybeChanged()
             AddHandler box.Click, Sub(s, e) OnClick(e)
             AddHandler box.DropDown, Sub(s, e) OnClick(e)
             AddHandler box.SelectedIndexChanged,
                 Sub(s, e)
+                    TextMaybeChanged()
                     RaiseEvent SelectedIndexChanged(Me, New Data.PositionChangedEventArgs(box.SelectedIndex))
                     RaiseEvent SelectedValueChanged(Me, EventArgs.Empty)
                 End Sub
+        End Sub
+
+        ''' <summary>TextChanged is raised once per new text, whether typed, set or picked from the list.</summary>
+        Private Sub TextMaybeChanged()
+            If box.Text = shownText Then Return
+            shownText = box.Text
+            OnTextChanged(EventArgs.Empty)
         End Sub
 
         Public Overrides Property Text As String
