@@ -31,3 +31,13 @@ Public Module TestDatabase
         End Using
     End Function
 End Module
+
+''' <summary>Puts the template database where the program's Load looks for it, beside the test host.</summary>
+<SetUpFixture>
+Public Class TemplateSetup
+    <OneTimeSetUp>
+    Public Sub PlaceTemplate()
+        Dim target As String = Application.StartupPath & "\OBDERA.FDB"
+        If Not File.Exists(target) Then File.Copy(Template, target)
+    End Sub
+End Class
