@@ -5,6 +5,7 @@ set -e
 cd "$(dirname "$0")/.."
 bash scripts/setup.sh
 dotnet build tests/ObdeRa.Tests.vbproj
+bash stubs/make-trader.sh /srv/obdera/shop
 export DOTNET_CLI_HOME="$HOME" NUGET_PACKAGES="${NUGET_PACKAGES:-$HOME/.nuget/packages}"
 home="$(mktemp -d)/home"
 mkdir -p "$home"

@@ -38,6 +38,6 @@ Public Class TemplateSetup
     <OneTimeSetUp>
     Public Sub PlaceTemplate()
         Dim target As String = Application.StartupPath & "\OBDERA.FDB"
-        If Not File.Exists(target) Then File.Copy(Template, target)
+        If File.GetLastWriteTime(target) < File.GetLastWriteTime(Template) Then File.Copy(Template, target, True)
     End Sub
 End Class
