@@ -77,14 +77,14 @@ Partial Public Class ObdeRaMainForm
                 ' ledger row. Products with status 3 or 4 are left out.
                 SQLSource = "select PM_PRODUCTCODE, PM_DESCRIPTION, PM_CURRENTCOSTPRICE, coalesce(' ' || PA_ALIASCODE, '') as ALIAS_CODE, coalesce(' ' || PL_QTYONHAND, 0) as SOH from PRODUCTS left outer join PRODUCT_ALIAS on (PA_PRODUCTCODE=PM_PRODUCTCODE) left outer join PRODUCT_LEDGER on (PL_STORE_ID=(select IN_STORE_ID from INSTALL) and PL_PRODUCTCODE=PM_PRODUCTCODE) where (pm_status_id <> 4) and (pm_status_id <> 3) order by 1"
 
-            Case "MELVILIA"
+            Case "DMF"
                 ' Colour and size are joined with no link between them, so a product gets one row
                 ' per colour and size pairing. For example, 2 colours and 3 sizes give 6 rows.
                 ' Alias and ledger rows are then matched to that pairing, with a missing colour or
                 ' size compared as an empty code.
                 SQLSource = "select PM_PRODUCTCODE, PM_DESCRIPTION, PM_CURRENTCOSTPRICE, coalesce(' ' || PXC_COLOUR_DESCRIPTION, '') as COLOUR, coalesce(' ' || PXS_SIZE_DESCRIPTION, '') as SIZE, coalesce(' ' || PA_ALIASCODE, '') as ALIAS_CODE, coalesce(' ' || PL_QTYONHAND, 0) as SOH from PRODUCTS left outer join PRODUCT_COLOUR on (PXC_PRODUCTCODE=PM_PRODUCTCODE) left outer join PRODUCT_SIZE on (PXS_PRODUCTCODE=PM_PRODUCTCODE) left outer join PRODUCT_ALIAS on (PA_PRODUCTCODE=PM_PRODUCTCODE and PA_SUBTYPE1=coalesce(PXC_COLOURCODE, '') and PA_SUBTYPE2=coalesce(PXS_SIZECODE, '')) left outer join PRODUCT_LEDGER on (PL_STORE_ID=(select IN_STORE_ID from INSTALL) and PL_PRODUCTCODE=PM_PRODUCTCODE and PL_SUBTYPE1=coalesce(PXC_COLOURCODE, '') and PL_SUBTYPE2=coalesce(PXS_SIZECODE, '')) where (pm_status_id <> 4) and (pm_status_id <> 3) order by 1, 3, 4"
 
-            Case "Peltevo"
+            Case "Cre@tivity"
                 SQLSource = "select PM_PRODUCTCODE, PM_DESCRIPTION, PM_CURRENTCOSTPRICE, coalesce(' ' || PXC_COLOUR_DESCRIPTION, '') as COLOUR, coalesce(' ' || PXS_SIZE_DESCRIPTION, '') as SIZE, coalesce(' ' || PA_ALIASCODE, '') as ALIAS_CODE, coalesce(' ' || PL_QTYONHAND, 0) as SOH from PRODUCTS left outer join PRODUCT_COLOUR on (PXC_PRODUCTCODE=PM_PRODUCTCODE) left outer join PRODUCT_SIZE on (PXS_PRODUCTCODE=PM_PRODUCTCODE) left outer join PRODUCT_ALIAS on (PA_PRODUCTCODE=PM_PRODUCTCODE and PA_SUBTYPE1=coalesce(PXC_COLOURCODE, '') and PA_SUBTYPE2=coalesce(PXS_SIZECODE, '')) left outer join PRODUCT_LEDGER on (PL_STORE_ID=(select IN_STORE_ID from INSTALL) and PL_PRODUCTCODE=PM_PRODUCTCODE and PL_SUBTYPE1=coalesce(PXC_COLOURCODE, '') and PL_SUBTYPE2=coalesce(PXS_SIZECODE, '')) where (pm_status_id <> 4) and (pm_status_id <> 3) order by 1, 3, 4"
 
             ' The group text must match one of the three names above. Anything else stops before a
@@ -156,7 +156,7 @@ Partial Public Class ObdeRaMainForm
             ' ART rows therefore keep the initial "No Colour" and "No Size" values.
             Select Case cbxShopGroup.Text
                 Case "ART"
-                Case "MELVILIA"
+                Case "DMF"
                     Dim FourthOrdinal As Integer = myReaderSource.GetOrdinal("COLOUR")
                     If myReaderSource.IsDBNull(FourthOrdinal) Then
                         strColourSource = "No Colour"
@@ -170,7 +170,7 @@ Partial Public Class ObdeRaMainForm
                     Else
                         strSizeSource = myReaderSource.Item(FifthOrdinal)
                     End If
-                Case "Peltevo"
+                Case "Cre@tivity"
                     Dim FourthOrdinal As Integer = myReaderSource.GetOrdinal("COLOUR")
                     If myReaderSource.IsDBNull(FourthOrdinal) Then
                         strColourSource = "No Colour"
@@ -334,10 +334,10 @@ Partial Public Class ObdeRaMainForm
             Case "ART"
                 SQLSource = "select PM_PRODUCTCODE, PM_DESCRIPTION, PM_CURRENTCOSTPRICE, coalesce(' ' || PA_ALIASCODE, '') as ALIAS_CODE, coalesce(' ' || PL_QTYONHAND, 0) as SOH from PRODUCTS left outer join PRODUCT_ALIAS on (PA_PRODUCTCODE=PM_PRODUCTCODE) left outer join PRODUCT_LEDGER on (PL_STORE_ID=(select IN_STORE_ID from INSTALL) and PL_PRODUCTCODE=PM_PRODUCTCODE) where (pm_status_id <> 4) and (pm_status_id <> 3) order by 1"
 
-            Case "MELVILIA"
+            Case "DMF"
                 SQLSource = "select PM_PRODUCTCODE, PM_DESCRIPTION, PM_CURRENTCOSTPRICE, coalesce(' ' || PXC_COLOUR_DESCRIPTION, '') as COLOUR, coalesce(' ' || PXS_SIZE_DESCRIPTION, '') as SIZE, coalesce(' ' || PA_ALIASCODE, '') as ALIAS_CODE, coalesce(' ' || PL_QTYONHAND, 0) as SOH from PRODUCTS left outer join PRODUCT_COLOUR on (PXC_PRODUCTCODE=PM_PRODUCTCODE) left outer join PRODUCT_SIZE on (PXS_PRODUCTCODE=PM_PRODUCTCODE) left outer join PRODUCT_ALIAS on (PA_PRODUCTCODE=PM_PRODUCTCODE and PA_SUBTYPE1=coalesce(PXC_COLOURCODE, '') and PA_SUBTYPE2=coalesce(PXS_SIZECODE, '')) left outer join PRODUCT_LEDGER on (PL_STORE_ID=(select IN_STORE_ID from INSTALL) and PL_PRODUCTCODE=PM_PRODUCTCODE and PL_SUBTYPE1=coalesce(PXC_COLOURCODE, '') and PL_SUBTYPE2=coalesce(PXS_SIZECODE, '')) where (pm_status_id <> 4) and (pm_status_id <> 3) order by 1, 3, 4"
 
-            Case "Peltevo"
+            Case "Cre@tivity"
                 SQLSource = "select PM_PRODUCTCODE, PM_DESCRIPTION, PM_CURRENTCOSTPRICE, coalesce(' ' || PXC_COLOUR_DESCRIPTION, '') as COLOUR, coalesce(' ' || PXS_SIZE_DESCRIPTION, '') as SIZE, coalesce(' ' || PA_ALIASCODE, '') as ALIAS_CODE, coalesce(' ' || PL_QTYONHAND, 0) as SOH from PRODUCTS left outer join PRODUCT_COLOUR on (PXC_PRODUCTCODE=PM_PRODUCTCODE) left outer join PRODUCT_SIZE on (PXS_PRODUCTCODE=PM_PRODUCTCODE) left outer join PRODUCT_ALIAS on (PA_PRODUCTCODE=PM_PRODUCTCODE and PA_SUBTYPE1=coalesce(PXC_COLOURCODE, '') and PA_SUBTYPE2=coalesce(PXS_SIZECODE, '')) left outer join PRODUCT_LEDGER on (PL_STORE_ID=(select IN_STORE_ID from INSTALL) and PL_PRODUCTCODE=PM_PRODUCTCODE and PL_SUBTYPE1=coalesce(PXC_COLOURCODE, '') and PL_SUBTYPE2=coalesce(PXS_SIZECODE, '')) where (pm_status_id <> 4) and (pm_status_id <> 3) order by 1, 3, 4"
 
             Case Else
@@ -397,7 +397,7 @@ Partial Public Class ObdeRaMainForm
 
             Select Case cbxShopGroup.Text
                 Case "ART"
-                Case "MELVILIA"
+                Case "DMF"
                     Dim FourthOrdinal As Integer = myReaderSource.GetOrdinal("COLOUR")
                     If myReaderSource.IsDBNull(FourthOrdinal) Then
                         strColourSource = "No Colour"
@@ -411,7 +411,7 @@ Partial Public Class ObdeRaMainForm
                     Else
                         strSizeSource = myReaderSource.Item(FifthOrdinal)
                     End If
-                Case "Peltevo"
+                Case "Cre@tivity"
                     Dim FourthOrdinal As Integer = myReaderSource.GetOrdinal("COLOUR")
                     If myReaderSource.IsDBNull(FourthOrdinal) Then
                         strColourSource = "No Colour"

@@ -82,7 +82,7 @@ Partial Public Class ObdeRaMainForm
                                                 "left outer join PRODUCT_LEDGER on (PL_STORE_ID=(select IN_STORE_ID from INSTALL) and PL_PRODUCTCODE=PM_PRODUCTCODE and PL_SUBTYPE1=coalesce(PXC_COLOURCODE, '') and PL_SUBTYPE2=coalesce(PXS_SIZECODE, '')) " & _
                                                 "where (pm_status_id <> 4) and (pm_status_id <> 3) order by 1, 3, 4"
 
-            Case "Peltevo"
+            Case "Cre@tivity"
 
                 strSOH = "select PM_PRODUCTCODE, PM_DESCRIPTION, PM_CURRENTCOSTPRICE, coalesce(' ' || PXC_COLOUR_DESCRIPTION, '') as COLOUR, coalesce(' ' || PXS_SIZE_DESCRIPTION, '') as SIZE, coalesce(' ' || PA_ALIASCODE, '') as ALIAS_CODE, coalesce(' ' || PL_QTYONHAND, 0) as SOH " & _
                                                 "from PRODUCTS left outer join PRODUCT_COLOUR on (PXC_PRODUCTCODE=PM_PRODUCTCODE) " & _
@@ -173,7 +173,7 @@ Partial Public Class ObdeRaMainForm
                         strSize = myFbDataReaderEnd(intSizecolumn)
                     End If
 
-                Case "Peltevo"
+                Case "Cre@tivity"
 
                     Dim intColourcolumn As Integer = myFbDataReaderEnd.GetOrdinal("COLOUR")
                     If myFbDataReaderEnd.IsDBNull(intColourcolumn) Then

@@ -1013,8 +1013,6 @@ Partial Class ObdeRaMainForm
         Me.cbxShopGroup.Items.Add("Cre@tivity")
         Me.cbxShopGroup.Items.Add("DMF")
         Me.cbxShopGroup.Items.Add("IHK")
-        Me.cbxShopGroup.Items.Add("MELVILIA")
-        Me.cbxShopGroup.Items.Add("Peltevo")
         Me.cbxShopGroup.Location = New System.Drawing.Point(100, 28)
         Me.cbxShopGroup.Name = "cbxShopGroup"
         Me.cbxShopGroup.Size = New System.Drawing.Size(185, 22)
