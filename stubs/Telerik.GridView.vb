@@ -367,6 +367,12 @@ Namespace Telerik.WinControls.UI
         Inherits Telerik.WinControls.Data.Group(Of GridViewRowInfo)
         Private ReadOnly grid As RadGridView
         Friend Caption As String
+        ''' <summary>The caption shown on the group's row (as GroupSummaryEvaluate formatted it).</summary>
+        Public ReadOnly Property Header As String
+            Get
+                Return Caption
+            End Get
+        End Property
         Friend Sub New(grid As RadGridView, key As Object)
             MyBase.New(key)
             Me.grid = grid
@@ -621,7 +627,12 @@ Namespace Telerik.WinControls.UI
         End Function
 
         Private Function RawValue(row As GridViewRowInfo, col As GridViewDataColumn) As Object
-            If BoundRow(row, col) IsNot Nothing Then Return CType(row.Item, DataRowView)(col.FieldName)
+            If BoundRow(row, col) IsNot Nothing Then
+                ' A row its table has dropped (refilled) reads as empty until the grid rebuilds its lines.
+                Dim drv = CType(row.Item, DataRowView)
+                If drv.Row.RowState = DataRowState.Detached OrElse drv.Row.RowState = DataRowState.Deleted Then Return Nothing
+                Return drv(col.FieldName)
+            End If
             Dim v As Object = Nothing
             row.Values.TryGetValue(col, v)
             Return v
@@ -644,7 +655,8 @@ Namespace Telerik.WinControls.UI
             For Each c In Columns
                 If c.Expression = "" Then calcRow(c.Name) = If(RawValue(row, c), DBNull.Value)
             Next
-            Return calcRow(col.Name)
+            ' A result with an empty operand is null (Nothing), as for a cell never given a value.
+            Return If(IsDBNull(calcRow(col.Name)), Nothing, calcRow(col.Name))
         End Function
 
         Friend Sub SetValue(cell As GridViewCellInfo, value As Object)
