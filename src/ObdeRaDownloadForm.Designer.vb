@@ -19,7 +19,7 @@ Partial Class ObdeRaDownloadForm
 
     Friend WithEvents RadTitleBar1 As Telerik.WinControls.UI.RadTitleBar
     Friend WithEvents btnTransfer As Telerik.WinControls.UI.RadButton
-    Friend WithEvents rtxtDownload As System.Windows.Forms.RichTextBox
+    Friend WithEvents rtxtDownload As MonoGaps.MarkedRichTextBox
     Friend WithEvents txtSearch As Telerik.WinControls.UI.RadTextBox
     Friend WithEvents btnSearch As Telerik.WinControls.UI.RadButton
 
@@ -29,7 +29,7 @@ Partial Class ObdeRaDownloadForm
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.RadTitleBar1 = New Telerik.WinControls.UI.RadTitleBar()
-        Me.rtxtDownload = New System.Windows.Forms.RichTextBox()
+        Me.rtxtDownload = New MonoGaps.MarkedRichTextBox()
         Me.txtSearch = New Telerik.WinControls.UI.RadTextBox()
         Me.btnSearch = New Telerik.WinControls.UI.RadButton()
         Me.btnTransfer = New Telerik.WinControls.UI.RadButton()
