@@ -18,6 +18,11 @@ Public Class ObdeRaDownloadForm
     ''' </summary>
     Dim strDownFile As String = "\" + "download" + CStr(strDownCount) + ".txt"
     Dim targetPosition As Integer
+    ''' <summary>
+    ''' The transfer's insert connection. Every error path of the transfer ends in ClearZone,
+    ''' which closes it.
+    ''' </summary>
+    Dim FinalConn As FbConnection
 
     Public Sub New()
         ' This call is required by the designer.
@@ -48,11 +53,16 @@ Public Class ObdeRaDownloadForm
             GenCmd.ExecuteNonQuery()
         Finally
             ConnectU.Close()
+            FinalConn.Close()
             ObdeRaMainForm.ZONESTableAdapter.Fill(ObdeRaMainForm.DSObdeRa.ZONES)
             If My.Computer.FileSystem.FileExists(ObdeRaMainForm.strShopDir + strDownFile) Then
                 My.Computer.FileSystem.DeleteFile(ObdeRaMainForm.strShopDir + strDownFile)
             End If
         End Try
+        ' Every error path ends here, so the bins this download marked done are set back (only
+        ' the bins of the pre-count and final grids stay done) and the corrected download can be
+        ' transferred again.
+        ClearCurBins()
 
     End Sub
 
@@ -225,7 +235,7 @@ Public Class ObdeRaDownloadForm
         End If
         ObdeRaMainForm.docPreCount.Select()
         Dim connstr As String = My.Settings.CSObdeRa
-        Dim FinalConn As New FbConnection(connstr)
+        FinalConn = New FbConnection(connstr)
         FinalConn.Open()
 
         If Not rtxtDownload.Text = "" Then
@@ -320,8 +330,8 @@ Public Class ObdeRaDownloadForm
                     strSecondary = parts(1)
 
                     ' The first character drives the bin check per shop group: a code of six
-                    ' characters or fewer starting with "1" (ART), "0" (Peltevo) or "D" (DMF) is
-                    ' taken as a bin number scanned without its BIN prefix, and the line is
+                    ' characters or fewer starting with "1" (ART), "0" (Cre@tivity) or "D" (DMF)
+                    ' is taken as a bin number scanned without its BIN prefix, and the line is
                     ' rejected.
                     Dim strCode1 As Char = strBin.Substring(0, 1)
 
@@ -357,8 +367,8 @@ Public Class ObdeRaDownloadForm
                         ElseIf strPrimary.Length >= 8 And Not IsNumeric(strPrimary) Then
                             strPrimary = strPrimary.Substring(0, 7)
                         End If
-                    ElseIf ObdeRaMainForm.cbxShopGroup.Text = "Peltevo" Then
-                        ' Checking bins for Peltevo.
+                    ElseIf ObdeRaMainForm.cbxShopGroup.Text = "Cre@tivity" Then
+                        ' Checking bins for Cre@tivity.
                         If strBin.Length <= 6 And strCode1 = "0" And Not strBin.Contains("BIN") Then
                             strTargetR = line.ToString()
                             strPosR = Me.rtxtDownload
@@ -371,7 +381,7 @@ Public Class ObdeRaDownloadForm
                             Me.rtxtDownload.Focus()
                             Exit Sub
                         End If
-                        ' There are to be no price checking for Peltevo here.
+                        ' There are to be no price checking for Cre@tivity here.
                     ElseIf ObdeRaMainForm.cbxShopGroup.Text = "DMF" Then
                         ' Checking bins for DMF.
                         If strBin.Length <= 6 And strCode1 = "D" And Not strBin.Contains("BIN") Then
@@ -475,11 +485,7 @@ Public Class ObdeRaDownloadForm
                                     newPos = rtxtDownload.Text.IndexOf(strBinComp, newPos) + 1
                                 End While
 
-                                ' This is the only error path that resets BN_DONE. ClearCurBins
-                                ' sets every bin back to not done and marks again the bins listed
-                                ' in the pre-count and final grids, then ClearZone empties ZONES.
-                                ' Other error paths call ClearZone alone.
-                                ClearCurBins()
+                                ConnectB.Close()
                                 ClearZone()
 
                                 ObdeRaMainForm.prgStatus.Value1 = 0
@@ -636,7 +642,7 @@ Public Class ObdeRaDownloadForm
 
         If Not txtSearch.Text = "" Then
             ' starLineAt1 moves one past each match until it passes the start of the last one.
-            While starLineAt1 < rtxtDownload.Text.LastIndexOf(txtSearch.Text)
+            While starLineAt1 <= rtxtDownload.Text.LastIndexOf(txtSearch.Text)
                 rtxtDownload.Find(txtSearch.Text, starLineAt1, rtxtDownload.TextLength, RichTextBoxFinds.None)
                 rtxtDownload.SelectionBackColor = Color.Green
                 starLineAt1 = rtxtDownload.Text.IndexOf(txtSearch.Text, starLineAt1) + 1
