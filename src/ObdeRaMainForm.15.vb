@@ -643,6 +643,10 @@ Partial Public Class ObdeRaMainForm
                         Application.DoEvents()
                     Next
 
+                    ' The reduced bin quantities are saved first, as the refill after the delete
+                    ' reloads ZONES from the database.
+                    Me.ZONESTableAdapter.Update(Me.DSObdeRa)
+
                     ' The connection string from settings replaces the one given to the
                     ' constructor. Flagged rows are removed directly in the database, not through
                     ' the dataset.
