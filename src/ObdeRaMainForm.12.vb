@@ -455,9 +455,8 @@ Partial Public Class ObdeRaMainForm
         lblStatusInfo.Text = "Loading export file."
         Application.DoEvents()
 
-        Dim s As New System.IO.StreamReader(strShopDir & "\" & strStock)
-
         If My.Computer.FileSystem.FileExists(strShopDir & "\" & strStock) Then
+            Dim s As New System.IO.StreamReader(strShopDir & "\" & strStock)
             rtxtComplist.Text = ""
 
             Dim strBarcode As String = s.ReadLine()
