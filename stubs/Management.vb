@@ -1,7 +1,8 @@
 ' Stand-in for the System.Management device query, whose ManagementObjectSearcher.Get() throws
 ' NotImplementedException under Mono. Written for this project from its callers in src/: the
-' devices listed are the USB devices of this machine (/sys/bus/usb/devices), each named by its
-' manufacturer and product as the kernel reports them.
+' devices listed are the USB devices of this machine (bus/usb/devices under sysfs, mounted at /sys
+' or where the SYSFS_PATH environment variable says, as libsysfs and the kernel's perf tools read
+' it), each named by its manufacturer and product as the kernel reports them.
 Imports System.IO
 
 Namespace System.Management
@@ -20,7 +21,7 @@ Namespace System.Management
     End Class
 
     Public Class ManagementObjectSearcher
-        Private Const UsbDevices = "/sys/bus/usb/devices"
+        Private ReadOnly UsbDevices As String = Path.Combine(If(Environment.GetEnvironmentVariable("SYSFS_PATH"), "/sys"), "bus/usb/devices")
 
         Public Sub New(query As String)
         End Sub
