@@ -88,7 +88,7 @@ Partial Public Class ObdeRaMainForm
                     ' Slashes are stripped from the date so the file name has no path separators.
                     ' A culture that writes dates with "-" or "." keeps those characters. A second
                     ' backup on the same day overwrites the first.
-                    My.Computer.FileSystem.CopyFile(dbObdeRaDir, Replace(strBackup & "\ObdeRa" & CStr(Date.Now.Date) & ".FDB", "/", ""), True) 'create backup
+                    My.Computer.FileSystem.CopyFile(dbObdeRaDir, strBackup & "\ObdeRa" & Replace(CStr(Date.Now.Date), "/", "") & ".FDB", True) 'create backup
                 End If
             End If
 
