@@ -12,3 +12,5 @@ fi
 # The Firebird client for .NET loads the embedded engine as "fbembed".
 lib=$(ldconfig -p | awk '/libfbclient\.so\.2 /{print $NF; exit}')
 [ -e "$(dirname "$lib")/libfbembed.so" ] || ln -s "$lib" "$(dirname "$lib")/libfbembed.so"
+# The stock host the program uploads to is the FTP stand-in on this machine (stubs/ftp-server.sh).
+grep -q '[[:space:]]files\.stockhost\.example\b' /etc/hosts || echo '127.0.0.1 files.stockhost.example' >> /etc/hosts

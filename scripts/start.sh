@@ -6,6 +6,7 @@ cd "$(dirname "$0")/.."
 bash scripts/setup.sh
 dotnet build src/ObdeRa.vbproj -v q -nologo
 bash stubs/make-trader.sh /srv/obdera/shop
+bash stubs/ftp-server.sh >/dev/null
 if [ -n "$DISPLAY" ]; then
     exec mono src/bin/Debug/net48/ObdeRa.exe
 else
