@@ -86,9 +86,9 @@ Partial Public Class ObdeRaMainForm
                                 My.Computer.FileSystem.CreateDirectory(dirName)
                             End If
 
-                            ' This shows the Windows copy progress dialog. Cancelling it raises an
-                            ' exception that this handler does not catch.
-                            My.Computer.FileSystem.CopyFile(strServer & dbLoc, dbTraderStart, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.ThrowException)
+                            ' This copies silently: under Mono, CopyFile with the progress dialog
+                            ' takes the file for a folder and fails.
+                            System.IO.File.Copy(strServer & dbLoc, dbTraderStart, True)
                             lblStatusInfo.Text = "Shop start database transfer completed."
                             Application.DoEvents()
                         Else
@@ -103,7 +103,7 @@ Partial Public Class ObdeRaMainForm
 
                                     If My.Computer.FileSystem.FileExists(dbTrader) Then
                                         lblStatusInfo.Text = "Copy database to local pc."
-                                        My.Computer.FileSystem.CopyFile(dbTrader, dbTraderStart, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.ThrowException)
+                                        System.IO.File.Copy(dbTrader, dbTraderStart, True)
                                         lblStatusInfo.Text = "Shop database transfer completed."
                                         Application.DoEvents()
                                     Else
@@ -122,8 +122,7 @@ Partial Public Class ObdeRaMainForm
                     If My.Computer.FileSystem.FileExists(dbTraderEnd) = False Then
                         If My.Computer.FileSystem.FileExists(strServer & dbLoc) Then
                             lblStatusInfo.Text = "Backup database to local pc."
-                            ' This copies silently, without the progress dialog used for the start
-                            ' copy.
+                            ' This copies silently, as the start copy does.
                             System.IO.File.Copy(strServer & dbLoc, dbTraderEnd, True)
                             lblStatusInfo.Text = "Shop end database transfer completed."
                             Application.DoEvents()
@@ -139,7 +138,7 @@ Partial Public Class ObdeRaMainForm
 
                                     If My.Computer.FileSystem.FileExists(dbTrader) Then
                                         lblStatusInfo.Text = "Copy database to local pc."
-                                        My.Computer.FileSystem.CopyFile(dbTrader, dbTraderEnd, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.ThrowException)
+                                        System.IO.File.Copy(dbTrader, dbTraderEnd, True)
                                         lblStatusInfo.Text = "Shop database transfer completed."
                                         Application.DoEvents()
                                     Else
@@ -390,9 +389,10 @@ Partial Public Class ObdeRaMainForm
                 Try
                     ' The file name comes from the server, so it is resolved and must land inside
                     ' the shop's download folder; names with ".." or a rooted path are refused.
-                    ' The trailing backslash stops a sibling folder whose name merely starts the
-                    ' same, such as "Shop2" beside "Shop", from passing.
-                    Dim downRoot As String = Path.GetFullPath(downDir).TrimEnd("\"c) & "\"
+                    ' The trailing separator, the one Path.Combine joins with, stops a sibling
+                    ' folder whose name merely starts the same, such as "Shop2" beside "Shop",
+                    ' from passing.
+                    Dim downRoot As String = Path.GetFullPath(downDir).TrimEnd(Path.DirectorySeparatorChar) & Path.DirectorySeparatorChar
                     Dim downPath As String = Path.GetFullPath(Path.Combine(downDir, versions))
                     If Not downPath.StartsWith(downRoot, StringComparison.OrdinalIgnoreCase) Then
                         RadMessageBox.Show("Unable to download file " & versions)
