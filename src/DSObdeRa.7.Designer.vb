@@ -371,6 +371,8 @@ Partial Public Class DSObdeRa
             Me.columnSD_MANAGER = New Global.System.Data.DataColumn("SD_MANAGER", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnSD_MANAGER)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnSD_ID}, true))
+            Me.columnSD_ID.AutoIncrement = true
+            Me.columnSD_ID.AutoIncrementSeed = 1
             Me.columnSD_ID.AllowDBNull = false
             Me.columnSD_ID.Unique = true
             Me.columnSD_NAME.MaxLength = 50

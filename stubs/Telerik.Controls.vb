@@ -344,7 +344,18 @@ Namespace Telerik.WinControls.UI
         End Sub
     End Class
 
-    Public Class RadDateTimePicker : Inherits DateTimePicker : End Class
+    Public Class RadDateTimePicker
+        Inherits DateTimePicker
+        ''' <summary>Setting Text parses any date text, as .NET's picker does (Mono's takes only its display format).</summary>
+        Public Overrides Property Text As String
+            Get
+                Return MyBase.Text
+            End Get
+            Set(value As String)
+                Me.Value = If(String.IsNullOrEmpty(value), Date.Now, Date.Parse(value, Globalization.CultureInfo.CurrentCulture))
+            End Set
+        End Property
+    End Class
 
     Public Class RadPageView
         Inherits TabControl

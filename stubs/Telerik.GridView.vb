@@ -469,6 +469,7 @@ Namespace Telerik.WinControls.UI
         Private lineOf As New Dictionary(Of GridViewRowInfo, Integer)
         Private rowsDirty, groupsDirty, captionsDirty, refreshing, building As Boolean, shownColumns As String
         Private calcTable As DataTable
+        Private newRow As GridViewRowInfo
 
         Public Event CellValueChanged(sender As Object, e As GridViewCellEventArgs)
         Public Event RowFormatting(sender As Object, e As RowFormattingEventArgs)
@@ -501,6 +502,7 @@ Namespace Telerik.WinControls.UI
             AddHandler view.CellBeginEdit, Sub(s, e) e.Cancel = lines(e.RowIndex).Row Is Nothing
             AddHandler view.CurrentCellChanged, AddressOf OnCurrentCellChanged
             AddHandler view.DataError, Sub(s, e) e.Cancel = True
+            AddHandler view.Leave, Sub(s, e) CommitNewRow()
             AddHandler timer.Tick, Sub(s, e)
                                        timer.Stop()
                                        RefreshView()
@@ -616,7 +618,8 @@ Namespace Telerik.WinControls.UI
 
         Private Function BoundRow(row As GridViewRowInfo, col As GridViewDataColumn) As DataRow
             Dim drv = TryCast(row.Item, DataRowView)
-            If drv IsNot Nothing AndAlso drv.Row.Table.Columns.Contains(col.FieldName) Then Return drv.Row
+            ' A row that a refill has just removed shows nothing until the grid catches up.
+            If drv IsNot Nothing AndAlso drv.Row.RowState <> DataRowState.Detached AndAlso drv.Row.Table.Columns.Contains(col.FieldName) Then Return drv.Row
             Return Nothing
         End Function
 
@@ -826,6 +829,11 @@ Namespace Telerik.WinControls.UI
                 view.AutoSizeColumnsMode = If(MasterTemplate.AutoSizeColumnsMode = GridViewAutoSizeColumnsMode.Fill, DataGridViewAutoSizeColumnsMode.Fill, DataGridViewAutoSizeColumnsMode.None)
                 Dim shape = String.Join("|", Columns.Select(Function(c) String.Join(";", c.Name, c.Caption(), c.IsVisible, c.ReadOnly, c.Width, c.Expression)))
                 Dim newLines = GridLines(False)
+                ' The new-row line at the bottom, where a user types a row to add.
+                If MasterTemplate.AllowAddNewRow AndAlso Not [ReadOnly] AndAlso TypeOf boundList Is IBindingList Then
+                    If newRow Is Nothing Then newRow = New GridViewRowInfo(Me, Nothing)
+                    newLines.Add(New GridLine With {.Row = newRow})
+                End If
                 ' The current cell is let go before rows or columns change under it.
                 If (shape <> shownColumns OrElse newLines.Count <> view.RowCount) AndAlso view.CurrentCell IsNot Nothing Then view.CurrentCell = Nothing
                 lines = newLines
@@ -916,9 +924,24 @@ Namespace Telerik.WinControls.UI
             End Try
         End Sub
 
+        ''' <summary>The values typed in the new-row line become a row of the bound list once the user leaves that line or the grid.</summary>
+        Private Sub CommitNewRow()
+            If newRow Is Nothing OrElse newRow.Values.Count = 0 Then Return
+            Dim drv = CType(CType(boundList, IBindingList).AddNew(), DataRowView)
+            For Each kv In newRow.Values.Where(Function(v) drv.Row.Table.Columns.Contains(v.Key.FieldName))
+                Try
+                    drv(kv.Key.FieldName) = ToColumnValue(drv.Row.Table.Columns(kv.Key.FieldName), kv.Value)
+                Catch ex As Exception When TypeOf ex Is FormatException OrElse TypeOf ex Is ArgumentException OrElse TypeOf ex Is InvalidCastException
+                End Try
+            Next
+            newRow.Values.Clear()
+            drv.EndEdit()
+        End Sub
+
         Private Sub OnCurrentCellChanged(sender As Object, e As EventArgs)
             If building OrElse view.CurrentCell Is Nothing OrElse view.CurrentCell.RowIndex >= lines.Count Then Return
             Dim row = lines(view.CurrentCell.RowIndex).Row
+            If row IsNot newRow Then CommitNewRow()
             If row IsNot Nothing Then _CurrentRow = row
         End Sub
 
