@@ -3,6 +3,8 @@ Imports Telerik.WinControls.UI
 
 ''' <summary>Steps shared by the shop and stock tests: a shop on a stand-in server, set up in the control window.</summary>
 Public Module Shop
+    Private ReadOnly Servers As New List(Of String)
+
     ''' <summary>A new shop server made by stubs/make-trader.sh under a short temp path (SD_SERVERNAME holds 40 characters).</summary>
     Public Function NewServer() As String
         Dim server As String = "/tmp/ob" & Guid.NewGuid().ToString("N").Substring(0, 8) & "/s"
@@ -10,6 +12,7 @@ Public Module Shop
         Using p As Process = Process.Start(New ProcessStartInfo("bash", """" & script & """ " & server) With {.UseShellExecute = False})
             p.WaitForExit()
         End Using
+        Servers.Add(Path.GetDirectoryName(server))
         Return server
     End Function
 
@@ -44,13 +47,15 @@ Public Module Shop
     End Function
 
     ''' <summary>
-    ''' Closes the program and ends the connections it left open (some of its error paths leave
+    ''' Closes the program, ends the connections it left open (some of its error paths leave
     ''' one), so that the next start's new working database is not shadowed by the engine's
-    ''' open copy of the old one at the same path.
+    ''' open copy of the old one at the same path, and removes the test's servers.
     ''' </summary>
     Public Sub CloseAll()
         Ui.Close()
         If File.Exists(WorkingDatabase) Then Db("delete from mon$attachments where mon$attachment_id <> current_connection")
+        Servers.ForEach(Sub(d) Directory.Delete(d, True))
+        Servers.Clear()
     End Sub
 
     ''' <summary>Picks the group, opens the shop list and picks the shop.</summary>

@@ -20,7 +20,7 @@ Public Class StockTests
     End Function
 
     <Test>
-    Public Sub SohLoadsEndThenBothFromTheServer()
+    Public Sub SohLoadsStartEndAndBothFromTheServer()
         Dim server As String = Prepare()
         Ui.Click(Main.btnSet)
         TraderSql(Ledger(server), "update PRODUCT_LEDGER set PL_QTYONHAND = 9 where PL_PRODUCTCODE = 'P1001'")
@@ -29,11 +29,16 @@ Public Class StockTests
         Assert.AreEqual(9, Qty(Main.grdSOHAfter, " 6001001000011"))
         Assert.AreEqual(12, Qty(Main.grdSOHBefore, " 6001001000011"))
         Assert.AreEqual(Main.grdSOHAfter.Rows.Count, Db("select count(*) from SOH_AFTER"))
-        Choose("Both")
+        Choose("SOH Start")
         Ui.Answer("Yes", "Yes")
-        StringAssert.Contains("Start and end stock on hand created.", Press(Main.btnSOHLoad))
+        StringAssert.Contains("Start stock on hand created.", Press(Main.btnSOHLoad))
         Assert.AreEqual(9, Qty(Main.grdSOHBefore, " 6001001000011"))
         Assert.AreEqual(Main.grdSOHBefore.Rows.Count, Db("select count(*) from SOH_BEFORE"))
+        Choose("Both")
+        Ui.Answer("Yes", "No")
+        StringAssert.Contains("Start and end stock on hand created.", Press(Main.btnSOHLoad))
+        Choose("Sales/Returns")
+        StringAssert.Contains("Sales/Returns can not be loaded.", Press(Main.btnSOHLoad))
     End Sub
 
     <Test>
@@ -117,6 +122,12 @@ Public Class StockTests
         Dim rows = Enumerable.Range(0, Main.grdSaleReturn.Rows.Count).Select(Function(i) String.Join(",", {"PA_ALIASCODE", "PL_QTYONHAND", "SA_STATUS"}.Select(Function(c) CStr(Main.grdSaleReturn.Rows(i).Cells(c).Value)))).ToArray()
         Assert.AreEqual({" 6001001000011,3,Sale", " 6001006000013,-2,Return"}, rows)
         Assert.AreEqual(2, Db("select count(*) from SALES"))
+        Dim colours As New Dictionary(Of String, Color)
+        AddHandler Main.grdSaleReturn.RowFormatting, Sub(s, e) colours(CStr(e.RowElement.RowInfo.Cells("SA_STATUS").Value)) = e.RowElement.BackColor
+        Main.grdSaleReturn.Refresh()
+        Pump()
+        Assert.AreEqual(Color.LightGreen, colours("Sale"))
+        Assert.AreEqual(Color.RosyBrown, colours("Return"))
     End Sub
 
     <Test>
