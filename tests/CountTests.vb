@@ -2,19 +2,13 @@ Imports Telerik.WinControls.UI
 
 ''' <summary>A stocktake begun as the control window begins it, and scanner downloads counted into it.</summary>
 Public Module Counting
-    ''' <summary>Set for the shop Rosebank of the group on a new server, one zone per "from-to" range of bins; its stocktake folder starts empty.</summary>
+    ''' <summary>Set for a new shop of the group (named after its new server, so its day folder is new), one zone per "from-to" range of bins; the download panel shown.</summary>
     Public Function Begin(ranges As String, Optional group As String = "DMF") As String
         Dim zones() As String = ranges.Split(" "c)
         Ui.Start()
-        Dim parent As String = Path.GetDirectoryName(Documents), prefix As String = Path.GetFileName(Documents) & "\ObdeRa\Stocktake\"
-        For Each f In Directory.GetFileSystemEntries(parent).Where(Function(n) Path.GetFileName(n).StartsWith(prefix))
-            If File.Exists(f) Then File.Delete(f) Else Directory.Delete(f, True)
-        Next
-        Dim server As String = NewServer()
-        Main.SHOPDETAILSTableAdapter.Insert(1, "Rosebank", server, "", "", "1", 1, "")
-        Main.cbxShopGroup.SelectedIndex = Main.cbxShopGroup.Items.IndexOf(group)
-        Ui.Click(Main.cbxShopName)
-        Main.cbxShopName.SelectedIndex = 0
+        Dim server As String = NewServer(), name As String = Path.GetFileName(Path.GetDirectoryName(server))
+        Main.SHOPDETAILSTableAdapter.Insert(1, name, server, "", "", "1", 1, "")
+        Pick(group, name)
         Main.tswRemote.Value = False
         Main.txtZoneQty.Text = CStr(zones.Length)
         Main.txtBinQty.Text = zones.Last().Split("-"c)(1)
@@ -24,7 +18,7 @@ Public Module Counting
             Main.DocZone.Controls("txtZoneTo" & i).Text = zones(i - 1).Split("-"c)(1)
         Next
         Ui.Click(Main.DocZone.Controls("btnZoneDone"))
-        Shop.SetShop()
+        Press(Main.btnSet)
         Main.btnStatusDownload.PerformClick()
         Return server
     End Function
@@ -38,13 +32,10 @@ Public Module Counting
         Pump()
     End Sub
 
-    ''' <summary>Clicks a button of the main window and returns the messages it showed, answering them in turn.</summary>
-    Public Function Press(button As Control, ParamArray answers() As String) As String
-        Messages.Clear()
+    ''' <summary>Clicks a button, answering its questions in turn; returns the messages it showed.</summary>
+    Public Function PressAnswering(button As Control, ParamArray answers() As String) As String
         Ui.Answer(answers)
-        Ui.Click(button)
-        Pump()
-        Return String.Join(" | ", Messages)
+        Return Press(button)
     End Function
 
     ''' <summary>Bins 1 to 4 in one zone, the lines transferred, validated and finalised; returns the shop's server.</summary>
@@ -72,11 +63,6 @@ Public Module Counting
         Return table.Rows.Cast(Of DataRow)().Select(Function(r) CStr(r(column))).ToList()
     End Function
 
-    ''' <summary>A file of today's stocktake folder of the shop.</summary>
-    Public Function ShopFile(name As String) As String
-        Return Main.strShopDir & "\" & name
-    End Function
-
     ''' <summary>The colour the grid paints a column's cell with in each data row shown, by the row's value in keyColumn.</summary>
     Public Function Painted(grid As RadGridView, column As String, keyColumn As String) As Dictionary(Of String, Color)
         Dim view As DataGridView = grid.Controls.OfType(Of DataGridView)().Single()
@@ -97,7 +83,7 @@ End Module
 Public Class CountTests
     <TearDown>
     Public Sub CloseProgram()
-        Ui.Close()
+        CloseAll()
     End Sub
 
     <Test>
@@ -250,11 +236,11 @@ Public Class CountTests
         Assert.AreEqual("Error: Data not validated. Please validate before deleting", Press(Main.btnDelete))
         Press(Main.btnValidate)
         Main.cbxBinDel.Text = "BIN000002"
-        StringAssert.StartsWith("Question: Are you sure you want to delete BIN000002 ?", Press(Main.btnDelete, "Yes"))
+        StringAssert.StartsWith("Question: Are you sure you want to delete BIN000002 ?", PressAnswering(Main.btnDelete, "Yes"))
         Assert.AreEqual({"BIN000001", "BIN000001"}, Column(Main.grdPreCount, "ZN_BINCODE"))
         Assert.AreEqual(0, Main.cbxBinDel.Items.Count)
-        Assert.AreEqual("Question: Do you want to save and remove the alien codes? | Information: Please validate before clicking final", Press(Main.btnDelAlien, "No", "OK"))
-        Press(Main.btnDelAlien, "Yes", "Yes", "Yes")
+        Assert.AreEqual("Question: Do you want to save and remove the alien codes? | Information: Please validate before clicking final", PressAnswering(Main.btnDelAlien, "No", "OK"))
+        PressAnswering(Main.btnDelAlien, "Yes", "Yes", "Yes")
         Assert.AreEqual({"6001001000011"}, Column(Main.grdPreCount, "ZN_PRODUCTCODE"))
         Assert.AreEqual({"2"}, Column(Main.grdPreCount, "ZN_BINQTY"))
         Assert.AreEqual({"", "BIN000001,3", "XYZ,1"}, File.ReadAllLines(ShopFile("alien0.txt")))
@@ -292,7 +278,7 @@ Public Class CountTests
         StringAssert.StartsWith("Error: Data not validated.", Press(Main.btnFinalise))
         Press(Main.btnValidate)
         StringAssert.StartsWith("Information: Not all aliens have been cleared.", Press(Main.btnFinalise))
-        Press(Main.btnDelAlien, "Yes", "Yes", "Yes")
+        PressAnswering(Main.btnDelAlien, "Yes", "Yes", "Yes")
         Press(Main.btnValidate)
         StringAssert.StartsWith("Error: Zero bin values found", Press(Main.btnFinalise))
         Transfer("No", "BIN000003,1", "6001001000011,2", "6001002000018,2", "6001006000013,2")

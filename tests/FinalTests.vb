@@ -8,7 +8,7 @@ Public Class FinalTests
 
     <TearDown>
     Public Sub CloseProgram()
-        Ui.Close()
+        CloseAll()
     End Sub
 
     <Test>
@@ -17,7 +17,7 @@ Public Class FinalTests
         Dim shopPc As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(shopPc)
         StringAssert.StartsWith("Question: Do you want to transfer the export file to the shop pc? | Select the remote stocktake folder",
-                                Press(Main.btnFinalExport, "Yes", Path.Combine(shopPc, "stkcount.txt")))
+                                PressAnswering(Main.btnFinalExport, "Yes", Path.Combine(shopPc, "stkcount.txt")))
         Assert.AreEqual({"6001001000011,6", "6001002000018,1"}, File.ReadAllLines(ShopFile("stkcount.txt")))
         Assert.AreEqual(File.ReadAllText(ShopFile("stkcount.txt")), File.ReadAllText(Path.Combine(shopPc, "stkcount.txt")))
         Dim csv As String() = File.ReadAllLines(ShopFile("stockcsv.csv"))
@@ -38,13 +38,13 @@ Public Class FinalTests
     Public Sub FinalSalesTakeTheSalesMadeDuringTheCountOffTheFinal()
         Dim server As String = Finalised(Count)
         Shop.TraderSql(TraderFile(server), "update PRODUCT_LEDGER set PL_QTYONHAND = 10 where PL_PRODUCTCODE = 'P1001'")
-        Press(Main.btnSOHSales, "OK", "No", "Yes")
+        PressAnswering(Main.btnSOHSales, "OK", "No", "Yes")
         Assert.AreEqual({" 6001001000011"}, Column(Main.grdSaleReturn, "PA_ALIASCODE"))
         Press(Main.btnFinalSales)
         Assert.AreEqual({"0", "1", "4"}, Column(Main.grdFinal, "FN_PRODUCTQTY"))
         Assert.AreEqual({"0", "1", "4"}, Values(Main.FINALTableAdapter.GetData(), "FN_PRODUCTQTY"))
         Main.tswTrading.Value = False
-        Assert.AreEqual("Information: Rosebank not trading. Sales can not be calculated.", Press(Main.btnFinalSales))
+        Assert.AreEqual("Information: " & Main.cbxShopName.Text & " not trading. Sales can not be calculated.", Press(Main.btnFinalSales))
     End Sub
 
     <Test>
@@ -61,7 +61,7 @@ Public Class FinalTests
         Press(Main.btnRefreshFin)
         Assert.AreEqual({"BIN000001", "BIN000001", "BIN000002"}, Main.cbxBinDelFin.Items.Select(Function(i) i.Text))
         Main.cbxBinDelFin.Text = "BIN000001"
-        Assert.AreEqual("Question: Are you sure you want to delete BIN000001 ?", Press(Main.btnDeleteFin, "Yes"))
+        Assert.AreEqual("Question: Are you sure you want to delete BIN000001 ?", PressAnswering(Main.btnDeleteFin, "Yes"))
         Assert.AreEqual({"BIN000002"}, Values(Main.FINALTableAdapter.GetData(), "FN_BINCODE"))
         Assert.AreEqual({"BIN000002"}, Column(Main.grdFinal, "FN_BINCODE"))
         Assert.AreEqual({"BIN000002"}, Main.cbxBinDelFin.Items.Select(Function(i) i.Text))
@@ -91,11 +91,11 @@ Public Class FinalTests
         Finalised(Count)
         Main.tswTrading.Value = False
         Press(Main.btnVarLoad)
-        Press(Main.btnVarExport, "Yes")
+        PressAnswering(Main.btnVarExport, "Yes")
         Dim sheet As String = File.ReadAllText(ShopFile("variance.xlsx"))
         StringAssert.Contains("<ss:Data ss:Type=""String"">P1002: Item Count:2</ss:Data>", sheet)
         StringAssert.Contains("<ss:Data ss:Type=""String"">-3</ss:Data>", sheet)
-        StringAssert.Contains("R-66,00", sheet.Replace(ChrW(160), ""))
+        StringAssert.Contains(">-R66,00<", sheet)
         Press(Main.btnGroup)
         Assert.AreEqual("Ungroup", Main.btnGroup.Text)
         Press(Main.btnGroup)
@@ -107,7 +107,7 @@ Public Class FinalTests
         Press(Main.btnExpand)
         Assert.IsFalse(Main.grdVariance.Groups.Any(Function(g) g.IsExpanded))
         Assert.AreEqual("Expand", Main.btnExpand.Text)
-        Press(Main.btnVarExport, "No")
+        PressAnswering(Main.btnVarExport, "No")
         Assert.IsFalse(File.ReadAllText(ShopFile("variance.xlsx")).Contains("Item Count"))
         Assert.AreEqual(7, Main.grdVariance.Groups.Count)
         Press(Main.btnVarClear)
