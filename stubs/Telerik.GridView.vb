@@ -630,12 +630,7 @@ Namespace Telerik.WinControls.UI
         End Function
 
         Private Function RawValue(row As GridViewRowInfo, col As GridViewDataColumn) As Object
-            If BoundRow(row, col) IsNot Nothing Then
-                ' A row its table has dropped (refilled) reads as empty until the grid rebuilds its lines.
-                Dim drv = CType(row.Item, DataRowView)
-                If drv.Row.RowState = DataRowState.Detached OrElse drv.Row.RowState = DataRowState.Deleted Then Return Nothing
-                Return drv(col.FieldName)
-            End If
+            If BoundRow(row, col) IsNot Nothing Then Return CType(row.Item, DataRowView)(col.FieldName)
             Dim v As Object = Nothing
             row.Values.TryGetValue(col, v)
             Return v
