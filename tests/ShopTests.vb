@@ -106,7 +106,7 @@ Public Class ShopTests
         Pump()
         Type(Main.grdShopDetails, 0, "SD_NAME", "Sandton")
         Type(Main.grdShopDetails, 0, "SD_ACTIVE", "1")
-        Main.butShopDetailsSave.Focus()
+        Main.butShopDetailsSave.Focus() ' leaving the grid ends its new row, as moving to another row does below
         Ui.Click(Main.butShopDetailsSave)
         Pump()
         Assert.AreEqual("Sandton", Db("select SD_NAME from SHOPDETAILS where SD_ID = 1"))
