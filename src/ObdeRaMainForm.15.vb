@@ -86,9 +86,9 @@ Partial Public Class ObdeRaMainForm
                                 My.Computer.FileSystem.CreateDirectory(dirName)
                             End If
 
-                            ' This copies silently: under Mono, CopyFile with the progress dialog
-                            ' takes the file for a folder and fails.
-                            System.IO.File.Copy(strServer & dbLoc, dbTraderStart, True)
+                            ' This shows the Windows copy progress dialog. Cancelling it raises an
+                            ' exception that this handler does not catch.
+                            My.Computer.FileSystem.CopyFile(strServer & dbLoc, dbTraderStart, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.ThrowException)
                             lblStatusInfo.Text = "Shop start database transfer completed."
                             Application.DoEvents()
                         Else
@@ -103,7 +103,7 @@ Partial Public Class ObdeRaMainForm
 
                                     If My.Computer.FileSystem.FileExists(dbTrader) Then
                                         lblStatusInfo.Text = "Copy database to local pc."
-                                        System.IO.File.Copy(dbTrader, dbTraderStart, True)
+                                        My.Computer.FileSystem.CopyFile(dbTrader, dbTraderStart, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.ThrowException)
                                         lblStatusInfo.Text = "Shop database transfer completed."
                                         Application.DoEvents()
                                     Else
@@ -122,7 +122,8 @@ Partial Public Class ObdeRaMainForm
                     If My.Computer.FileSystem.FileExists(dbTraderEnd) = False Then
                         If My.Computer.FileSystem.FileExists(strServer & dbLoc) Then
                             lblStatusInfo.Text = "Backup database to local pc."
-                            ' This copies silently, as the start copy does.
+                            ' This copies silently, without the progress dialog used for the start
+                            ' copy.
                             System.IO.File.Copy(strServer & dbLoc, dbTraderEnd, True)
                             lblStatusInfo.Text = "Shop end database transfer completed."
                             Application.DoEvents()
@@ -138,7 +139,7 @@ Partial Public Class ObdeRaMainForm
 
                                     If My.Computer.FileSystem.FileExists(dbTrader) Then
                                         lblStatusInfo.Text = "Copy database to local pc."
-                                        System.IO.File.Copy(dbTrader, dbTraderEnd, True)
+                                        My.Computer.FileSystem.CopyFile(dbTrader, dbTraderEnd, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.ThrowException)
                                         lblStatusInfo.Text = "Shop database transfer completed."
                                         Application.DoEvents()
                                     Else
