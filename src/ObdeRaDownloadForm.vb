@@ -18,11 +18,6 @@ Public Class ObdeRaDownloadForm
     ''' </summary>
     Dim strDownFile As String = "\" + "download" + CStr(strDownCount) + ".txt"
     Dim targetPosition As Integer
-    ''' <summary>
-    ''' The transfer's insert connection. Every error path of the transfer ends in ClearZone,
-    ''' which closes it.
-    ''' </summary>
-    Dim FinalConn As FbConnection
 
     Public Sub New()
         ' This call is required by the designer.
@@ -53,7 +48,6 @@ Public Class ObdeRaDownloadForm
             GenCmd.ExecuteNonQuery()
         Finally
             ConnectU.Close()
-            FinalConn.Close()
             ObdeRaMainForm.ZONESTableAdapter.Fill(ObdeRaMainForm.DSObdeRa.ZONES)
             If My.Computer.FileSystem.FileExists(ObdeRaMainForm.strShopDir + strDownFile) Then
                 My.Computer.FileSystem.DeleteFile(ObdeRaMainForm.strShopDir + strDownFile)
@@ -235,7 +229,7 @@ Public Class ObdeRaDownloadForm
         End If
         ObdeRaMainForm.docPreCount.Select()
         Dim connstr As String = My.Settings.CSObdeRa
-        FinalConn = New FbConnection(connstr)
+        Dim FinalConn As New FbConnection(connstr)
         FinalConn.Open()
 
         If Not rtxtDownload.Text = "" Then
@@ -485,7 +479,6 @@ Public Class ObdeRaDownloadForm
                                     newPos = rtxtDownload.Text.IndexOf(strBinComp, newPos) + 1
                                 End While
 
-                                ConnectB.Close()
                                 ClearZone()
 
                                 ObdeRaMainForm.prgStatus.Value1 = 0

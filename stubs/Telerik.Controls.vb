@@ -7,7 +7,6 @@ Namespace Telerik.WinControls
 
     Public Class RadControl
         Inherits Control
-        Public Property ThemeName As String
     End Class
 
     ''' <summary>Base of menu and status strip items. Each item is shown by a ToolStripItem.</summary>
@@ -70,11 +69,6 @@ Namespace Telerik.WinControls
 
         Protected Overridable Sub OnClick(e As EventArgs)
             RaiseEvent Click(Me, e)
-        End Sub
-
-        ''' <summary>Clicks the item as the user would; a disabled item ignores it.</summary>
-        Public Sub PerformClick()
-            If Enabled Then OnClick(EventArgs.Empty)
         End Sub
     End Class
 
@@ -265,15 +259,6 @@ Namespace Telerik.WinControls.UI
             End Set
         End Property
 
-        Public Property SelectedItem As RadListDataItem
-            Get
-                Return TryCast(box.SelectedItem, RadListDataItem)
-            End Get
-            Set(value As RadListDataItem)
-                box.SelectedItem = value
-            End Set
-        End Property
-
         Protected Overrides Sub OnGotFocus(e As EventArgs)
             MyBase.OnGotFocus(e)
             box.Focus()
@@ -420,7 +405,7 @@ Namespace Telerik.WinControls.UI
     Public Class RadSplitContainer
         Inherits SplitPanel
         Private dir As Orientation = Orientation.Vertical
-        Private gap As Integer = 4
+        Private ReadOnly gap As Integer = 4
         Private drag As Integer = -1, dragAt As Integer
 
         Public Property Orientation As Orientation
@@ -429,16 +414,6 @@ Namespace Telerik.WinControls.UI
             End Get
             Set(value As Orientation)
                 dir = value
-                PerformLayout()
-            End Set
-        End Property
-
-        Public Property SplitterWidth As Integer
-            Get
-                Return gap
-            End Get
-            Set(value As Integer)
-                gap = value
                 PerformLayout()
             End Set
         End Property

@@ -367,12 +367,6 @@ Namespace Telerik.WinControls.UI
         Inherits Telerik.WinControls.Data.Group(Of GridViewRowInfo)
         Private ReadOnly grid As RadGridView
         Friend Caption As String
-        ''' <summary>The caption shown on the group's row (as GroupSummaryEvaluate formatted it).</summary>
-        Public ReadOnly Property Header As String
-            Get
-                Return Caption
-            End Get
-        End Property
         Friend Sub New(grid As RadGridView, key As Object)
             MyBase.New(key)
             Me.grid = grid

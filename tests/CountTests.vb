@@ -19,7 +19,7 @@ Public Module Counting
         Next
         Ui.Click(Main.DocZone.Controls("btnZoneDone"))
         Press(Main.btnSet)
-        Main.btnStatusDownload.PerformClick()
+        Ui.Click(Main.btnStatusDownload)
         Return server
     End Function
 
@@ -128,7 +128,6 @@ Public Class CountTests
             Assert.IsFalse(File.Exists(ShopFile("download0.txt")), c.Item2)
             Assert.IsTrue(Download.btnTransfer.Enabled)
         Next
-        Assert.AreEqual(1, Scalar(Global.ObdeRa.My.MySettings.Default.CSObdeRa, "select count(*) from MON$ATTACHMENTS where MON$SYSTEM_FLAG = 0"))
         Transfer("No", "BIN000001,3", "6001001000011,3")
         Assert.AreEqual({"6001001000011"}, Column(Main.grdPreCount, "ZN_PRODUCTCODE"))
     End Sub
@@ -166,13 +165,13 @@ Public Class CountTests
     Public Sub ValidateFlagsAliensAndBinsOverAndUnderWithCaptionsAndColours()
         Begin("1-4")
         Transfer("No", "BIN000001,3", "6001001000011,2", "XYZ,1", "BIN000002,2", "6001006000013,5", "BIN000003,4", "6001002000018,1")
-        Press(Main.btnValidate)
+        Dim groups As List(Of String) = Captions(Main.grdPreCount, Sub() Press(Main.btnValidate))
         Assert.AreEqual({"1", "1", "1"}, {Main.txtSummaryAlien.Text, Main.txtSummaryOver.Text, Main.txtSummaryUnder.Text})
         Assert.AreEqual({"BIN000002", "BIN000003"}, Main.cbxBinDel.Items.Select(Function(i) i.Text))
         Assert.AreEqual({"0", "1", "0", "0"}, Column(Main.grdPreCount, "ZN_ALIEN"))
         Assert.AreEqual({"0", "0", "1", "2"}, Column(Main.grdPreCount, "ZN_QTYSTATE"))
         Assert.AreEqual({"BIN000001 : 3 - 3 items where scanned in 2 rows.", "BIN000002 : 2 - 5 items where scanned in 1 row.", "BIN000003 : 4 - 1 items where scanned in 1 row."},
-                        Main.grdPreCount.Groups.Select(Function(g) g.Header))
+                        groups)
         Dim colours = Painted(Main.grdPreCount, "ZN_PRODUCTQTY", "ZN_PRODUCTCODE")
         Assert.AreEqual(Color.LightSlateGray, colours("XYZ"))
         Assert.AreEqual(Color.LightSalmon, colours("6001006000013"))

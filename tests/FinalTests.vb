@@ -72,12 +72,12 @@ Public Class FinalTests
         Dim server As String = Finalised(Count)
         Shop.TraderSql(TraderFile(server), "update PRODUCT_LEDGER set PL_QTYONHAND = 10 where PL_PRODUCTCODE = 'P1001'")
         Main.tswTrading.Value = False
-        Press(Main.btnVarLoad)
+        Dim groups As List(Of String) = Captions(Main.grdVariance, Sub() Press(Main.btnVarLoad))
         ' Start stock: 12 of 6001001000011 at R12.50 counted 6, -2 of 6001002000018 at R3.00 counted 1.
         Assert.AreEqual("-3", Main.txtUnitTot.Text)
         StringAssert.EndsWith("R 66", Main.txtCostTot.Text)
         Assert.AreEqual({"P1001: Item Count:1", "P1002: Item Count:2", "P1003: Item Count:1", "P1005: Item Count:4", "P1006: Item Count:1", "P1007: Item Count:1", "P1011: Item Count:1"},
-                        Main.grdVariance.Groups.Select(Function(g) g.Header))
+                        groups)
         Assert.IsTrue(Main.grdVariance.MasterTemplate.ShowTotals)
         Main.tswTrading.Value = True
         Press(Main.btnVarLoad)
@@ -118,9 +118,9 @@ Public Class FinalTests
     Public Sub ReportsDocumentHoldsTheApprovalAndVarianceViewers()
         Ui.Start()
         Dim shown As Boolean = Main.docReports.DockState <> DockState.Hidden
-        Main.mnuViewReports.PerformClick()
+        Ui.Click(Main.mnuViewReports)
         Assert.AreEqual(Not shown, Main.docReports.DockState <> DockState.Hidden)
-        Main.mnuViewReports.PerformClick()
+        Ui.Click(Main.mnuViewReports)
         Assert.AreEqual(shown, Main.docReports.DockState <> DockState.Hidden)
         Assert.AreEqual({"Approval", "Variance"}, Main.pgevwReports.TabPages.Cast(Of TabPage)().Select(Function(p) p.Text))
         Assert.AreEqual({Main.ApprovalReportViewer, Main.VarianceReportViewer}, Main.pgevwReports.TabPages.Cast(Of TabPage)().Select(Function(p) p.Controls(0)))

@@ -26,12 +26,12 @@ Public Class MenuTests
         Ui.Start()
         Download.rtxtDownload.Text = "BIN000001"
         Ui.Answer("No")
-        Main.mnuFileExit.PerformClick()
+        Ui.Click(Main.mnuFileExit)
         Assert.IsTrue(Said("downloads that haven't been transfered"))
         Assert.IsTrue(Main.Visible And Download.Visible)
         Download.rtxtDownload.Text = ""
         Messages.Clear()
-        Main.mnuFileExit.PerformClick()
+        Ui.Click(Main.mnuFileExit)
         Assert.IsFalse(Main.Visible)
         Assert.IsEmpty(Messages)
     End Sub
@@ -39,7 +39,7 @@ Public Class MenuTests
     <Test>
     Public Sub LocationShowsTheWorkingDatabase()
         Ui.Start()
-        Main.mnuDatabaseLocation.PerformClick()
+        Ui.Click(Main.mnuDatabaseLocation)
         Assert.IsTrue(Said("ObdeRa database is located in: " & vbCrLf & WorkingDatabase))
     End Sub
 
@@ -49,12 +49,12 @@ Public Class MenuTests
         Dim kept As String = IO.File.ReadAllText(file)
         Try
             Ui.Start()
-            Main.mnuDatabaseRefresh.PerformClick()
+            Ui.Click(Main.mnuDatabaseRefresh)
             Assert.IsTrue(Said("No shop selected"))
             AddShop()
             Main.cbxShopName.Text = "Rosebank"
             Ui.Answer("Cancel")
-            Main.mnuDatabaseRefresh.PerformClick()
+            Ui.Click(Main.mnuDatabaseRefresh)
             Assert.IsTrue(Said("Application settings updated"))
             Dim cs As String = ConfigurationManager.OpenExeConfiguration(ConfigurationUserLevel.None).ConnectionStrings.ConnectionStrings("ObdeRa.My.MySettings.CSObdeRa").ConnectionString
             StringAssert.Contains("initial catalog=" & WorkingDatabase & ";", cs)
@@ -68,7 +68,7 @@ Public Class MenuTests
         Ui.Start()
         AddShop()
         Ui.Answer("Yes")
-        Assert.Throws(Of NotSupportedException)(Sub() Main.mnuDatabaseUpgrade.PerformClick())
+        Assert.Throws(Of NotSupportedException)(Sub() Ui.Click(Main.mnuDatabaseUpgrade))
         Assert.IsTrue(Said("Database upgrade done. ObdeRa will now restart."))
         Assert.AreEqual(0, Shops())
         Dim backup As String = Documents & "\ObdeRa\Backup\\ObdeRa" & Replace(CStr(Date.Now.Date), "/", "") & ".FDB"
@@ -83,7 +83,7 @@ Public Class MenuTests
         Try
             AddShop()
             Ui.Answer("No")
-            Main.mnuDatabaseUpgrade.PerformClick()
+            Ui.Click(Main.mnuDatabaseUpgrade)
             Assert.IsTrue(Said("Upgrade not required."))
             Assert.AreEqual(1, Shops())
         Finally
@@ -95,12 +95,12 @@ Public Class MenuTests
     Public Sub BackupThenRestoreBringsBackADeletedShop()
         Ui.Start()
         AddShop()
-        Main.mnuDatabaseBackup.PerformClick()
+        Ui.Click(Main.mnuDatabaseBackup)
         Assert.IsTrue(Said("Database backup done."))
         Dim fbk As String = Directory.GetFiles(Path.GetDirectoryName(Documents)).Where(Function(f) f.StartsWith(Documents & "\ObdeRa\Backup\") And f.EndsWith(".fbk")).OrderBy(Function(f) File.GetLastWriteTime(f)).Last()
         Scalar(Global.ObdeRa.My.MySettings.Default.CSObdeRa, "delete from SHOPDETAILS")
         Ui.Answer(fbk)
-        Main.mnuDataBaseRestore.PerformClick()
+        Ui.Click(Main.mnuDataBaseRestore)
         Assert.IsTrue(Said("Restore completed."))
         Assert.AreEqual(1, Shops())
     End Sub
@@ -108,7 +108,7 @@ Public Class MenuTests
     <Test>
     Public Sub ThemeIsAppliedAndKeptForTheNextStart()
         Ui.Start()
-        Main.mnuEditThemesAqua.PerformClick()
+        Ui.Click(Main.mnuEditThemesAqua)
         Assert.AreEqual("Aqua", ThemeResolutionService.ApplicationThemeName)
         Ui.Close()
         ThemeResolutionService.ApplicationThemeName = ""
@@ -139,11 +139,11 @@ Public Class MenuTests
             Assert.IsTrue(Said("Do you want to start the 'Data Reader' application?"))
             Assert.IsFalse(Main.TimerPort.Enabled)
             Directory.Delete(cradle, True)
-            Main.mnuEditPort.PerformClick()
+            Ui.Click(Main.mnuEditPort)
             Assert.AreEqual("Cradle not connected.", Main.lblStatusPort.Text)
             plug()
             Ui.Answer("No")
-            Main.lblStatusPort.PerformClick()
+            Ui.Click(Main.lblStatusPort)
             Assert.AreEqual("Silicon Labs CP210x UART Bridge", Main.lblStatusPort.Text)
         Finally
             Environment.SetEnvironmentVariable("SYSFS_PATH", Nothing)
@@ -155,14 +155,14 @@ Public Class MenuTests
     Public Sub DataReaderSaysItIsNotInstalled()
         Ui.Start()
         Ui.Answer("Yes")
-        Main.mnuEditDataReader.PerformClick()
+        Ui.Click(Main.mnuEditDataReader)
         Assert.IsTrue(Said("Data Read application not installed!"))
     End Sub
 
     <Test>
     Public Sub AboutShowsTheVersion()
         Ui.Start()
-        Main.mnuHelpAbout.PerformClick()
+        Ui.Click(Main.mnuHelpAbout)
         Assert.IsTrue(Said("Version : dv" & GetType(Global.ObdeRa.ObdeRaMainForm).Assembly.GetName().Version.ToString()))
     End Sub
 End Class

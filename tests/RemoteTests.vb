@@ -29,7 +29,7 @@ Public Class RemoteTests
     Public Sub StartStockUploadedByTheShopLoadsIntoTheStartGridAtHeadOffice()
         ChooseRemoteShop("/srv/obdera/shop", "Yes")
         Ui.Answer("Yes", "Yes")
-        Main.mnuFileUploadStock.PerformClick()
+        Ui.Click(Main.mnuFileUploadStock)
         Assert.IsTrue(Ui.Said("Stock upload completed."), String.Join(vbLf, Ui.Messages))
         Dim sent As String = Path.Combine(Folder, Replace(CStr(Date.Now.Date), "/", "") & "start")
         Assert.IsTrue(File.Exists(sent))
@@ -38,7 +38,7 @@ Public Class RemoteTests
 
         ChooseRemoteShop("/srv/obdera/elsewhere", "No")
         Ui.Answer("Yes")
-        Main.mnuFileDownloadStock.PerformClick()
+        Ui.Click(Main.mnuFileDownloadStock)
         Assert.IsFalse(File.Exists(sent), String.Join(vbLf, Ui.Messages))
         Assert.AreEqual(lines.Length, Main.grdSOHBefore.Rows.Count, String.Join(vbLf, Ui.Messages))
         Assert.AreEqual(lines(0).Split("|"c)(0), Main.grdSOHBefore.Rows(0).Cells(0).Value)
@@ -49,7 +49,7 @@ Public Class RemoteTests
     Public Sub EndStockUploadsFromATraderDatabasePickedByHand()
         ChooseRemoteShop("/srv/obdera/elsewhere", "Yes")
         Ui.Answer("Yes", "No", "Yes", "/srv/obdera/shop\Firebird\Firebird_1_5\trader.fdb")
-        Main.mnuFileUploadStock.PerformClick()
+        Ui.Click(Main.mnuFileUploadStock)
         Assert.IsTrue(Ui.Said("Stock upload completed."), String.Join(vbLf, Ui.Messages))
         Assert.IsTrue(File.Exists(Path.Combine(Folder, Replace(CStr(Date.Now.Date), "/", "") & "end")))
     End Sub
@@ -58,7 +58,7 @@ Public Class RemoteTests
     Public Sub DownloadStopsOnAnEmptyFolderAndOnANameLeavingTheDownloadFolder()
         ChooseRemoteShop("/srv/obdera/elsewhere", "No")
         Ui.Answer("Yes")
-        Main.mnuFileDownloadStock.PerformClick()
+        Ui.Click(Main.mnuFileDownloadStock)
         Assert.IsTrue(Ui.Said("Unable to download file System.ArgumentNullException"), String.Join(vbLf, Ui.Messages))
 
         ' A name on the server cannot hold "/", but a line break in it makes the listing's first
@@ -67,7 +67,7 @@ Public Class RemoteTests
         File.WriteAllText(planted, "P1001|Coffee mug|12.5||| 6001001000011| 12")
         Ui.Messages.Clear()
         Ui.Answer("Yes")
-        Main.mnuFileDownloadStock.PerformClick()
+        Ui.Click(Main.mnuFileDownloadStock)
         Assert.AreEqual({": Unable to download file .."}, Ui.Messages.Skip(1).ToArray())
         Assert.IsTrue(File.Exists(planted))
         Assert.AreEqual(0, Main.grdSOHBefore.Rows.Count)

@@ -46,14 +46,9 @@ Public Module Shop
         Return server
     End Function
 
-    ''' <summary>
-    ''' Closes the program, ends the connections it left open (some of its error paths leave
-    ''' one), so that the next start's new working database is not shadowed by the engine's
-    ''' open copy of the old one at the same path, and removes the test's servers.
-    ''' </summary>
+    ''' <summary>Closes the program and removes the test's servers.</summary>
     Public Sub CloseAll()
         Ui.Close()
-        If File.Exists(WorkingDatabase) Then Db("delete from mon$attachments where mon$attachment_id <> current_connection")
         Servers.ForEach(Sub(d) Directory.Delete(d, True))
         Servers.Clear()
     End Sub
@@ -102,7 +97,7 @@ Public Class ShopTests
     <Test>
     Public Sub ShopDetailsAddEditMoveSaveAndToggle()
         Ui.Start()
-        Main.mnuEditShopDetails.PerformClick()
+        Ui.Click(Main.mnuEditShopDetails)
         Pump()
         Type(Main.grdShopDetails, 0, "SD_NAME", "Sandton")
         Type(Main.grdShopDetails, 0, "SD_ACTIVE", "1")
@@ -287,7 +282,7 @@ Public Class ShopTests
     <Test>
     Public Sub SelectShopDatabaseCopiesThePickedFile()
         Ui.Start()
-        Main.mnuEditSelectShopDatabase.PerformClick()
+        Ui.Click(Main.mnuEditSelectShopDatabase)
         Pump()
         Assert.IsTrue(Said("No shopname selected, select shopname and retry"))
         Dim server As String = NewServer()
@@ -297,7 +292,7 @@ Public Class ShopTests
         Dim picked As String = Path.GetDirectoryName(server) & "/trader.fdb"
         File.Copy(TraderFile(server), picked)
         Ui.Answer(picked)
-        Main.mnuEditSelectShopDatabase.PerformClick()
+        Ui.Click(Main.mnuEditSelectShopDatabase)
         Pump()
         Assert.AreEqual(New FileInfo(picked).Length, New FileInfo(ShopFile("TRADERSTART.FDB")).Length)
         Assert.IsTrue(File.Exists(ShopFile("FIRSTTRADERSTART.FDB")))

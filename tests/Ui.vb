@@ -56,13 +56,21 @@ Public Module Ui
         Messages.Clear()
     End Sub
 
-    ''' <summary>Closes the program's windows; the main window's FormClosing runs.</summary>
+    ''' <summary>
+    ''' Closes the program's windows (the main window's FormClosing runs), then ends the
+    ''' connections its error paths leave open, so that the engine does not keep serving the old
+    ''' working database after the next start replaces the file.
+    ''' </summary>
     Public Sub Close()
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToArray()
             f.Close()
             f.Dispose()
         Next
         Pump(50)
+        If File.Exists(WorkingDatabase) Then
+            Scalar("character set=WIN1251;data source=localhost;initial catalog=" & WorkingDatabase & ";user id=SYSDBA;password=masterkey;Pooling=false;server type=1",
+                   "delete from mon$attachments where mon$attachment_id <> current_connection")
+        End If
     End Sub
 
     ''' <summary>Lets the forms handle their pending messages for a while.</summary>
@@ -76,9 +84,34 @@ Public Module Ui
 
     ''' <summary>Clicks a control as the mouse would (its Click event).</summary>
     Public Sub Click(control As Control)
-        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(control, {EventArgs.Empty})
+        RaiseClick(GetType(Control), control)
+    End Sub
+
+    ''' <summary>Clicks a menu or status strip item as the mouse would; a disabled item ignores it.</summary>
+    Public Sub Click(item As Telerik.WinControls.RadItem)
+        If item.Enabled Then RaiseClick(GetType(Telerik.WinControls.RadItem), item)
+    End Sub
+
+    ''' <summary>Calls the type's protected OnClick, letting the handler's exception through as it is.</summary>
+    Private Sub RaiseClick(type As Type, target As Object)
+        Try
+            type.GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(target, {EventArgs.Empty})
+        Catch ex As Reflection.TargetInvocationException
+            Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(ex.InnerException).Throw()
+        End Try
         Pump(50)
     End Sub
+
+    ''' <summary>The captions a grid's GroupSummaryEvaluate gives its groups while the action runs, by group.</summary>
+    Public Function Captions(grid As Telerik.WinControls.UI.RadGridView, action As Action) As List(Of String)
+        Dim byGroup As New Dictionary(Of Object, String)
+        Dim record As Telerik.WinControls.UI.RadGridView.GroupSummaryEvaluateEventHandler = Sub(s, e) byGroup(e.Value) = e.FormatString
+        AddHandler grid.GroupSummaryEvaluate, record
+        action()
+        Pump()
+        RemoveHandler grid.GroupSummaryEvaluate, record
+        Return byGroup.Values.ToList()
+    End Function
 
     ''' <summary>True when some message shown contains the text.</summary>
     Public Function Said(text As String) As Boolean
