@@ -8,7 +8,6 @@ Imports System.IO
 Namespace System.Management
 
     Public Class PropertyData
-        Public Property Name As String
         Public Property Value As Object
     End Class
 
@@ -36,7 +35,7 @@ Namespace System.Management
                 Dim name = File.ReadAllText(product).Trim()
                 If File.Exists(maker) Then name = File.ReadAllText(maker).Trim() & " " & name
                 Dim obj As New ManagementObject
-                obj.Properties("Name") = New PropertyData With {.Name = "Name", .Value = name}
+                obj.Properties("Name") = New PropertyData With {.Value = name}
                 found.Add(obj)
             Next
             Return found
