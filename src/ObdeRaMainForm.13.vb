@@ -262,7 +262,7 @@ Partial Public Class ObdeRaMainForm
                 If strSaleItem = strFinalItem Then
                     If strStatus = "Return" Then
                         grdFinal.Rows(k).Cells("FN_PRODUCTQTY").BeginEdit()
-                        grdFinal.Rows(k).Cells("FN_PRODUCTQTY").Value = intFinalQty + intSaleQty ' Sale a return, thus total qty grows
+                        grdFinal.Rows(k).Cells("FN_PRODUCTQTY").Value = intFinalQty - intSaleQty ' A return is stored negative, thus total qty grows
                         grdFinal.Rows(k).Cells("FN_PRODUCTQTY").EndEdit()
                         ' Only the first final row with a matching code is adjusted.
                         Exit For

@@ -425,6 +425,19 @@ Partial Public Class ObdeRaMainForm
                 End If
             End If
 
+            ' Load State reads the shop name, zone and bin quantities back from SAVESTATE. A later
+            ' save of the same stocktake replaces its row.
+            Dim cnState As New FbConnection(csObdera)
+            Dim cmdState As New FbCommand("delete from SAVESTATE where SS_STCODE = @code", cnState)
+            cmdState.Parameters.AddWithValue("@code", strSTCode)
+            Try
+                cnState.Open()
+                cmdState.ExecuteNonQuery()
+            Finally
+                cnState.Close()
+            End Try
+            SAVESTATETableAdapter.Insert(strSTCode, cbxShopName.Text, txtZoneQty.Text, txtBinQty.Text)
+
             ' This reverses the placeholders set before writing. A field that already held exactly
             ' "None Selected" or "0" before the save also ends up blank.
             If cbxShopGroup.Text = "None Selected" Then

@@ -366,7 +366,7 @@ Partial Public Class ObdeRaMainForm
                 Exit Sub
             End If
 
-        ElseIf cbxSOH.Text = "SOH Start/End" Then
+        ElseIf cbxSOH.Text = "Both" Then
             If RadMessageBox.Show("This will clear the stock on hand start and end grids." & vbNewLine &
                                 "If sales where done you will not be able to track them." & vbNewLine &
                                 "Do you want to continue?",

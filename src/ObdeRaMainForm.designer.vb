@@ -2074,7 +2074,6 @@ Partial Class ObdeRaMainForm
         Me.cbxSOH.DropDownStyle = Telerik.WinControls.RadDropDownStyle.DropDownList
         Me.cbxSOH.Items.Add("SOH Start")
         Me.cbxSOH.Items.Add("SOH End")
-        Me.cbxSOH.Items.Add("SOH Start/End")
         Me.cbxSOH.Items.Add("Both")
         Me.cbxSOH.Items.Add("Sales/Returns")
         Me.cbxSOH.Location = New System.Drawing.Point(8, 8)

@@ -2,7 +2,9 @@
 ' ObdeRa from its callers. Mono's proxy sends DeleteFile(file, showUI, recycle) and
 ' CopyFile(source, destination, showUI, onUserCancel) to its directory methods, which throw
 ' DirectoryNotFoundException for any file. Each member here forwards to FileIO.FileSystem, as
-' the .NET proxy does.
+' the .NET proxy does. The program builds paths with "\" and runs without MONO_IOMAP, so a
+' folder's files are entries beside it named with the folder's path, a backslash and their own
+' name: DeleteDirectory with DeleteAllContents removes those entries too.
 Imports Microsoft.VisualBasic.FileIO
 Imports IOSystem = Microsoft.VisualBasic.FileIO.FileSystem
 
@@ -22,6 +24,12 @@ Namespace Microsoft.VisualBasic.MyServices.StandIn
         End Sub
         Public Sub DeleteDirectory(directory As String, onDirectoryNotEmpty As DeleteDirectoryOption)
             IOSystem.DeleteDirectory(directory, onDirectoryNotEmpty)
+            If onDirectoryNotEmpty = DeleteDirectoryOption.DeleteAllContents Then
+                Dim folder As String = IO.Path.GetFullPath(directory)
+                For Each entry As String In IO.Directory.GetFileSystemEntries(IO.Path.GetDirectoryName(folder))
+                    If entry.StartsWith(folder & "\") Then IOSystem.DeleteFile(entry)
+                Next
+            End If
         End Sub
         Public Sub WriteAllText(file As String, text As String, append As Boolean)
             IOSystem.WriteAllText(file, text, append)

@@ -501,7 +501,11 @@ Namespace Telerik.WinControls.UI
             AddHandler view.CellClick, AddressOf OnCellClick
             AddHandler view.CellBeginEdit, Sub(s, e) e.Cancel = lines(e.RowIndex).Row Is Nothing
             AddHandler view.CurrentCellChanged, AddressOf OnCurrentCellChanged
-            AddHandler view.DataError, Sub(s, e) e.Cancel = True
+            ' Mono's grid refuses empty text for a number; Telerik's stores a null, as here.
+            AddHandler view.DataError, Sub(s, e)
+                                           e.Cancel = True
+                                           If Convert.ToString(view(e.ColumnIndex, e.RowIndex).EditedFormattedValue) = "" Then OnCellValuePushed(view, New DataGridViewCellValueEventArgs(e.ColumnIndex, e.RowIndex))
+                                       End Sub
             AddHandler view.Leave, Sub(s, e) CommitNewRow()
             AddHandler timer.Tick, Sub(s, e)
                                        timer.Stop()

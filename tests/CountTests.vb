@@ -193,6 +193,10 @@ Public Class CountTests
         Main.grdPreCount.Rows(1).Cells("ZN_BINQTY").Value = "5"
         Pump()
         Assert.AreEqual({"4", "5", "1"}, Column(Main.grdPreCount, "ZN_BINQTY"))
+        Ui.Answer("No")
+        Type(Main.grdPreCount, Main.grdPreCount.Controls.OfType(Of DataGridView)().Single().RowCount - 1, "ZN_BINQTY", "")
+        StringAssert.Contains("The last edited bin quantity was nothing I changed it to 0", Press(Main.btnValidate))
+        Assert.AreEqual({"4", "5", "0"}, Column(Main.grdPreCount, "ZN_BINQTY"))
     End Sub
 
     <Test>

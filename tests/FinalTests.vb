@@ -37,12 +37,14 @@ Public Class FinalTests
     <Test>
     Public Sub FinalSalesTakeTheSalesMadeDuringTheCountOffTheFinal()
         Dim server As String = Finalised(Count)
-        Shop.TraderSql(TraderFile(server), "update PRODUCT_LEDGER set PL_QTYONHAND = 10 where PL_PRODUCTCODE = 'P1001'")
+        ' 2 of P1001 sold (12 to 10), 2 of P1002 taken back (-2 to 0).
+        Shop.TraderSql(TraderFile(server), "update PRODUCT_LEDGER set PL_QTYONHAND = PL_QTYONHAND + iif(PL_PRODUCTCODE = 'P1001', -2, 2) where PL_PRODUCTCODE in ('P1001', 'P1002')")
         PressAnswering(Main.btnSOHSales, "OK", "No", "Yes")
-        Assert.AreEqual({" 6001001000011"}, Column(Main.grdSaleReturn, "PA_ALIASCODE"))
+        Assert.AreEqual({" 6001001000011", " CUP2", " 6001002000018"}, Column(Main.grdSaleReturn, "PA_ALIASCODE"))
+        Assert.AreEqual({"Sale", "Return", "Return"}, Column(Main.grdSaleReturn, "SA_STATUS"))
         Press(Main.btnFinalSales)
-        Assert.AreEqual({"0", "1", "4"}, Column(Main.grdFinal, "FN_PRODUCTQTY"))
-        Assert.AreEqual({"0", "1", "4"}, Values(Main.FINALTableAdapter.GetData(), "FN_PRODUCTQTY"))
+        Assert.AreEqual({"0", "3", "4"}, Column(Main.grdFinal, "FN_PRODUCTQTY"))
+        Assert.AreEqual({"0", "3", "4"}, Values(Main.FINALTableAdapter.GetData(), "FN_PRODUCTQTY"))
         Main.tswTrading.Value = False
         Assert.AreEqual("Information: " & Main.cbxShopName.Text & " not trading. Sales can not be calculated.", Press(Main.btnFinalSales))
     End Sub

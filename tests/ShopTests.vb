@@ -233,10 +233,12 @@ Public Class ShopTests
     Public Sub CancelClosesAndOffersToDeleteTheShopFolder()
         Prepare()
         Ui.Click(Main.btnSet)
-        Assert.IsTrue(Directory.Exists(Main.strShopDir))
+        Dim folder As String = Main.strShopDir
+        Assert.IsTrue(Directory.Exists(folder))
+        Assert.IsTrue(File.Exists(ShopFile("TRADERSTART.FDB")))
         Ui.Answer("Yes")
         StringAssert.Contains("Do you want to delete the shop stocktake directory?", Press(Main.btnCancel))
-        Assert.IsFalse(Directory.Exists(Main.strShopDir))
+        Assert.IsEmpty(Directory.GetFileSystemEntries(Path.GetDirectoryName(folder)).Where(Function(entry) entry.StartsWith(folder)))
         Assert.IsTrue(Main.btnSet.Enabled)
         Assert.IsFalse(Main.btnCancel.Enabled)
     End Sub

@@ -103,7 +103,7 @@ Public Class StockTests
         Ui.Click(Main.btnSOHClear)
         Assert.AreEqual(0, Main.grdSOHBefore.Rows.Count)
         Assert.AreEqual(0, Db("select count(*) from SOH_BEFORE"))
-        Choose("SOH Start/End")
+        Choose("Both")
         Ui.Answer("Yes")
         Ui.Click(Main.btnSOHClear)
         Assert.AreEqual(0, Main.grdSOHAfter.Rows.Count)
@@ -136,6 +136,9 @@ Public Class StockTests
         Ui.Click(Main.mnuFileSaveState)
         Pump()
         Assert.IsTrue(Said("State can only be saved once you have clicked the 'Set' button"))
+        Ui.Click(Main.mnuFileLoadState)
+        Pump()
+        Assert.IsTrue(Said("No saved state found."))
         Prepare()
         Ui.Click(Main.btnSet)
         Ui.Click(Main.mnuFileSaveState)
@@ -145,10 +148,11 @@ Public Class StockTests
         Dim start As Integer = Array.IndexOf(lines, "#SOHStart")
         Assert.AreEqual("P1001,Coffee mug,12.5,No Colour,No Size, 6001001000011,12", lines(start + 1))
         Assert.AreEqual({"#SOHStop", "Empty"}, lines.Skip(start + 1 + Main.grdSOHBefore.Rows.Count).Take(2).ToArray())
-        Ui.Click(Main.mnuFileLoadState)
-        Pump()
-        Assert.IsTrue(Said("No saved state found."))
-        Main.SAVESTATETableAdapter.Insert(shop & Replace(CStr(Date.Now.Date), "/", ""), shop, "2", "9")
+        Main.txtZoneQty.Text = "2"
+        Main.txtBinQty.Text = "9"
+        Ui.Click(Main.mnuFileSaveState)
+        Main.txtZoneQty.Text = "7"
+        Main.txtBinQty.Text = "7"
         Ui.Click(Main.mnuFileLoadState)
         Pump()
         Assert.IsTrue(Said("State loaded."))
