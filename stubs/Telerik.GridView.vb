@@ -919,13 +919,13 @@ Namespace Telerik.WinControls.UI
         End Sub
 
         ' A user's edit writes the bound row (and raises CellValueChanged); text that does not
-        ' convert to the field's type is dropped.
+        ' convert to the field's type, or an empty cell in a field that takes no null, is dropped.
         Private Sub OnCellValuePushed(sender As Object, e As DataGridViewCellValueEventArgs)
             Dim row = lines(e.RowIndex).Row
             If row Is Nothing Then Return
             Try
                 row.Cell(Columns(e.ColumnIndex)).Value = e.Value
-            Catch ex As Exception When TypeOf ex Is FormatException OrElse TypeOf ex Is ArgumentException OrElse TypeOf ex Is InvalidCastException
+            Catch ex As Exception When TypeOf ex Is FormatException OrElse TypeOf ex Is ArgumentException OrElse TypeOf ex Is InvalidCastException OrElse TypeOf ex Is NoNullAllowedException
             End Try
         End Sub
 
