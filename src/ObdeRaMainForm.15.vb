@@ -235,6 +235,7 @@ Partial Public Class ObdeRaMainForm
 
                 dr.Close()
                 prgStatus.Maximum = intCountRows
+                prgStatus.Value1 = 0
                 ' This starts one above the row total so the status line counts down the remaining
                 ' rows: with 120 rows the first row shows 120 and the last shows 1.
                 intCount = intCountRows + 1

@@ -113,6 +113,7 @@ Partial Public Class ObdeRaMainForm
         myReaderSource.Close()
 
         prgStatus.Maximum = intCount
+        prgStatus.Value1 = 0
 
         ' This starts one above the row count because it is decremented before it is shown. With 3
         ' rows the label shows 3, 2, 1.
@@ -361,6 +362,7 @@ Partial Public Class ObdeRaMainForm
         myReaderSource.Close()
 
         prgStatus.Maximum = intCount
+        prgStatus.Value1 = 0
 
         Dim intTotal As Int32 = intCount + 1
 

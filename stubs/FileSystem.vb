@@ -3,8 +3,9 @@
 ' CopyFile(source, destination, showUI, onUserCancel) to its directory methods, which throw
 ' DirectoryNotFoundException for any file. Each member here forwards to FileIO.FileSystem, as
 ' the .NET proxy does. The program builds paths with "\" and runs without MONO_IOMAP, so a
-' folder's files are entries beside it named with the folder's path, a backslash and their own
-' name: DeleteDirectory with DeleteAllContents removes those entries too.
+' folder's files and folders are entries beside it named with the folder's path, a backslash
+' and their own name: DeleteDirectory with DeleteAllContents removes those entries too, with or
+' without the trailing backslash the program often gives the folder's path.
 Imports Microsoft.VisualBasic.FileIO
 Imports IOSystem = Microsoft.VisualBasic.FileIO.FileSystem
 
@@ -25,9 +26,10 @@ Namespace Microsoft.VisualBasic.MyServices.StandIn
         Public Sub DeleteDirectory(directory As String, onDirectoryNotEmpty As DeleteDirectoryOption)
             IOSystem.DeleteDirectory(directory, onDirectoryNotEmpty)
             If onDirectoryNotEmpty = DeleteDirectoryOption.DeleteAllContents Then
-                Dim folder As String = IO.Path.GetFullPath(directory)
+                Dim folder As String = IO.Path.GetFullPath(directory).TrimEnd("\"c)
                 For Each entry As String In IO.Directory.GetFileSystemEntries(IO.Path.GetDirectoryName(folder))
-                    If entry.StartsWith(folder & "\") Then IOSystem.DeleteFile(entry)
+                    If Not entry.StartsWith(folder & "\") Then Continue For
+                    If IOSystem.DirectoryExists(entry) Then IOSystem.DeleteDirectory(entry, onDirectoryNotEmpty) Else IOSystem.DeleteFile(entry)
                 Next
             End If
         End Sub

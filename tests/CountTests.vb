@@ -284,6 +284,10 @@ Public Class CountTests
         PressAnswering(Main.btnDelAlien, "Yes", "Yes", "Yes")
         Press(Main.btnValidate)
         StringAssert.StartsWith("Error: Zero bin values found", Press(Main.btnFinalise))
+        ' A start stock load after the refusal fills its own bar from 0: no row is reported.
+        Dim said As String = PressAnswering(Main.btnSOHSales, "OK", "No", "No")
+        StringAssert.Contains("Stock on hand end not loaded", said)
+        StringAssert.DoesNotContain("Errors where detected", said)
         Transfer("No", "BIN000003,1", "6001001000011,2", "6001002000018,2", "6001006000013,2")
         Press(Main.btnValidate)
         StringAssert.StartsWith("Error: Over quantities more than 2.", Press(Main.btnFinalise))

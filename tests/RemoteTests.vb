@@ -35,6 +35,11 @@ Public Class RemoteTests
         Assert.IsTrue(File.Exists(sent))
         ' Lines without an alias code are left out of the grid.
         Dim lines As String() = File.ReadAllLines(sent).Where(Function(l) l.Split("|"c)(5) <> "").ToArray()
+        ' Remote off removes the remote folder with the upload folders in it.
+        Dim remote As String = Documents & "\ObdeRa\Remote"
+        Assert.IsTrue(Directory.Exists(remote & "\Upload\Melville"), String.Join(vbLf, Ui.Messages))
+        Ui.Click(Main.tswRemote)
+        Assert.IsEmpty(Directory.GetFileSystemEntries(Path.GetDirectoryName(Documents)).Where(Function(e) e.StartsWith(remote)))
 
         ChooseRemoteShop("/srv/obdera/elsewhere", "No")
         Ui.Answer("Yes")
