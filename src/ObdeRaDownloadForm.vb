@@ -479,6 +479,7 @@ Public Class ObdeRaDownloadForm
                                     newPos = rtxtDownload.Text.IndexOf(strBinComp, newPos) + 1
                                 End While
 
+                                ConnectB.Close()
                                 ClearZone()
 
                                 ObdeRaMainForm.prgStatus.Value1 = 0

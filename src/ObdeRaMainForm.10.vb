@@ -37,6 +37,7 @@ Partial Public Class ObdeRaMainForm
                 Me.SOH_BEFORETableAdapter.Fill(DSObdeRa.SOH_BEFORE)
             Catch ex As Exception
                 RadMessageBox.Show(ex.ToString)
+                Exit Sub
             End Try
         ElseIf cbxSOH.Text = "SOH End" Then
             ' Checked before the prompt so the user is not asked to confirm a save that would be

@@ -117,7 +117,7 @@ Partial Public Class ObdeRaMainForm
                             'mark validation done
                             grdPreCount.Rows(n).Cells("ZN_VALDONE").BeginEdit()
                             grdPreCount.Rows(n).Cells("ZN_VALDONE").Value = 1
-                            grdPreCount.Rows(n).Cells("ZN_VALDONE").BeginEdit()
+                            grdPreCount.Rows(n).Cells("ZN_VALDONE").EndEdit()
                             Exit For
                         End If
                     Next
@@ -343,8 +343,8 @@ Partial Public Class ObdeRaMainForm
                 If CStr(ZONESdr("ZN_QTYSTATE")) = "1" Then
                     intOverCount = intOverCount + 1
                     'check combo bin delete for bin code
-                    For Each c As Char In cbxBinDel.Items.ToString
-                        strRowState = c
+                    For Each c In cbxBinDel.Items
+                        strRowState = c.Text
                         If strRowState = CStr(ZONESdr("ZN_BINCODE")) Then
                             blnFound = True
                             Exit For
@@ -360,8 +360,8 @@ Partial Public Class ObdeRaMainForm
                 ElseIf CStr(ZONESdr("ZN_QTYSTATE")) = "2" Then
                     intUnderCount = intUnderCount + 1
                     'check combo bin delete for bin code
-                    For Each c As Char In cbxBinDel.Items.ToString
-                        strRowState = c
+                    For Each c In cbxBinDel.Items
+                        strRowState = c.Text
                         If strRowState = CStr(ZONESdr("ZN_BINCODE")) Then
                             blnFound = True
                             Exit For
@@ -375,11 +375,12 @@ Partial Public Class ObdeRaMainForm
                     End If
                 ElseIf CStr(ZONESdr("ZN_QTYSTATE")) = "0" Then
                     'delete any differences
-                    For Each c As Char In cbxBinDel.Items.ToString
-                        strRowState = c
+                    For Each c In cbxBinDel.Items
+                        strRowState = c.Text
                         If strRowState = CStr(ZONESdr("ZN_BINCODE")) Then
                             Dim idx As Integer = cbxBinDel.Items.IndexOf(CStr(ZONESdr("ZN_BINCODE")))
                             cbxBinDel.Items.RemoveAt(idx)
+                            Exit For
                         End If
                     Next
                 End If

@@ -509,8 +509,8 @@ Partial Public Class ObdeRaMainForm
             For Each ln In rtxtComplist.Lines
                 If ln.Contains("BIN") Or ln = "" Then
                 Else
-                    ' A line with no comma makes strSplit(1) throw. The Catch reports it, and
-                    ' whatever was summed up to then is still saved below.
+                    ' A line with no comma makes strSplit(1) throw. The Catch reports it and
+                    ' stops, so the raw file is kept as it is.
                     Dim strSplit() As String = ln.Split(","c)
 
                     strLine = strSplit(0)
@@ -541,8 +541,11 @@ Partial Public Class ObdeRaMainForm
                                 If strLine2 = strLine Then
                                     intTotQty = intQty2 + intQty
                                     ' The existing line for that product is rewritten in place
-                                    ' with the running total.
-                                    rtxtComplistHidden.Text = Replace(rtxtComplistHidden.Text, ln3, strLine2 & "," & intTotQty)
+                                    ' with the running total; only that whole line, not text in
+                                    ' other lines that merely contains it.
+                                    Dim sumLines() As String = rtxtComplistHidden.Lines
+                                    sumLines(Array.IndexOf(sumLines, ln3)) = strLine2 & "," & intTotQty
+                                    rtxtComplistHidden.Lines = sumLines
                                 End If
                             Next ln3
                             ' The flag is cleared after each merged line so the next line starts
@@ -556,6 +559,7 @@ Partial Public Class ObdeRaMainForm
             Next ln
         Catch ex As Exception
             RadMessageBox.Show("Compressing error " & ex.ToString, "Error", MessageBoxButtons.OK, RadMessageIcon.Error, MessageBoxDefaultButton.Button1)
+            Exit Sub
         Finally
             strLine2 = ""
             intQty2 = 0

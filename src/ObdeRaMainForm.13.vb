@@ -320,26 +320,27 @@ Partial Public Class ObdeRaMainForm
             Exit Sub
         End If
 
-        ' A cursor of 0 means start from the top. The first match is selected and remembered.
+        ' A cursor of 0 means start from the top. Each match is selected and the row after it is
+        ' remembered.
         If strRowMem = 0 Then
             ' Find all alien
             For j As Integer = 0 To grdPreCount.RowCount - 1
                 If grdPreCount.Rows(j).Cells("ZN_ALIEN").Value.ToString = "1" Then
                     grdPreCount.GridNavigator.SelectRow(grdPreCount.Rows(j))
-                    strRowMem = j
+                    strRowMem = j + 1
                     Exit Sub
                 End If
             Next
         Else
             ' Already count some
             For j As Integer = 0 To grdPreCount.RowCount - 1
-                ' The search continues below the remembered row. Past the last match nothing
+                ' The search continues from the remembered row. Past the last match nothing
                 ' changes, so the cursor is reset only by switching modes or when the summary
                 ' count reads 0.
-                If j > strRowMem Then
+                If j >= strRowMem Then
                     If grdPreCount.Rows(j).Cells("ZN_ALIEN").Value.ToString = "1" Then
                         grdPreCount.GridNavigator.SelectRow(grdPreCount.Rows(j))
-                        strRowMem = j
+                        strRowMem = j + 1
                         Exit For
 
                     End If
@@ -377,17 +378,17 @@ Partial Public Class ObdeRaMainForm
             For j As Integer = 0 To grdPreCount.RowCount - 1
                 If grdPreCount.Rows(j).Cells("ZN_QTYSTATE").Value.ToString = "1" Then
                     grdPreCount.GridNavigator.SelectRow(grdPreCount.Rows(j))
-                    strRowMem = j
+                    strRowMem = j + 1
                     Exit Sub
                 End If
             Next
         Else
             ' Already count some
             For j As Integer = 0 To grdPreCount.RowCount - 1
-                If j > strRowMem Then
+                If j >= strRowMem Then
                     If grdPreCount.Rows(j).Cells("ZN_QTYSTATE").Value.ToString = "1" Then
                         grdPreCount.GridNavigator.SelectRow(grdPreCount.Rows(j))
-                        strRowMem = j
+                        strRowMem = j + 1
                         Exit For
                     End If
                 End If
@@ -422,17 +423,17 @@ Partial Public Class ObdeRaMainForm
             For j As Integer = 0 To grdPreCount.RowCount - 1
                 If grdPreCount.Rows(j).Cells("ZN_QTYSTATE").Value.ToString = "2" Then
                     grdPreCount.GridNavigator.SelectRow(grdPreCount.Rows(j))
-                    strRowMem = j
+                    strRowMem = j + 1
                     Exit Sub
                 End If
             Next
         Else
             ' Already count some
             For j As Integer = 0 To grdPreCount.RowCount - 1
-                If j > strRowMem Then
+                If j >= strRowMem Then
                     If grdPreCount.Rows(j).Cells("ZN_QTYSTATE").Value.ToString = "2" Then
                         grdPreCount.GridNavigator.SelectRow(grdPreCount.Rows(j))
-                        strRowMem = j
+                        strRowMem = j + 1
                         Exit For
                     End If
                 End If

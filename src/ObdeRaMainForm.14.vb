@@ -322,9 +322,9 @@ Partial Public Class ObdeRaMainForm
             Application.DoEvents()
             Dim exporter As ExportToExcelML = New ExportToExcelML(Me.grdVariance)
 
-            If My.Computer.FileSystem.FileExists(Me.strShopDir & "\variance") Then
+            If My.Computer.FileSystem.FileExists(Me.strShopDir & "\variance.xlsx") Then
                 Try
-                    My.Computer.FileSystem.DeleteFile(Me.strShopDir & "\variance")
+                    My.Computer.FileSystem.DeleteFile(Me.strShopDir & "\variance.xlsx")
                 Catch ex As Exception
                     RadMessageBox.Show("File in use or open in another program. Please close and retry export.", "Error", MessageBoxButtons.OK, RadMessageIcon.Error, MessageBoxDefaultButton.Button1)
                     Exit Sub
@@ -340,9 +340,9 @@ Partial Public Class ObdeRaMainForm
             Application.DoEvents()
             Dim exporter As ExportToExcelML = New ExportToExcelML(Me.grdVariance)
 
-            If My.Computer.FileSystem.FileExists(Me.strShopDir & "\variance") Then
+            If My.Computer.FileSystem.FileExists(Me.strShopDir & "\variance.xlsx") Then
                 Try
-                    My.Computer.FileSystem.DeleteFile(Me.strShopDir & "\variance")
+                    My.Computer.FileSystem.DeleteFile(Me.strShopDir & "\variance.xlsx")
                 Catch ex As Exception
                     RadMessageBox.Show("File in use or open in another program. Please close and retry export.", "Error", MessageBoxButtons.OK, RadMessageIcon.Error, MessageBoxDefaultButton.Button1)
                     Exit Sub
@@ -484,7 +484,7 @@ Partial Public Class ObdeRaMainForm
         Try
             Dim Row As DataRow
             For Each Row In t.Rows
-                If Not (IsDBNull(Row.Item("FN_BINCODE").ToString)) Then
+                If Not (IsDBNull(Row.Item("FN_BINCODE"))) Then
                     Me.cbxBinDelFin.Items.Add(Row.Item("FN_BINCODE").ToString)
                 End If
 

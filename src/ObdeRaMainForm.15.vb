@@ -110,6 +110,8 @@ Partial Public Class ObdeRaMainForm
                                         Call RadMessageBox.Show("Integrity database not found on server.", "Error", MessageBoxButtons.OK, Telerik.WinControls.RadMessageIcon.Error, MessageBoxDefaultButton.Button1)
                                         Exit Sub
                                     End If
+                                Else
+                                    Exit Sub
                                 End If
                             Else
                                 Exit Sub
@@ -146,6 +148,8 @@ Partial Public Class ObdeRaMainForm
                                         Call RadMessageBox.Show("Integrity database not found on server.", "Error", MessageBoxButtons.OK, Telerik.WinControls.RadMessageIcon.Error, MessageBoxDefaultButton.Button1)
                                         Exit Sub
                                     End If
+                                Else
+                                    Exit Sub
                                 End If
                             Else
                                 Exit Sub
@@ -277,8 +281,9 @@ Partial Public Class ObdeRaMainForm
                     Else
                         ' This strips the decimal part of values like " 12.000", giving " 12".
                         ' Everything from the last dot is removed, and the leading space stays. A
-                        ' value without ".0", such as 0, passes unchanged.
-                        If dr.GetString(6).Contains(".0") Then
+                        ' value with a fraction, such as " 3.050", or none, such as 0, passes
+                        ' unchanged.
+                        If dr.GetString(6).TrimEnd("0"c).EndsWith(".") Then
                             Dim dotIndex As Integer = dr.GetString(6).LastIndexOf("."c)
                             strPlQtyOnHand = dr.GetString(6).Remove(dotIndex)
                         Else
@@ -563,6 +568,7 @@ Partial Public Class ObdeRaMainForm
                     Application.DoEvents()
                     RadMessageBox.Show("Errors where detected in this line:" & Chr(13) + Chr(10) & strDbPmProductCode & " - " & strDbPxcColour & " - " & strDbPmCostPrice & " - " & strDbPxsSize & " - " & strDbPmDescription & " - " & strDbAliasCode & " - " & strDbPlQtyOnHand & Chr(13) + Chr(10) & ex.ToString(), "Error", MessageBoxButtons.OK, RadMessageIcon.Error, MessageBoxDefaultButton.Button1)
                 End Try
+                myStreamReader.Close()
 
 
             Else

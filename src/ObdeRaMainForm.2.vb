@@ -114,10 +114,9 @@ Partial Public Class ObdeRaMainForm
         Dim all_devices As ManagementObjectCollection = searcher.Get
         Try
             For Each device As ManagementObject In all_devices
-                ' A device whose Name is Nothing makes CStr return Nothing, so Contains throws
-                ' NullReferenceException; the Catch below handles that. The first device name
-                ' containing "CP210x" wins.
-                If CStr(device.Properties("Name").Value).Contains("CP210x") = True Then
+                ' A device whose Name is Nothing reads as an empty name and does not match. The
+                ' first device name containing "CP210x" wins.
+                If CStr(device.Properties("Name").Value) Like "*CP210x*" Then
                     lblStatusPort.Text = CStr(device.Properties("Name").Value)
                     ' Polling stops once the cradle is found, so later timer ticks do not search
                     ' again or raise another prompt.
@@ -133,8 +132,7 @@ Partial Public Class ObdeRaMainForm
                 End If
             Next
         Catch ex As NullReferenceException
-            ' Devices after the nameless one are not checked on this pass. Restarting the timer
-            ' retries the whole search.
+            ' Restarting the timer retries the whole search.
             TimerPort.Start()
         End Try
     End Sub

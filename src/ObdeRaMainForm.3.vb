@@ -93,6 +93,7 @@ Partial Public Class ObdeRaMainForm
                 Telerik.WinControls.RadMessageBox.Show("Shop group not selected.", "Information", MessageBoxButtons.OK, RadMessageIcon.Info, MessageBoxDefaultButton.Button1)
                 cbxShopGroup.Focus()
                 lblStatusInfo.Text = "Ready"
+                connFBSource.Close()
                 Exit Sub
         End Select
 
@@ -220,9 +221,9 @@ Partial Public Class ObdeRaMainForm
                 strSOH = myReaderSource.Item(SeventhOrdinal)
             End If
 
-            ' Everything from the last dot is cut once ".0" appears anywhere, so " 12.000" becomes
+            ' Everything from the last dot is cut when only zeros follow it, so " 12.000" becomes
             ' " 12". The leading space from the query is kept.
-            If strSOH.Contains(".0") Then
+            If strSOH.TrimEnd("0"c).EndsWith(".") Then
                 Dim intSearchIndex = strSOH.LastIndexOf("."c)
 
                 strSOH = strSOH.Remove(intSearchIndex)
@@ -345,6 +346,7 @@ Partial Public Class ObdeRaMainForm
                 Telerik.WinControls.RadMessageBox.Show("Shop group not selected.", "Information", MessageBoxButtons.OK, RadMessageIcon.Info, MessageBoxDefaultButton.Button1)
                 cbxShopGroup.Focus()
                 lblStatusInfo.Text = "Ready"
+                connFBSource.Close()
                 Exit Sub
         End Select
 
@@ -458,7 +460,7 @@ Partial Public Class ObdeRaMainForm
             Else
                 strSOH = myReaderSource.Item(SeventhOrdinal)
             End If
-            If strSOH.Contains(".0") Then
+            If strSOH.TrimEnd("0"c).EndsWith(".") Then
                 Dim intSearchIndex = strSOH.LastIndexOf("."c)
 
                 strSOH = strSOH.Remove(intSearchIndex)

@@ -96,6 +96,7 @@ Partial Public Class ObdeRaMainForm
                 RadMessageBox.Show("Shop group not selected.", "Information", MessageBoxButtons.OK, RadMessageIcon.Info, MessageBoxDefaultButton.Button1)
                 cbxShopGroup.Focus()
                 lblStatusInfo.Text = "Ready"
+                myConnection.Close()
 
                 Exit Sub
 
@@ -227,9 +228,9 @@ Partial Public Class ObdeRaMainForm
                 strSOH = myFbDataReaderEnd(intSOHcolumn)
             End If
 
-            ' A whole-number quantity such as " 12.000" becomes " 12". Once ".0" appears anywhere,
-            ' everything from the last dot onward is dropped.
-            If strSOH.Contains(".0") Then
+            ' A whole-number quantity such as " 12.000" becomes " 12": when only zeros follow the
+            ' last dot, everything from that dot onward is dropped.
+            If strSOH.TrimEnd("0"c).EndsWith(".") Then
                 Dim position = strSOH.LastIndexOf("."c)
                 strSOH = strSOH.Remove(position)
             End If

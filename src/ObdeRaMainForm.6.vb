@@ -454,6 +454,7 @@ Partial Public Class ObdeRaMainForm
                     lblStatusInfo.Text = "Ready"
                     prgStatus.Maximum = 100
                     prgStatus.Value1 = 0
+                    sqlconnection.Close()
                     Exit Sub
                 End If
                 If strLoop = True Then
@@ -465,6 +466,7 @@ Partial Public Class ObdeRaMainForm
                 lblStatusInfo.Text = "Ready"
                 prgStatus.Maximum = 100
                 prgStatus.Value1 = 0
+                sqlconnection.Close()
                 Exit Sub
             End If
         Next

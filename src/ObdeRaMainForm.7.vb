@@ -37,6 +37,7 @@ Partial Public Class ObdeRaMainForm
                     lblStatusInfo.Text = "Ready"
                     dtTable.Dispose()
                 End Try
+                ButtonOn()
                 Exit Sub
             End If
         Next
@@ -177,6 +178,10 @@ Partial Public Class ObdeRaMainForm
                 ObdeRaDownloadForm.btnTransfer.Enabled = False
                 TraderStartOpen()
                 TraderStartLoad()
+                If strRemote = False Then
+                    RadMessageBox.Show("Start stock on hand created.", "Information",
+                               MessageBoxButtons.OK, Telerik.WinControls.RadMessageIcon.Info, Windows.Forms.MessageBoxDefaultButton.Button1)
+                End If
 
             Catch ex As Exception
                 ButtonOn()
@@ -194,11 +199,9 @@ Partial Public Class ObdeRaMainForm
 
                 RadMessageBox.Show(ex.ToString, "Error",
                            MessageBoxButtons.OK, Telerik.WinControls.RadMessageIcon.Error, Windows.Forms.MessageBoxDefaultButton.Button1)
+                ' A failed load is not logged as created, and the port timer keeps running.
+                Exit Sub
             Finally
-                If strRemote = False Then
-                    RadMessageBox.Show("Start stock on hand created.", "Information",
-                               MessageBoxButtons.OK, Telerik.WinControls.RadMessageIcon.Info, Windows.Forms.MessageBoxDefaultButton.Button1)
-                End If
                 ObdeRaDownloadForm.btnTransfer.Enabled = True
             End Try
 

@@ -466,10 +466,11 @@ Partial Public Class ObdeRaMainForm
 
         Else
             RadMessageBox.Show("State can only be saved once you have clicked the 'Set' button to start the stocktake.", "Information", MessageBoxButtons.OK, RadMessageIcon.Info, MessageBoxDefaultButton.Button1)
+            lblStatusInfo.Text = "Ready."
+            Exit Sub
         End If
 
-        ' Everything from here runs whether or not the file was written, so these buttons are
-        ' enabled even after the information message.
+        ' Reached only once the file was written.
         booValidate = True
         prgStatus.Value1 = 0
 

@@ -18,8 +18,8 @@ Partial Public Class ObdeRaMainForm
 
     '=========================================================== Database ==================================================================
     Private Sub mnuDatabaseRefresh_Click(sender As Object, e As EventArgs) Handles mnuDatabaseRefresh.Click
-        Dim strConn As String = My.Settings.CSTrader
-        ' The database path is cut from the CSTrader setting between "catalog=" and ";user", so
+        Dim strConn As String = My.Settings.CSObdeRa
+        ' The database path is cut from the CSObdeRa setting between "catalog=" and ";user", so
         ' that string must hold both markers in this order and in lower case. For example,
         ' "initial catalog=C:\Data\A.FDB;user id=..." yields "C:\Data\A.FDB".
         Dim startIndex As Integer = strConn.IndexOf("catalog=") + "catalog=".Length
@@ -40,9 +40,9 @@ Partial Public Class ObdeRaMainForm
                 My.Computer.FileSystem.MoveFile(dbObdeRa, dbObdeRaDir, True)
             End If
 
-            ' The check compares against the CSTrader catalog but rewrites the CSObdeRa entry. The
-            ' value is saved to the config file, while the running settings keep the old value
-            ' until the application restarts.
+            ' The CSObdeRa entry is rewritten only when it names another database. The value is
+            ' saved to the config file, while the running settings keep the old value until the
+            ' application restarts.
             If currentDb <> dbObdeRaDir Then
                 config.ConnectionStrings.ConnectionStrings("ObdeRa.My.MySettings.CSObdeRa").ConnectionString = "character set=WIN1251;data source=localhost;initial catalog=" + dbObdeRaDir + ";user id=SYSDBA;password=<password>;Pooling=false;server type=1"
                 config.Save()
@@ -53,7 +53,7 @@ Partial Public Class ObdeRaMainForm
                 Else
                     ' On Cancel the new connection string stays saved on disk, but the application
                     ' keeps running with the old one.
-                    ConfigurationManager.RefreshSection("CSObdeRa")
+                    ConfigurationManager.RefreshSection("connectionStrings")
                 End If
             End If
         Catch ex As Exception
@@ -146,14 +146,14 @@ Partial Public Class ObdeRaMainForm
         Application.DoEvents()
         ' FileLen returns a Long. CInt throws OverflowException for files larger than
         ' Integer.MaxValue bytes, and nothing in this method catches it.
-        Dim FileSize As Integer = CInt(FileSystem.FileLen(dbObdeRa))
+        Dim FileSize As Integer = CInt(FileSystem.FileLen(dbObdeRaDir))
 
         ' strBackup is joined to the file name with no separator here, unlike the upgrade backup,
         ' which adds "\ObdeRa". So strBackup must end with a backslash for the file to land inside
         ' that folder.
         backupFile = New FbBackupFile(strBackup & dbBackup & ".fbk", FileSize) 'For backup
         backup.BackupFiles.Add(backupFile)
-        ' The file size above comes from dbObdeRa, but the backup source comes from the CSObdeRa
+        ' The file size above comes from dbObdeRaDir, and the backup source from the CSObdeRa
         ' connection string. Both must name the same database.
         backup.ConnectionString = My.Settings.CSObdeRa
         backup.Execute()

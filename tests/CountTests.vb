@@ -215,21 +215,20 @@ Public Class CountTests
     <Test>
     Public Sub NextAlienOverAndUnderSelectTheirRowsInTurn()
         Begin("1-4")
-        Transfer("No", "BIN000001,3", "6001001000011,2", "XYZ,1", "BIN000002,2", "6001006000013,5", "BIN000003,4", "6001002000018,1", "BIN000004,2", "ABC,2")
+        ' The first row is an alien in an over bin; once that bin is deleted, an under bin is first.
+        Transfer("No", "BIN000001,1", "XYZ,1", "6001001000011,2", "BIN000002,9", "6001006000013,5", "6001002000018,1", "BIN000003,1", "ABC,1")
         Press(Main.btnValidate)
         Dim current = Function() CStr(Main.grdPreCount.CurrentRow.Cells("ZN_PRODUCTCODE").Value)
-        Press(Main.btnAlienNext)
-        Assert.AreEqual("XYZ", current())
-        Press(Main.btnAlienNext)
-        Assert.AreEqual("ABC", current())
-        Press(Main.btnAlienNext)
-        Assert.AreEqual("ABC", current())
-        Press(Main.btnQtyOver)
-        Assert.AreEqual("6001006000013", current())
-        Press(Main.btnQtyUnder)
-        Assert.AreEqual("6001002000018", current())
-        Press(Main.btnAlienNext)
-        Assert.AreEqual("XYZ", current())
+        Dim visit = Function(button As Control, times As Integer) Enumerable.Range(1, times).Select(Function(i)
+                                                                                                         Press(button)
+                                                                                                         Return current()
+                                                                                                     End Function).ToArray()
+        Assert.AreEqual({"XYZ", "ABC", "ABC"}, visit(Main.btnAlienNext, 3))
+        Assert.AreEqual({"XYZ", "6001001000011"}, visit(Main.btnQtyOver, 2))
+        Main.cbxBinDel.Text = "BIN000001"
+        PressAnswering(Main.btnDelete, "Yes")
+        Assert.AreEqual({"6001006000013", "6001002000018"}, visit(Main.btnQtyUnder, 2))
+        Assert.AreEqual({"ABC"}, visit(Main.btnAlienNext, 1))
     End Sub
 
     <Test>

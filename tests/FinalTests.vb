@@ -14,11 +14,14 @@ Public Class FinalTests
     <Test>
     Public Sub ExportWritesTheStockFileSummedPerProductAndCopiesIt()
         Finalised(Count)
+        ' A code that ends in another code, with the same quantity, keeps its own total.
+        Main.grdFinal.Rows(1).Cells("FN_PRODUCTCODE").Value = "96001001000011"
+        Main.grdFinal.Rows(1).Cells("FN_PRODUCTQTY").Value = "2"
         Dim shopPc As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(shopPc)
         StringAssert.StartsWith("Question: Do you want to transfer the export file to the shop pc? | Select the remote stocktake folder",
                                 PressAnswering(Main.btnFinalExport, "Yes", Path.Combine(shopPc, "stkcount.txt")))
-        Assert.AreEqual({"6001001000011,6", "6001002000018,1"}, File.ReadAllLines(ShopFile("stkcount.txt")))
+        Assert.AreEqual({"6001001000011,6", "96001001000011,2"}, File.ReadAllLines(ShopFile("stkcount.txt")))
         Assert.AreEqual(File.ReadAllText(ShopFile("stkcount.txt")), File.ReadAllText(Path.Combine(shopPc, "stkcount.txt")))
         Dim csv As String() = File.ReadAllLines(ShopFile("stockcsv.csv"))
         Assert.AreEqual("""Zone"",""Bin Code"",""Bin Qty"",""Product Code"",""Product Qty"",""Status"",""Done"",""Alien"",""ID"",""Qty State""", csv(0))

@@ -53,8 +53,15 @@ Public Class MenuTests
             Assert.IsTrue(Said("No shop selected"))
             AddShop()
             Main.cbxShopName.Text = "Rosebank"
+            ' The program already works on the working database: nothing to rewrite.
+            Messages.Clear()
+            Ui.Click(Main.mnuDatabaseRefresh)
+            Assert.IsEmpty(Messages)
+            Dim settings = Global.ObdeRa.My.MySettings.Default, working As String = settings.CSObdeRa
+            settings("CSObdeRa") = Replace(working, WorkingDatabase, "OBDERA.FDB")
             Ui.Answer("Cancel")
             Ui.Click(Main.mnuDatabaseRefresh)
+            settings("CSObdeRa") = working
             Assert.IsTrue(Said("Application settings updated"))
             Dim cs As String = ConfigurationManager.OpenExeConfiguration(ConfigurationUserLevel.None).ConnectionStrings.ConnectionStrings("ObdeRa.My.MySettings.CSObdeRa").ConnectionString
             StringAssert.Contains("initial catalog=" & WorkingDatabase & ";", cs)
@@ -93,9 +100,16 @@ Public Class MenuTests
 
     <Test>
     Public Sub BackupThenRestoreBringsBackADeletedShop()
+        Dim template As String = Application.StartupPath & "\OBDERA.FDB"
         Ui.Start()
         AddShop()
-        Ui.Click(Main.mnuDatabaseBackup)
+        ' The backup is of the working database, whether or not the template is still there.
+        File.Move(template, template & ".kept")
+        Try
+            Ui.Click(Main.mnuDatabaseBackup)
+        Finally
+            File.Move(template & ".kept", template)
+        End Try
         Assert.IsTrue(Said("Database backup done."))
         Dim fbk As String = Directory.GetFiles(Path.GetDirectoryName(Documents)).Where(Function(f) f.StartsWith(Documents & "\ObdeRa\Backup\") And f.EndsWith(".fbk")).OrderBy(Function(f) File.GetLastWriteTime(f)).Last()
         Scalar(Global.ObdeRa.My.MySettings.Default.CSObdeRa, "delete from SHOPDETAILS")
@@ -129,6 +143,8 @@ Public Class MenuTests
                    End Sub
         Directory.CreateDirectory(hub)
         File.WriteAllText(Path.Combine(hub, "product"), "EHCI Host Controller" & vbLf)
+        ' A device with no name, listed before the cradle.
+        Directory.CreateDirectory(Path.Combine(sysfs, "bus/usb/devices/1-0"))
         plug()
         Environment.SetEnvironmentVariable("SYSFS_PATH", sysfs)
         Try

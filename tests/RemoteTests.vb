@@ -51,7 +51,12 @@ Public Class RemoteTests
     End Sub
 
     <Test>
-    Public Sub EndStockUploadsFromATraderDatabasePickedByHand()
+    Public Sub StockUploadsFromATraderDatabasePickedByHandAndStopsWhenNoneIsPicked()
+        ChooseRemoteShop("/srv/obdera/elsewhere", "Yes")
+        File.Delete(Main.strShopDir & "\TRADERSTART.FDB")
+        Ui.Answer("Yes", "Yes", "Yes", "Cancel")
+        Ui.Click(Main.mnuFileUploadStock)
+        Assert.IsFalse(Ui.Said("Stock upload completed."), String.Join(vbLf, Ui.Messages))
         ChooseRemoteShop("/srv/obdera/elsewhere", "Yes")
         Ui.Answer("Yes", "No", "Yes", "/srv/obdera/shop\Firebird\Firebird_1_5\trader.fdb")
         Ui.Click(Main.mnuFileUploadStock)

@@ -26,6 +26,12 @@ Public Module Shop
         Scalar("character set=WIN1251;data source=localhost;initial catalog=" & file & ";user id=SYSDBA;password=masterkey;Pooling=false;server type=1", sql)
     End Sub
 
+    ''' <summary>How many connections besides this one and the engine's own a database file has open.</summary>
+    Public Function Attached(file As String) As Integer
+        Return CInt(Scalar("character set=WIN1251;data source=localhost;initial catalog=" & file & ";user id=SYSDBA;password=masterkey;Pooling=false;server type=1",
+                           "select count(*) from mon$attachments where mon$attachment_id <> current_connection and mon$system_flag = 0"))
+    End Function
+
     ''' <summary>A value from the program's working database.</summary>
     Public Function Db(sql As String) As Object
         Return Scalar(Global.ObdeRa.My.MySettings.Default.CSObdeRa, sql)
@@ -170,6 +176,7 @@ Public Class ShopTests
         Main.txtZoneQty.Text = "33"
         StringAssert.Contains("Zone quantity out of bounds.", Press(box("btnZoneDone")))
         Assert.AreEqual(0, Db("select count(*) from BINS"))
+        Assert.AreEqual(0, Attached(WorkingDatabase))
         Main.txtZoneQty.Text = "2"
         box("txtZoneFrom2").Text = "7"
         Ui.Click(box("btnZoneDone"))
@@ -223,6 +230,12 @@ Public Class ShopTests
         File.Copy(server & "\Firebird\Firebird_1_5\trader.fdb", picked)
         File.Delete(server & "\Firebird\Firebird_1_5\trader.fdb")
         File.Delete(TraderFile(server))
+        ' Not picking one fails the start stock load: the error, and no word of it being created.
+        Ui.Answer("No")
+        Dim said As String = Press(Main.btnSet)
+        StringAssert.Contains("Error", said)
+        StringAssert.DoesNotContain("Start stock on hand created.", said)
+        StringAssert.DoesNotContain("#Start soh created", File.ReadAllText(ShopFile("log.txt")))
         Ui.Answer("Yes", picked)
         StringAssert.Contains("Integrity database not found on server.", Press(Main.btnSet))
         Assert.IsTrue(File.Exists(ShopFile("TRADERSTART.FDB")))
@@ -255,6 +268,7 @@ Public Class ShopTests
         Ui.Click(Main.btnStop)
         Assert.AreEqual(Main.dattimStaffStop.Text, Db("select ST_STOP from STAFFTIME where ST_STCODE = '" & code & "'"))
         Assert.AreEqual(1, Db("select count(*) from STAFFTIME"))
+        Assert.IsTrue(Main.btnStart.Enabled)
     End Sub
 
     <Test>

@@ -39,10 +39,16 @@ Public Class StockTests
         StringAssert.Contains("Start and end stock on hand created.", Press(Main.btnSOHLoad))
         Choose("Sales/Returns")
         StringAssert.Contains("Sales/Returns can not be loaded.", Press(Main.btnSOHLoad))
+        ' With no group the end load stops, and lets go of the end copy.
+        Main.cbxShopGroup.Text = ""
+        Choose("SOH End")
+        Ui.Answer("Yes", "Yes")
+        StringAssert.Contains("Shop group not selected.", Press(Main.btnSOHLoad))
+        Assert.AreEqual(0, Attached(ShopFile("TRADEREND.FDB")))
     End Sub
 
     <Test>
-    Public Sub StartLoadSkipsLongAliasesAndCutsQuantitiesAtDotZero()
+    Public Sub StartLoadSkipsLongAliasesAndKeepsFractionalQuantities()
         Dim server As String = Prepare()
         TraderSql(Ledger(server), "insert into PRODUCT_ALIAS values ('" & New String("A"c, 24) & "', 'P1004', '', '')")
         TraderSql(Ledger(server), "insert into PRODUCT_ALIAS values ('" & New String("B"c, 25) & "', 'P1004', '', '')")
@@ -53,7 +59,7 @@ Public Class StockTests
         CollectionAssert.DoesNotContain(aliases, " " & New String("B"c, 25))
         CollectionAssert.DoesNotContain(aliases, " CARDHOLDER-DISPLAY-BOX-0001")
         StringAssert.Contains("#TraderStartLoad - Alias more than 25 characters", File.ReadAllText(ShopFile("log.txt")))
-        Assert.AreEqual(3, Qty(Main.grdSOHBefore, " 6001006000013"))
+        Assert.AreEqual(3.05, Qty(Main.grdSOHBefore, " 6001006000013"))
         Assert.AreEqual(2.5, Qty(Main.grdSOHBefore, " 6001003000015"))
         Assert.AreEqual(-2, Qty(Main.grdSOHBefore, " CUP2"))
     End Sub
@@ -98,7 +104,14 @@ Public Class StockTests
         StringAssert.Contains("Start and end stock on hand saved.", Press(Main.btnSOHSave))
         Assert.IsTrue(Said("Save sucessfull."))
         Assert.AreEqual(Main.grdSOHAfter.Rows.Count, Db("select count(*) from SOH_AFTER"))
+        ' A start save that fails (its rows were deleted meanwhile) shows the error, not success.
+        Main.grdSOHBefore.Rows(0).Cells("PL_QTYONHAND").Value = 5
+        Db("delete from SOH_BEFORE")
         Choose("SOH Start")
+        Ui.Answer("Yes")
+        Dim refused As String = Press(Main.btnSOHSave)
+        StringAssert.Contains("Exception", refused)
+        StringAssert.DoesNotContain("Save sucessfull.", refused)
         Ui.Answer("Yes")
         Ui.Click(Main.btnSOHClear)
         Assert.AreEqual(0, Main.grdSOHBefore.Rows.Count)
@@ -136,6 +149,8 @@ Public Class StockTests
         Ui.Click(Main.mnuFileSaveState)
         Pump()
         Assert.IsTrue(Said("State can only be saved once you have clicked the 'Set' button"))
+        ' Nothing was saved, so the count still counts as not validated.
+        StringAssert.Contains("Data not validated.", Press(Main.btnDelete))
         Ui.Click(Main.mnuFileLoadState)
         Pump()
         Assert.IsTrue(Said("No saved state found."))
