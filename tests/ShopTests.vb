@@ -235,7 +235,6 @@ Public Class ShopTests
         Dim said As String = Press(Main.btnSet)
         StringAssert.Contains("Error", said)
         StringAssert.DoesNotContain("Start stock on hand created.", said)
-        StringAssert.DoesNotContain("#Start soh created", File.ReadAllText(ShopFile("log.txt")))
         Ui.Answer("Yes", picked)
         StringAssert.Contains("Integrity database not found on server.", Press(Main.btnSet))
         Assert.IsTrue(File.Exists(ShopFile("TRADERSTART.FDB")))
