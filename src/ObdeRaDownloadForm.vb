@@ -9,14 +9,14 @@ Imports System.Text
 ''' </summary>
 Public Class ObdeRaDownloadForm
     Dim strTargetR As String
-    Dim strPosR As RichTextBox
+    Dim rtxtPosR As RichTextBox
     Dim savDownload As String = "#Download"
-    Dim strDownCount As Integer = 0
+    Dim intDownCount As Integer = 0
     ''' <summary>
     ''' Starts as "\download0.txt". The number goes up only when that name already exists at save
     ''' time.
     ''' </summary>
-    Dim strDownFile As String = "\" + "download" + CStr(strDownCount) + ".txt"
+    Dim strDownFile As String = "\" + "download" + CStr(intDownCount) + ".txt"
     Dim targetPosition As Integer
 
     Public Sub New()
@@ -163,17 +163,17 @@ Public Class ObdeRaDownloadForm
     ''' </summary>
     Private Sub FindRText(ByVal startAt As Integer)
         Dim lookFor As String = strTargetR
-        Dim pos As Integer = InStr(startAt, strPosR.Text, lookFor)
+        Dim pos As Integer = InStr(startAt, rtxtPosR.Text, lookFor)
 
         If pos > 0 Then
             targetPosition = pos
-            strPosR.SelectionStart = targetPosition - 1
-            strPosR.SelectionLength = Len(lookFor)
-            strPosR.Focus()
-            strPosR.ScrollToCaret()
+            rtxtPosR.SelectionStart = targetPosition - 1
+            rtxtPosR.SelectionLength = Len(lookFor)
+            rtxtPosR.Focus()
+            rtxtPosR.ScrollToCaret()
         Else
             Telerik.WinControls.RadMessageBox.Show("Nothing found.", "Information", MessageBoxButtons.OK, Telerik.WinControls.RadMessageIcon.Info, MessageBoxDefaultButton.Button1)
-            strPosR.Focus()
+            rtxtPosR.Focus()
         End If
     End Sub
 
@@ -240,8 +240,8 @@ Public Class ObdeRaDownloadForm
                 ' If the current file exists, the counter moves to the next file name, and the new
                 ' file starts with a blank line before the "#Download" header.
                 If My.Computer.FileSystem.FileExists(ObdeRaMainForm.strShopDir + strDownFile) Then
-                    strDownCount = strDownCount + 1
-                    strDownFile = "\" + "download" + CStr(strDownCount) + ".txt"
+                    intDownCount = intDownCount + 1
+                    strDownFile = "\" + "download" + CStr(intDownCount) + ".txt"
                     My.Computer.FileSystem.WriteAllText(ObdeRaMainForm.strShopDir + strDownFile, Environment.NewLine + savDownload, True)
                     ' RichTextBox text uses LF line ends; they are turned into CRLF for the saved
                     ' file.
@@ -257,7 +257,7 @@ Public Class ObdeRaDownloadForm
                 ' below from failing on an empty string.
                 If Not line.Contains(strComma) Or line = "" Then
                     strTargetR = line.ToString()
-                    strPosR = Me.rtxtDownload
+                    rtxtPosR = Me.rtxtDownload
                     FindRText(1)
 
                     ClearZone()
@@ -272,7 +272,7 @@ Public Class ObdeRaDownloadForm
                 ' and codes containing "UE-" still pass.
                 If Regex.IsMatch(line, "[`~!@#\$%\^&\*\(\)_\+=\{\}\[\]\\\|:;""'<>\?]") Then
                     strTargetR = line.ToString()
-                    strPosR = Me.rtxtDownload
+                    rtxtPosR = Me.rtxtDownload
                     FindRText(1)
 
                     ClearZone()
@@ -287,7 +287,7 @@ Public Class ObdeRaDownloadForm
                 ' product code that starts with "B".
                 If line(0) = "B" And Not line.Contains("BIN") Then
                     strTargetR = line.ToString()
-                    strPosR = Me.rtxtDownload
+                    rtxtPosR = Me.rtxtDownload
                     FindRText(1)
 
                     ClearZone()
@@ -310,7 +310,7 @@ Public Class ObdeRaDownloadForm
                     ' failing on an empty code.
                     If strQty.Contains(strBin) Then
                         strTargetR = line.ToString()
-                        strPosR = Me.rtxtDownload
+                        rtxtPosR = Me.rtxtDownload
                         FindRText(1)
 
                         ClearZone()
@@ -334,7 +334,7 @@ Public Class ObdeRaDownloadForm
                         ' Checking bins for ART.
                         If strBin.Length <= 6 And strCode1 = "1" And Not strBin.Contains("BIN") Then
                             strTargetR = line.ToString()
-                            strPosR = Me.rtxtDownload
+                            rtxtPosR = Me.rtxtDownload
                             FindRText(1)
 
                             ClearZone()
@@ -365,7 +365,7 @@ Public Class ObdeRaDownloadForm
                         ' Checking bins for Cre@tivity.
                         If strBin.Length <= 6 And strCode1 = "0" And Not strBin.Contains("BIN") Then
                             strTargetR = line.ToString()
-                            strPosR = Me.rtxtDownload
+                            rtxtPosR = Me.rtxtDownload
                             FindRText(1)
 
                             ClearZone()
@@ -380,7 +380,7 @@ Public Class ObdeRaDownloadForm
                         ' Checking bins for DMF.
                         If strBin.Length <= 6 And strCode1 = "D" And Not strBin.Contains("BIN") Then
                             strTargetR = line.ToString()
-                            strPosR = Me.rtxtDownload
+                            rtxtPosR = Me.rtxtDownload
                             FindRText(1)
 
                             ClearZone()
@@ -416,7 +416,7 @@ Public Class ObdeRaDownloadForm
                     ' eight digits and is rejected as too long.
                     If sb.ToString().Length >= 7 Then
                         strTargetR = line.ToString()
-                        strPosR = Me.rtxtDownload
+                        rtxtPosR = Me.rtxtDownload
                         FindRText(1)
 
                         ClearZone()
@@ -427,7 +427,7 @@ Public Class ObdeRaDownloadForm
                         Exit Sub
                     ElseIf sb.ToString().Length < 6 Then
                         strTargetR = line.ToString()
-                        strPosR = Me.rtxtDownload
+                        rtxtPosR = Me.rtxtDownload
                         FindRText(1)
 
                         ClearZone()
@@ -521,7 +521,7 @@ Public Class ObdeRaDownloadForm
 
                         If CInt(parts_GAS) > CInt(ObdeRaMainForm.txtBinQty.Text) Then
                             strTargetR = line.ToString()
-                            strPosR = Me.rtxtDownload
+                            rtxtPosR = Me.rtxtDownload
                             FindRText(1)
 
                             ClearZone()
@@ -540,7 +540,7 @@ Public Class ObdeRaDownloadForm
                 ' bin does not exist.
                 If boolChkBin = False Then
                     strTargetR = line.ToString()
-                    strPosR = Me.rtxtDownload
+                    rtxtPosR = Me.rtxtDownload
                     FindRText(1)
 
                     ClearZone()
@@ -582,7 +582,7 @@ Public Class ObdeRaDownloadForm
                         End If
                     Else
                         strTargetR = line.ToString()
-                        strPosR = Me.rtxtDownload
+                        rtxtPosR = Me.rtxtDownload
                         FindRText(1)
 
                         ClearZone()

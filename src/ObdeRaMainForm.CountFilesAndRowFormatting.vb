@@ -66,8 +66,8 @@ Partial Public Class ObdeRaMainForm
             ' "\precountN.txt" is used, so earlier output is not appended to. The existence check
             ' uses the old name before it is replaced.
             If My.Computer.FileSystem.FileExists(strShopDir & strPreFile) = True Then
-                strPreCount = strPreCount + 1
-                strPreFile = ("\precount" & strPreCount & ".txt")
+                intPreFileCount = intPreFileCount + 1
+                strPreFile = ("\precount" & intPreFileCount & ".txt")
                 strLine = strTmpFile.ReadLine()
                 ' Reading stops at end of file and also at the first blank line, because both
                 ' Nothing and "" fail this test.
@@ -188,8 +188,8 @@ Partial Public Class ObdeRaMainForm
             ' Same rule as the precount: an existing alien file moves output to the next
             ' "\alienN.txt" instead of appending to it.
             If My.Computer.FileSystem.FileExists(strShopDir & strAlienFile) = True Then
-                strAlienCount = strAlienCount + 1
-                strAlienFile = ("\alien" & strAlienCount & ".txt")
+                intAlienFileCount = intAlienFileCount + 1
+                strAlienFile = ("\alien" & intAlienFileCount & ".txt")
                 strLine = strTmpFile.ReadLine()
                 Do While strLine <> ""
                     If strLine.Contains(";") Then
@@ -330,7 +330,7 @@ Partial Public Class ObdeRaMainForm
     End Sub
 
     ''' <summary>
-    ''' These parameters shadow the class fields of the same names. Only strError, the class field,
+    ''' These parameters shadow the class fields of the same names. Only blnError, the class field,
     ''' is written here.
     ''' </summary>
     Function IsProcessRunning(ByVal strServer As String, ByVal strProcess As String) As Boolean
@@ -339,13 +339,13 @@ Partial Public Class ObdeRaMainForm
             ' An unreachable machine throws and lands in the Catch.
             Dim RunningProcess As Process() = Process.GetProcessesByName(strProcess, strServer)
             Dim P As Process
-            ' Stays False when no process matches. In that case strError is left as it was,
+            ' Stays False when no process matches. In that case blnError is left as it was,
             ' because it is only set on a match or in the Catch.
             IsProcessRunning = False
             For Each P In RunningProcess
                 If P.ProcessName = strProcess Then
                     IsProcessRunning = True
-                    strError = False
+                    blnError = False
                     Exit Function
                 End If
             Next
@@ -353,8 +353,8 @@ Partial Public Class ObdeRaMainForm
             RadMessageBox.Show("Could not connect to remote computer. Network path not found." & vbCrLf & _
                                 "Check network connections and try again.", "Error", MessageBoxButtons.OK, _
                                 RadMessageIcon.Error, MessageBoxDefaultButton.Button1)
-            ' Callers read strError to tell "not running" apart from "could not connect".
-            strError = True
+            ' Callers read blnError to tell "not running" apart from "could not connect".
+            blnError = True
             IsProcessRunning = False
         End Try
     End Function

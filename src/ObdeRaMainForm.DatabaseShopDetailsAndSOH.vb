@@ -118,7 +118,7 @@ Partial Public Class ObdeRaMainForm
         RadMessageBox.Show("Database upgrade done. ObdeRa will now restart.", "Information", MessageBoxButtons.OK, RadMessageIcon.Info, MessageBoxDefaultButton.Button1)
         lblStatusInfo.Text = "Ready."
         ' The flag is set just before Restart closes the form.
-        strUpdate = True
+        blnUpdate = True
         Application.Restart()
     End Sub
 
@@ -507,8 +507,8 @@ Partial Public Class ObdeRaMainForm
                 RadMessageBox.Show("Start stock on hand created.", "Information", MessageBoxButtons.OK, RadMessageIcon.Info, MessageBoxDefaultButton.Button1)
             End If
         ElseIf cbxSOH.Text = "SOH End" Then
-            ' An end load is refused outright when strTrading is False, with no prompt.
-            If strTrading = False Then
+            ' An end load is refused outright when blnTrading is False, with no prompt.
+            If blnTrading = False Then
                 RadMessageBox.Show(cbxShopName.Text & " not trading. Stock on hand end can not be loaded.", "Information", MessageBoxButtons.OK, RadMessageIcon.Info, MessageBoxDefaultButton.Button1)
                 Exit Sub
             End If
@@ -575,7 +575,7 @@ Partial Public Class ObdeRaMainForm
                     TraderStartLoad()
                     ' The start stock on hand is loaded even when the shop is not trading; only
                     ' the end load is skipped.
-                    If strTrading = False Then
+                    If blnTrading = False Then
                         RadMessageBox.Show(cbxShopName.Text & " not trading. Start stock on hand loaded, end stock on hand can not be loaded.",
                                            "Information", MessageBoxButtons.OK, RadMessageIcon.Info, MessageBoxDefaultButton.Button1)
                     Else
@@ -590,7 +590,7 @@ Partial Public Class ObdeRaMainForm
                 STCode()
                 TraderStartOpen()
                 TraderStartLoad()
-                If strTrading = False Then
+                If blnTrading = False Then
                     RadMessageBox.Show(cbxShopName.Text & " not trading. Start stock on hand loaded, end stock on hand can not be loaded.",
                                        "Information", MessageBoxButtons.OK, RadMessageIcon.Info, MessageBoxDefaultButton.Button1)
                 Else

@@ -27,7 +27,7 @@ Partial Public Class ObdeRaMainForm
     Dim strFTPUser As String = "shopuser01"
     Dim strFTPPass As String = "FTP_PASSWORD"
     Dim strCypherPath As String = "C:\CipherLab\Forge\Batch\8 Series\Utilities\Data_Read.exe"
-    Dim strError As Boolean = False
+    Dim blnError As Boolean = False
 
     ' Database variables
     Private dbObdeRaDir As String = strDocFolder & "\ObdeRa\OBDERA.FDB"
@@ -51,39 +51,47 @@ Partial Public Class ObdeRaMainForm
     ' Text boxes
     Dim myTextBoxF(31) As RadTextBox
     Dim myTextBoxT(31) As RadTextBox
-    Dim strBinState As Boolean = False
-    Dim strButBin As Boolean = False
+    Dim blnBinState As Boolean = False
+    Dim blnButBin As Boolean = False
     ''' <summary>
     ''' Removing "/" keeps the file name valid under cultures that use a slash as the date
     ''' separator. Other separators stay in the name.
     ''' </summary>
     Dim strState As String = Replace("state" & Date.Now.Date & ".txt", "/", "")
     Dim strStock As String = "stkcount" & ".txt"
-    Dim strUpdate As Boolean = False
+    Dim blnUpdate As Boolean = False
     Dim strIRStockTakeDir As String = "\c\IR\STOCKTAKE"
-    Dim strRowMem As Integer = 0
+    Dim intRowMem As Integer = 0
     Dim savPre As String = "#Download"
-    Dim strPreCount As Integer = 0
+    Dim intPreFileCount As Integer = 0
     ''' <summary>
-    ''' This is built from strPreCount's starting value, so it is "\precount0.txt". Changing the
+    ''' This is built from intPreFileCount's starting value, so it is "\precount0.txt". Changing the
     ''' counter later does not rename the file. strAlienFile works the same way.
     ''' </summary>
-    Dim strPreFile As String = "\precount" & strPreCount & ".txt"
+    Dim strPreFile As String = "\precount" & intPreFileCount & ".txt"
     Dim strPreFileTmp As String = "\precount" & ".tmp"
-    Dim strAlienCount As Integer = 0
-    Dim strAlienFile As String = "\alien" & strAlienCount & ".txt"
+    Dim intAlienFileCount As Integer = 0
+    Dim strAlienFile As String = "\alien" & intAlienFileCount & ".txt"
     Dim strAlienFileTmp As String = "\alien" & ".tmp"
     Dim booValidate As Boolean = False
+    'Connection string required throughout the applicaiton
     Dim csObdera As String = My.Settings.CSObdeRa
-    Dim btnAlienClick As Boolean = False
-    Dim btnQtyOverClick As Boolean = False
-    Dim btnQtyUnderClick As Boolean = False
-    Dim strTrading As Boolean = True
-    Dim strRemote As Boolean = True
+    'Variables for checking that each dataGridView cell has been investigated for alien
+    Dim blnAlienClick As Boolean = False
+    'Variables for checking that each dataGridView cell has been investigated for qty over
+    Dim blnQtyOverClick As Boolean = False
+    'Variables for checking that each dataGridView cell has been investigated for qty under
+    Dim blnQtyUnderClick As Boolean = False
+    'Variable to store whether to look at strading stock or remanufactured store stock
+    Dim blnTrading As Boolean = True
+    'Variable to store whether looking at remote shop or head office data
+    Dim blnRemote As Boolean = True
     Public FtpFile As String = "data.zip"
 
+    'Variable needed when editing bin qty's
     Public blnEditBinQty As Boolean = False
 
+    'Log file name
     Dim strLogFile As String = "\log.txt"
 
     ' Login screen
@@ -235,7 +243,7 @@ Partial Public Class ObdeRaMainForm
     Public Sub TraderStartOpen()
         ' dbLoc is set only here. TraderEndOpen reuses it, so this must run first for the same
         ' shop.
-        If strRemote = False Then
+        If blnRemote = False Then
 
             If cbxShopName.Text = "Test" Then
                 dbLoc = dbTestLoc

@@ -9,7 +9,7 @@ Partial Public Class ObdeRaMainForm
     Inherits Telerik.WinControls.UI.ShapedForm
 
     Private Sub btnBinCancel_Click(sender As Object, e As EventArgs) Handles btnBinCancel.Click
-        ' Disabled quantity entry is only re-enabled while the zone panel is hidden. strButBin and
+        ' Disabled quantity entry is only re-enabled while the zone panel is hidden. blnButBin and
         ' the button image follow the enabled state.
         If txtBinQty.Enabled = False Then
             If DocZone.DockState = Telerik.WinControls.UI.Docking.DockState.Hidden Then
@@ -17,7 +17,7 @@ Partial Public Class ObdeRaMainForm
                 txtZoneQty.Enabled = True
                 btnZones.Enabled = True
 
-                strButBin = True
+                blnButBin = True
                 btnBinCancel.Image = My.Resources.Default_16x16
             Else
                 RadMessageBox.Show("Finish zone changes by clicking done.", "Error", MessageBoxButtons.OK, RadMessageIcon.Error, MessageBoxDefaultButton.Button1)
@@ -27,7 +27,7 @@ Partial Public Class ObdeRaMainForm
             txtZoneQty.Enabled = False
             btnZones.Enabled = False
 
-            strButBin = False
+            blnButBin = False
             Me.btnBinCancel.Image = My.Resources.Error_16x16
         End If
     End Sub
@@ -137,7 +137,7 @@ Partial Public Class ObdeRaMainForm
         ' Finalise runs only after validation has set booValidate.
         If booValidate = True Then
             btnFinalise.Enabled = False
-            strRowMem = 0
+            intRowMem = 0
 
             If txtSummaryAlien.Text > "0" Then
                 RadMessageBox.Show("Not all aliens have been cleared." & vbCrLf & "Please validate before clicking final.", "Information", MessageBoxButtons.OK, RadMessageIcon.Info, MessageBoxDefaultButton.Button1)

@@ -12,11 +12,11 @@ Partial Public Class ObdeRaMainForm
         For Each proc As Process In Process.GetProcessesByName("Data_Read")
             proc.Kill()
         Next
-        strTrading = True
-        strRemote = True
-        ' The count tables are emptied on close only when strUpdate is False. Load empties the
+        blnTrading = True
+        blnRemote = True
+        ' The count tables are emptied on close only when blnUpdate is False. Load empties the
         ' same tables again, so a session that skipped this step still starts blank.
-        If strUpdate = False Then
+        If blnUpdate = False Then
             ClearZone()
             ClearBins()
             ClearFinal()
@@ -401,11 +401,11 @@ Partial Public Class ObdeRaMainForm
         Dim strZoneLoop As String = "Nothing"
         Dim intCright As Integer = 0
         'Stop Check Control
-        If strButBin = True Then
+        If blnButBin = True Then
             txtBinQty.Enabled = False
             txtZoneQty.Enabled = False
             btnZones.Enabled = False
-            strButBin = False
+            blnButBin = False
         End If
 
         ' Slashes are removed from the date part of the stock-take code. Other date separators
@@ -516,10 +516,10 @@ Partial Public Class ObdeRaMainForm
             Next
         Finally
             ' This cleanup runs on both success and failure. It closes the connection, hides
-            ' DocZone, sets strBinState and resets the progress bar to 0 of 100.
+            ' DocZone, sets blnBinState and resets the progress bar to 0 of 100.
             sqlconnection.Close()
             DocZone.DockState = Telerik.WinControls.UI.Docking.DockState.Hidden
-            strBinState = True
+            blnBinState = True
             lblStatusInfo.Text = "Ready"
             prgStatus.Maximum = 100
             prgStatus.Value1 = 0

@@ -44,7 +44,7 @@ Partial Public Class ObdeRaMainForm
         cbxBinDel.Text = ""
         txtSummaryAlien.Text = "0"
         'store last row
-        strRowMem = 0
+        intRowMem = 0
         ' Grouping by ZN_BINCODE gives one group per bin, and grdPreCount_GroupSummaryEvaluate
         ' runs once for each group.
         grdPreCount.MasterTemplate.AutoExpandGroups = True

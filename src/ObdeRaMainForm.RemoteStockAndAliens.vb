@@ -599,7 +599,7 @@ Partial Public Class ObdeRaMainForm
 
         If booValidate = True Then
 
-            strRowMem = 0
+            intRowMem = 0
             ' This is compared as text, not as a number. Any count sorting after "0", such as "3"
             ' or "12", passes; "0" and an empty box do not.
             If Me.txtSummaryAlien.Text > "0" Then

@@ -42,7 +42,7 @@ Partial Public Class ObdeRaMainForm
         ElseIf cbxSOH.Text = "SOH End" Then
             ' Checked before the prompt so the user is not asked to confirm a save that would be
             ' refused.
-            If strTrading = False Then
+            If blnTrading = False Then
                 RadMessageBox.Show(cbxShopName.Text & " not trading. Stock on hand end can not be saved.", "Information", MessageBoxButtons.OK, RadMessageIcon.Info)
                 Exit Sub
             End If
@@ -65,7 +65,7 @@ Partial Public Class ObdeRaMainForm
             Me.SOH_BEFORETableAdapter.Fill(DSObdeRa.SOH_BEFORE)
             ' The start grid is already saved at this point, so a non-trading shop still keeps its
             ' start stock.
-            If strTrading = False Then
+            If blnTrading = False Then
                 RadMessageBox.Show(cbxShopName.Text & " not trading. Start stock on hand saved, end stock on hand can not be saved.", "Information", MessageBoxButtons.OK, RadMessageIcon.Info)
             Else
                 Me.SOHAFTERBindingSource.EndEdit()

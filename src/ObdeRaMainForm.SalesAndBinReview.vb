@@ -212,7 +212,7 @@ Partial Public Class ObdeRaMainForm
 
         ' Final sales are applied only when the trading flag is set. That flag is separate from
         ' the trading switch read in the SOH sales step.
-        If strTrading = False Then
+        If blnTrading = False Then
             RadMessageBox.Show(cbxShopName.Text & " not trading. Sales can not be calculated.", "Information", MessageBoxButtons.OK, RadMessageIcon.Info)
             Exit Sub
         End If
@@ -308,13 +308,13 @@ Partial Public Class ObdeRaMainForm
 
         ' All three navigation buttons share one row cursor. Switching to another mode restarts
         ' the search from the top.
-        If btnQtyUnderClick = True Or btnQtyOverClick = True Then
-            strRowMem = 0
-            btnQtyUnderClick = False
-            btnQtyOverClick = False
+        If blnQtyUnderClick = True Or blnQtyOverClick = True Then
+            intRowMem = 0
+            blnQtyUnderClick = False
+            blnQtyOverClick = False
         End If
 
-        btnAlienClick = True
+        blnAlienClick = True
 
         If grdPreCount.Rows.Count = 0 Then
             Exit Sub
@@ -322,12 +322,12 @@ Partial Public Class ObdeRaMainForm
 
         ' A cursor of 0 means start from the top. Each match is selected and the row after it is
         ' remembered.
-        If strRowMem = 0 Then
+        If intRowMem = 0 Then
             ' Find all alien
             For j As Integer = 0 To grdPreCount.RowCount - 1
                 If grdPreCount.Rows(j).Cells("ZN_ALIEN").Value.ToString = "1" Then
                     grdPreCount.GridNavigator.SelectRow(grdPreCount.Rows(j))
-                    strRowMem = j + 1
+                    intRowMem = j + 1
                     Exit Sub
                 End If
             Next
@@ -337,10 +337,10 @@ Partial Public Class ObdeRaMainForm
                 ' The search continues from the remembered row. Past the last match nothing
                 ' changes, so the cursor is reset only by switching modes or when the summary
                 ' count reads 0.
-                If j >= strRowMem Then
+                If j >= intRowMem Then
                     If grdPreCount.Rows(j).Cells("ZN_ALIEN").Value.ToString = "1" Then
                         grdPreCount.GridNavigator.SelectRow(grdPreCount.Rows(j))
-                        strRowMem = j + 1
+                        intRowMem = j + 1
                         Exit For
 
                     End If
@@ -354,41 +354,41 @@ Partial Public Class ObdeRaMainForm
     Private Sub txtSummaryAlien_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtSummaryAlien.TextChanged
         ' When no alien items remain, the next search starts again from the top.
         If txtSummaryAlien.Text = "0" Then
-            strRowMem = 0
+            intRowMem = 0
         End If
 
     End Sub
 
     Private Sub btnQtyOver_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnQtyOver.Click
 
-        If btnAlienClick = True Or btnQtyUnderClick = True Then
-            strRowMem = 0
-            btnAlienClick = False
-            btnQtyUnderClick = False
+        If blnAlienClick = True Or blnQtyUnderClick = True Then
+            intRowMem = 0
+            blnAlienClick = False
+            blnQtyUnderClick = False
         End If
 
-        btnQtyOverClick = True
+        blnQtyOverClick = True
 
         If grdPreCount.Rows.Count = 0 Then
             Exit Sub
         End If
 
-        If strRowMem = 0 Then
+        If intRowMem = 0 Then
             ' Find first state 1 overcount
             For j As Integer = 0 To grdPreCount.RowCount - 1
                 If grdPreCount.Rows(j).Cells("ZN_QTYSTATE").Value.ToString = "1" Then
                     grdPreCount.GridNavigator.SelectRow(grdPreCount.Rows(j))
-                    strRowMem = j + 1
+                    intRowMem = j + 1
                     Exit Sub
                 End If
             Next
         Else
             ' Already count some
             For j As Integer = 0 To grdPreCount.RowCount - 1
-                If j >= strRowMem Then
+                If j >= intRowMem Then
                     If grdPreCount.Rows(j).Cells("ZN_QTYSTATE").Value.ToString = "1" Then
                         grdPreCount.GridNavigator.SelectRow(grdPreCount.Rows(j))
-                        strRowMem = j + 1
+                        intRowMem = j + 1
                         Exit For
                     End If
                 End If
@@ -400,40 +400,40 @@ Partial Public Class ObdeRaMainForm
     Private Sub txtSummaryOver_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtSummaryOver.TextChanged
         ' When no over-counted items remain, the next search starts again from the top.
         If txtSummaryOver.Text = "0" Then
-            strRowMem = 0
+            intRowMem = 0
         End If
     End Sub
 
     Private Sub btnQtyUnder_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnQtyUnder.Click
 
-        If btnAlienClick = True Or btnQtyOverClick = True Then
-            strRowMem = 0
-            btnAlienClick = False
-            btnQtyOverClick = False
+        If blnAlienClick = True Or blnQtyOverClick = True Then
+            intRowMem = 0
+            blnAlienClick = False
+            blnQtyOverClick = False
         End If
 
-        btnQtyUnderClick = True
+        blnQtyUnderClick = True
 
         If grdPreCount.Rows.Count = 0 Then
             Exit Sub
         End If
 
-        If strRowMem = 0 Then
+        If intRowMem = 0 Then
             ' Find first state 2 undercount
             For j As Integer = 0 To grdPreCount.RowCount - 1
                 If grdPreCount.Rows(j).Cells("ZN_QTYSTATE").Value.ToString = "2" Then
                     grdPreCount.GridNavigator.SelectRow(grdPreCount.Rows(j))
-                    strRowMem = j + 1
+                    intRowMem = j + 1
                     Exit Sub
                 End If
             Next
         Else
             ' Already count some
             For j As Integer = 0 To grdPreCount.RowCount - 1
-                If j >= strRowMem Then
+                If j >= intRowMem Then
                     If grdPreCount.Rows(j).Cells("ZN_QTYSTATE").Value.ToString = "2" Then
                         grdPreCount.GridNavigator.SelectRow(grdPreCount.Rows(j))
-                        strRowMem = j + 1
+                        intRowMem = j + 1
                         Exit For
                     End If
                 End If
@@ -445,7 +445,7 @@ Partial Public Class ObdeRaMainForm
     Private Sub txtSummaryUnder_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtSummaryUnder.TextChanged
         ' When no under-counted items remain, the next search starts again from the top.
         If txtSummaryUnder.Text = "0" Then
-            strRowMem = 0
+            intRowMem = 0
         End If
 
     End Sub

@@ -128,7 +128,7 @@ Partial Public Class ObdeRaMainForm
             txtZoneQty.Focus()
             lblStatusInfo.Text = "Ready"
             Exit Sub
-        ElseIf strBinState = False Then
+        ElseIf blnBinState = False Then
             RadMessageBox.Show("Zone bin from to not set.", "Information",
                            MessageBoxButtons.OK, Telerik.WinControls.RadMessageIcon.Info, Windows.Forms.MessageBoxDefaultButton.Button1)
             txtZoneQty.Focus()
@@ -178,7 +178,7 @@ Partial Public Class ObdeRaMainForm
                 ObdeRaDownloadForm.btnTransfer.Enabled = False
                 TraderStartOpen()
                 TraderStartLoad()
-                If strRemote = False Then
+                If blnRemote = False Then
                     RadMessageBox.Show("Start stock on hand created.", "Information",
                                MessageBoxButtons.OK, Telerik.WinControls.RadMessageIcon.Info, Windows.Forms.MessageBoxDefaultButton.Button1)
                 End If

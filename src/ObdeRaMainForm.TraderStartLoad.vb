@@ -34,7 +34,7 @@ Partial Public Class ObdeRaMainForm
         Dim strDB As String
 
         ' Remote mode loads nothing.
-        If strRemote = True Then
+        If blnRemote = True Then
             Exit Sub
         End If
 
@@ -303,7 +303,7 @@ Partial Public Class ObdeRaMainForm
 
         Dim strDB As String
 
-        If strRemote = True Then
+        If blnRemote = True Then
             Exit Sub
         End If
 

@@ -6,7 +6,7 @@ Partial Public Class ObdeRaMainForm
     Private Sub tswTrading_ValueChanged(sender As Object, e As EventArgs) Handles tswTrading.ValueChanged
         'Perform on/off trading switch
         If tswTrading.Value = False Then
-            strTrading = False
+            blnTrading = False
             If tswTrading.Value = False And My.Computer.FileSystem.FileExists(dbFirstTraderStart) Then
                 lblStatusInfo.Text = "Removing trading database."
                 ' DoEvents repaints the status label before the blocking file call, but it also
@@ -17,7 +17,7 @@ Partial Public Class ObdeRaMainForm
                 My.Computer.FileSystem.DeleteFile(dbFirstTraderStart, FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently)
             End If
         Else
-            strTrading = True
+            blnTrading = True
             ' The copy is only made when the target is missing, so an existing trading copy is
             ' kept rather than refreshed from dbTraderStart.
             If tswTrading.Value = True And My.Computer.FileSystem.FileExists(dbTraderStart) And My.Computer.FileSystem.FileExists(dbFirstTraderStart) = False Then
@@ -40,12 +40,12 @@ Partial Public Class ObdeRaMainForm
         Dim ConfirmResult As DialogResult
         'Perform on/off remote switch
         If tswRemote.Value = False Then
-            strRemote = False
+            blnRemote = False
         Else
-            strRemote = True
+            blnRemote = True
         End If
 
-        If strRemote = True Then
+        If blnRemote = True Then
             If My.Computer.FileSystem.DirectoryExists(strRemoteFileDir) = False Then
                 lblStatusInfo.Text = "Create remote directory."
                 Application.DoEvents()

@@ -48,7 +48,7 @@ Partial Public Class ObdeRaMainForm
 
         End If
 
-        If strTrading Then
+        If blnTrading Then
             If grdSOHBefore.RowCount = 0 Or grdFinal.RowCount = 0 Then
                 RadMessageBox.Show("Stock on hand start and/or final grids has no data. Please complete both tabs before running a variance check.", "Error", MessageBoxButtons.OK, RadMessageIcon.Error, MessageBoxDefaultButton.Button1)
                 btnVarLoad.Enabled = True

@@ -2,7 +2,6 @@ Imports System.IO
 Imports Telerik.WinControls.UI
 Imports FirebirdSql.Data.FirebirdClient
 Imports Microsoft.Win32
-Imports Sub_Main
 Imports System.Configuration
 Imports System.ComponentModel
 Imports System.Threading
@@ -38,18 +37,6 @@ Partial Public Class ObdeRaMainForm
 
     Dim dbTrader As String
 
-    'Connection string required throughout the applicaiton
-
-    'Variables for checking that each dataGridView cell has been investigated for alien
-
-    'Variables for checking that each dataGridView cell has been investigated for qty over
-
-    'Variables for checking that each dataGridView cell has been investigated for qty under
-
-    'Variable to store whether to look at strading stock or remanufactured store stock
-
-    'Variable to store whether looking at remote shop or head office data
-
     'Varables to store ftp data
     Public FtpUser As String
     Public FtpPassw As String
@@ -63,10 +50,6 @@ Partial Public Class ObdeRaMainForm
     ''' mark that no row is being edited.
     ''' </summary>
     Public intEditRow As Integer
-
-    'Variable needed when editing bin qty's
-
-    'Log file name
 
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
@@ -126,6 +109,6 @@ Partial Public Class ObdeRaMainForm
     ''' <summary>
     ''' This field has no WithEvents, so no Handles clause can bind to its events.
     ''' </summary>
-    Friend object_723b3dbf_6007_41e7_b52d_f2aa88100416 As Telerik.WinControls.UI.RadMenu.RadMenuRootElement
+    Friend RadMenuRootElement1 As Telerik.WinControls.UI.RadMenu.RadMenuRootElement
 
 End Class
