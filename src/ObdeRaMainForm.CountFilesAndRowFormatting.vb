@@ -51,97 +51,97 @@ Partial Public Class ObdeRaMainForm
                     Application.DoEvents()
                 Next
             Loop
-            Dim strTmpFile As StreamReader = New StreamReader(strShopDir & strPreFileTmp)
+            Dim tmpReader As StreamReader = New StreamReader(strShopDir & strPreFileTmp)
             Dim strLine As String
             Dim strZone As String
-            Dim zoneTest() As String
-            Dim strZone2Cnt As String
+            Dim strFields() As String
+            Dim strBinQty As String
             Dim strBin As String
-            Dim strField3 As String
-            Dim strField4 As String
+            Dim strProductCode As String
+            Dim strProductQty As String
             ' The starting value differs from any real bin (unless a bin is literally "nothing"),
             ' so the first data row always writes its bin line.
-            Dim prevZone As String = "nothing"
+            Dim strPrevBin As String = "nothing"
             ' If the current precount file already exists, the counter goes up and a new
             ' "\precountN.txt" is used, so earlier output is not appended to. The existence check
             ' uses the old name before it is replaced.
             If My.Computer.FileSystem.FileExists(strShopDir & strPreFile) = True Then
                 intPreFileCount = intPreFileCount + 1
                 strPreFile = ("\precount" & intPreFileCount & ".txt")
-                strLine = strTmpFile.ReadLine()
+                strLine = tmpReader.ReadLine()
                 ' Reading stops at end of file and also at the first blank line, because both
                 ' Nothing and "" fail this test.
                 Do While strLine <> ""
                     ' Each line is split on ";" if it contains one, otherwise on ",". At least
                     ' five fields are needed, or the index throws and the Catch shows the error.
                     If strLine.Contains(";") Then
-                        zoneTest = strLine.Split(";")
-                        strZone = Replace(zoneTest(0), Chr(34), "")
-                        strBin = Replace(zoneTest(1), Chr(34), "")
-                        strZone2Cnt = Replace(zoneTest(2), Chr(34), "")
-                        strField3 = Replace(zoneTest(3), Chr(34), "")
-                        strField4 = Replace(zoneTest(4), Chr(34), "")
+                        strFields = strLine.Split(";")
+                        strZone = Replace(strFields(0), ControlChars.Quote, "")
+                        strBin = Replace(strFields(1), ControlChars.Quote, "")
+                        strBinQty = Replace(strFields(2), ControlChars.Quote, "")
+                        strProductCode = Replace(strFields(3), ControlChars.Quote, "")
+                        strProductQty = Replace(strFields(4), ControlChars.Quote, "")
                     Else
-                        zoneTest = strLine.Split(",")
-                        strZone = Replace(zoneTest(0), Chr(34), "")
-                        strBin = Replace(zoneTest(1), Chr(34), "")
-                        strZone2Cnt = Replace(zoneTest(2), Chr(34), "")
-                        strField3 = Replace(zoneTest(3), Chr(34), "")
-                        strField4 = Replace(zoneTest(4), Chr(34), "")
+                        strFields = strLine.Split(",")
+                        strZone = Replace(strFields(0), ControlChars.Quote, "")
+                        strBin = Replace(strFields(1), ControlChars.Quote, "")
+                        strBinQty = Replace(strFields(2), ControlChars.Quote, "")
+                        strProductCode = Replace(strFields(3), ControlChars.Quote, "")
+                        strProductQty = Replace(strFields(4), ControlChars.Quote, "")
                     End If
                     ' Rows whose first field contains "Zone" are the header and are not written.
                     If strZone.Contains("Zone") = False Then
                         ' A "bin,count" line is written only when the bin changes, followed by one
-                        ' "field3,field4" line per row. For example, rows A/2/x/1, A/2/y/3 and
+                        ' "product,qty" line per row. For example, rows A/2/x/1, A/2/y/3 and
                         ' B/1/z/5 give A,2 x,1 y,3 B,1 z,5 on separate lines.
-                        If prevZone <> strBin Then
+                        If strPrevBin <> strBin Then
                             ' Every write starts with a newline, so the file begins with an empty
                             ' line and has no trailing newline.
-                            My.Computer.FileSystem.WriteAllText(strShopDir & strPreFile, Environment.NewLine & strBin & "," & strZone2Cnt, True)
-                            My.Computer.FileSystem.WriteAllText(strShopDir & strPreFile, Environment.NewLine & strField3 & "," & strField4, True)
-                            prevZone = strBin
+                            My.Computer.FileSystem.WriteAllText(strShopDir & strPreFile, Environment.NewLine & strBin & "," & strBinQty, True)
+                            My.Computer.FileSystem.WriteAllText(strShopDir & strPreFile, Environment.NewLine & strProductCode & "," & strProductQty, True)
+                            strPrevBin = strBin
                         Else
-                            My.Computer.FileSystem.WriteAllText(strShopDir & strPreFile, Environment.NewLine & strField3 & "," & strField4, True)
-                            prevZone = strBin
+                            My.Computer.FileSystem.WriteAllText(strShopDir & strPreFile, Environment.NewLine & strProductCode & "," & strProductQty, True)
+                            strPrevBin = strBin
                         End If
 
 
                     End If
-                    strLine = strTmpFile.ReadLine()
+                    strLine = tmpReader.ReadLine()
                 Loop
             Else
-                strLine = strTmpFile.ReadLine()
+                strLine = tmpReader.ReadLine()
                 Do While strLine <> ""
                     If strLine.Contains(";") Then
-                        zoneTest = strLine.Split(";")
-                        strZone = Replace(zoneTest(0), Chr(34), "")
-                        strBin = Replace(zoneTest(1), Chr(34), "")
-                        strZone2Cnt = Replace(zoneTest(2), Chr(34), "")
-                        strField3 = Replace(zoneTest(3), Chr(34), "")
-                        strField4 = Replace(zoneTest(4), Chr(34), "")
+                        strFields = strLine.Split(";")
+                        strZone = Replace(strFields(0), ControlChars.Quote, "")
+                        strBin = Replace(strFields(1), ControlChars.Quote, "")
+                        strBinQty = Replace(strFields(2), ControlChars.Quote, "")
+                        strProductCode = Replace(strFields(3), ControlChars.Quote, "")
+                        strProductQty = Replace(strFields(4), ControlChars.Quote, "")
                     Else
-                        zoneTest = strLine.Split(",")
-                        strZone = Replace(zoneTest(0), Chr(34), "")
-                        strBin = Replace(zoneTest(1), Chr(34), "")
-                        strZone2Cnt = Replace(zoneTest(2), Chr(34), "")
-                        strField3 = Replace(zoneTest(3), Chr(34), "")
-                        strField4 = Replace(zoneTest(4), Chr(34), "")
+                        strFields = strLine.Split(",")
+                        strZone = Replace(strFields(0), ControlChars.Quote, "")
+                        strBin = Replace(strFields(1), ControlChars.Quote, "")
+                        strBinQty = Replace(strFields(2), ControlChars.Quote, "")
+                        strProductCode = Replace(strFields(3), ControlChars.Quote, "")
+                        strProductQty = Replace(strFields(4), ControlChars.Quote, "")
                     End If
                     If strZone.Contains("Zone") = False Then
-                        If prevZone <> strBin Then
-                            My.Computer.FileSystem.WriteAllText(strShopDir & strPreFile, Environment.NewLine & strBin & "," & strZone2Cnt, True)
-                            My.Computer.FileSystem.WriteAllText(strShopDir & strPreFile, Environment.NewLine & strField3 & "," & strField4, True)
-                            prevZone = strBin
+                        If strPrevBin <> strBin Then
+                            My.Computer.FileSystem.WriteAllText(strShopDir & strPreFile, Environment.NewLine & strBin & "," & strBinQty, True)
+                            My.Computer.FileSystem.WriteAllText(strShopDir & strPreFile, Environment.NewLine & strProductCode & "," & strProductQty, True)
+                            strPrevBin = strBin
                         Else
-                            My.Computer.FileSystem.WriteAllText(strShopDir & strPreFile, Environment.NewLine & strField3 & "," & strField4, True)
-                            prevZone = strBin
+                            My.Computer.FileSystem.WriteAllText(strShopDir & strPreFile, Environment.NewLine & strProductCode & "," & strProductQty, True)
+                            strPrevBin = strBin
                         End If
 
                     End If
-                    strLine = strTmpFile.ReadLine()
+                    strLine = tmpReader.ReadLine()
                 Loop
             End If
-            strTmpFile.Close()
+            tmpReader.Close()
         Catch ex As Exception
             RadMessageBox.Show("Error: " & ex.ToString, "Error", MessageBoxButtons.OK, RadMessageIcon.Error, MessageBoxDefaultButton.Button1)
             Return
@@ -175,92 +175,92 @@ Partial Public Class ObdeRaMainForm
                 Next
             Loop
 
-            Dim strTmpFile As StreamReader = New StreamReader(strShopDir & strAlienFileTmp)
+            Dim tmpReader As StreamReader = New StreamReader(strShopDir & strAlienFileTmp)
             Dim strLine As String
             Dim strZone As String
-            Dim zoneTest() As String
-            Dim strZone2Cnt As String
-            Dim strField3 As String
-            Dim strField4 As String
-            Dim strZChk As String
+            Dim strFields() As String
+            Dim strBinQty As String
+            Dim strProductCode As String
+            Dim strProductQty As String
+            Dim strAlien As String
             Dim strBin As String
-            Dim prevZone As String = "nothing"
+            Dim strPrevBin As String = "nothing"
             ' Same rule as the precount: an existing alien file moves output to the next
             ' "\alienN.txt" instead of appending to it.
             If My.Computer.FileSystem.FileExists(strShopDir & strAlienFile) = True Then
                 intAlienFileCount = intAlienFileCount + 1
                 strAlienFile = ("\alien" & intAlienFileCount & ".txt")
-                strLine = strTmpFile.ReadLine()
+                strLine = tmpReader.ReadLine()
                 Do While strLine <> ""
                     If strLine.Contains(";") Then
-                        zoneTest = strLine.Split(";")
-                        strZone = Replace(zoneTest(0), Chr(34), "")
-                        strBin = Replace(zoneTest(1), Chr(34), "")
-                        strZone2Cnt = Replace(zoneTest(2), Chr(34), "")
-                        strField3 = Replace(zoneTest(3), Chr(34), "")
-                        strField4 = Replace(zoneTest(4), Chr(34), "")
+                        strFields = strLine.Split(";")
+                        strZone = Replace(strFields(0), ControlChars.Quote, "")
+                        strBin = Replace(strFields(1), ControlChars.Quote, "")
+                        strBinQty = Replace(strFields(2), ControlChars.Quote, "")
+                        strProductCode = Replace(strFields(3), ControlChars.Quote, "")
+                        strProductQty = Replace(strFields(4), ControlChars.Quote, "")
                         ' The eighth field flags the row. Only rows where it is exactly "1" go to
                         ' the alien file.
-                        strZChk = Replace(zoneTest(7), Chr(34), "")
+                        strAlien = Replace(strFields(7), ControlChars.Quote, "")
                     Else
-                        zoneTest = strLine.Split(",")
-                        strZone = Replace(zoneTest(0), Chr(34), "")
-                        strBin = Replace(zoneTest(1), Chr(34), "")
-                        strZone2Cnt = Replace(zoneTest(2), Chr(34), "")
-                        strField3 = Replace(zoneTest(3), Chr(34), "")
-                        strField4 = Replace(zoneTest(4), Chr(34), "")
-                        strZChk = Replace(zoneTest(7), Chr(34), "")
+                        strFields = strLine.Split(",")
+                        strZone = Replace(strFields(0), ControlChars.Quote, "")
+                        strBin = Replace(strFields(1), ControlChars.Quote, "")
+                        strBinQty = Replace(strFields(2), ControlChars.Quote, "")
+                        strProductCode = Replace(strFields(3), ControlChars.Quote, "")
+                        strProductQty = Replace(strFields(4), ControlChars.Quote, "")
+                        strAlien = Replace(strFields(7), ControlChars.Quote, "")
                     End If
                     If strZone.Contains("Zone") = False Then
-                        If strZChk = "1" Then
-                            If prevZone <> strBin Then
-                                My.Computer.FileSystem.WriteAllText(strShopDir & strAlienFile, Environment.NewLine & strBin & "," & strZone2Cnt, True)
-                                My.Computer.FileSystem.WriteAllText(strShopDir & strAlienFile, Environment.NewLine & strField3 & "," & strField4, True)
-                                prevZone = strBin
+                        If strAlien = "1" Then
+                            If strPrevBin <> strBin Then
+                                My.Computer.FileSystem.WriteAllText(strShopDir & strAlienFile, Environment.NewLine & strBin & "," & strBinQty, True)
+                                My.Computer.FileSystem.WriteAllText(strShopDir & strAlienFile, Environment.NewLine & strProductCode & "," & strProductQty, True)
+                                strPrevBin = strBin
                             Else
-                                My.Computer.FileSystem.WriteAllText(strShopDir & strAlienFile, Environment.NewLine & strField3 & "," & strField4, True)
-                                prevZone = strBin
+                                My.Computer.FileSystem.WriteAllText(strShopDir & strAlienFile, Environment.NewLine & strProductCode & "," & strProductQty, True)
+                                strPrevBin = strBin
                             End If
                         End If
                     End If
-                    strLine = strTmpFile.ReadLine()
+                    strLine = tmpReader.ReadLine()
                 Loop
             Else
-                strLine = strTmpFile.ReadLine()
+                strLine = tmpReader.ReadLine()
                 Do While strLine <> ""
                     If strLine.Contains(";") Then
-                        zoneTest = strLine.Split(";")
-                        strZone = Replace(zoneTest(0), Chr(34), "")
-                        strBin = Replace(zoneTest(1), Chr(34), "")
-                        strZone2Cnt = Replace(zoneTest(2), Chr(34), "")
-                        strField3 = Replace(zoneTest(3), Chr(34), "")
-                        strField4 = Replace(zoneTest(4), Chr(34), "")
-                        strZChk = Replace(zoneTest(7), Chr(34), "")
+                        strFields = strLine.Split(";")
+                        strZone = Replace(strFields(0), ControlChars.Quote, "")
+                        strBin = Replace(strFields(1), ControlChars.Quote, "")
+                        strBinQty = Replace(strFields(2), ControlChars.Quote, "")
+                        strProductCode = Replace(strFields(3), ControlChars.Quote, "")
+                        strProductQty = Replace(strFields(4), ControlChars.Quote, "")
+                        strAlien = Replace(strFields(7), ControlChars.Quote, "")
                     Else
-                        zoneTest = strLine.Split(",")
-                        strZone = Replace(zoneTest(0), Chr(34), "")
-                        strBin = Replace(zoneTest(1), Chr(34), "")
-                        strZone2Cnt = Replace(zoneTest(2), Chr(34), "")
-                        strField3 = Replace(zoneTest(3), Chr(34), "")
-                        strField4 = Replace(zoneTest(4), Chr(34), "")
-                        strZChk = Replace(zoneTest(7), Chr(34), "")
+                        strFields = strLine.Split(",")
+                        strZone = Replace(strFields(0), ControlChars.Quote, "")
+                        strBin = Replace(strFields(1), ControlChars.Quote, "")
+                        strBinQty = Replace(strFields(2), ControlChars.Quote, "")
+                        strProductCode = Replace(strFields(3), ControlChars.Quote, "")
+                        strProductQty = Replace(strFields(4), ControlChars.Quote, "")
+                        strAlien = Replace(strFields(7), ControlChars.Quote, "")
                     End If
                     If strZone.Contains("Zone") = False Then
-                        If strZChk = "1" Then
-                            If prevZone <> strBin Then
-                                My.Computer.FileSystem.WriteAllText(strShopDir & strAlienFile, Environment.NewLine & strBin & "," & strZone2Cnt, True)
-                                My.Computer.FileSystem.WriteAllText(strShopDir & strAlienFile, Environment.NewLine & strField3 & "," & strField4, True)
-                                prevZone = strBin
+                        If strAlien = "1" Then
+                            If strPrevBin <> strBin Then
+                                My.Computer.FileSystem.WriteAllText(strShopDir & strAlienFile, Environment.NewLine & strBin & "," & strBinQty, True)
+                                My.Computer.FileSystem.WriteAllText(strShopDir & strAlienFile, Environment.NewLine & strProductCode & "," & strProductQty, True)
+                                strPrevBin = strBin
                             Else
-                                My.Computer.FileSystem.WriteAllText(strShopDir & strAlienFile, Environment.NewLine & strField3 & "," & strField4, True)
-                                prevZone = strBin
+                                My.Computer.FileSystem.WriteAllText(strShopDir & strAlienFile, Environment.NewLine & strProductCode & "," & strProductQty, True)
+                                strPrevBin = strBin
                             End If
                         End If
                     End If
-                    strLine = strTmpFile.ReadLine()
+                    strLine = tmpReader.ReadLine()
                 Loop
             End If
-            strTmpFile.Close()
+            tmpReader.Close()
         Catch ex As Exception
             RadMessageBox.Show("Error: " & ex.ToString, "Error", MessageBoxButtons.OK, RadMessageIcon.Error, MessageBoxDefaultButton.Button1)
             Return

@@ -92,7 +92,7 @@ Partial Public Class ObdeRaMainForm
                             lblStatusInfo.Text = "Shop start database transfer completed."
                             Application.DoEvents()
                         Else
-                            If RadMessageBox.Show("Integrity database not found on server." & Chr(13) + Chr(10) & "Do you want to select the file?", "Question", MessageBoxButtons.YesNo, RadMessageIcon.Question, MessageBoxDefaultButton.Button1) = DialogResult.Yes Then
+                            If RadMessageBox.Show("Integrity database not found on server." & vbCrLf & "Do you want to select the file?", "Question", MessageBoxButtons.YesNo, RadMessageIcon.Question, MessageBoxDefaultButton.Button1) = DialogResult.Yes Then
                                 OFD = New OpenFileDialog
                                 OFD.Title = "Select the Trader database"
                                 OFD.CheckFileExists = True
@@ -130,7 +130,7 @@ Partial Public Class ObdeRaMainForm
                             lblStatusInfo.Text = "Shop end database transfer completed."
                             Application.DoEvents()
                         Else
-                            If RadMessageBox.Show("Integrity database not found on server." & Chr(13) + Chr(10) & "Do you want to select the file?", "Question", MessageBoxButtons.YesNo, RadMessageIcon.Question, MessageBoxDefaultButton.Button1) = DialogResult.Yes Then
+                            If RadMessageBox.Show("Integrity database not found on server." & vbCrLf & "Do you want to select the file?", "Question", MessageBoxButtons.YesNo, RadMessageIcon.Question, MessageBoxDefaultButton.Button1) = DialogResult.Yes Then
                                 OFD = New OpenFileDialog
                                 OFD.Title = "Select the Trader database"
                                 OFD.CheckFileExists = True
@@ -284,8 +284,7 @@ Partial Public Class ObdeRaMainForm
                         ' value with a fraction, such as " 3.050", or none, such as 0, passes
                         ' unchanged.
                         If dr.GetString(6).TrimEnd("0"c).EndsWith(".") Then
-                            Dim dotIndex As Integer = dr.GetString(6).LastIndexOf("."c)
-                            strPlQtyOnHand = dr.GetString(6).Remove(dotIndex)
+                            strPlQtyOnHand = dr.GetString(6).Remove(dr.GetString(6).LastIndexOf("."c))
                         Else
                             strPlQtyOnHand = dr.GetString(6)
                         End If
@@ -308,7 +307,7 @@ Partial Public Class ObdeRaMainForm
                             End If
 
                         Catch ex As Exception
-                            RadMessageBox.Show("Errors where detected in this line:" & Chr(13) + Chr(10) & strPmProductCode & " - " & strPmDescription & " - " & strPmCostPrice & " - " & strPxcColour & " - " & strPxsSize & " - " & strAliasCode & " - " & strPlQtyOnHand & Chr(13) + Chr(10) & ex.ToString(), "Error", MessageBoxButtons.OK, RadMessageIcon.Error, MessageBoxDefaultButton.Button1)
+                            RadMessageBox.Show("Errors where detected in this line:" & vbCrLf & strPmProductCode & " - " & strPmDescription & " - " & strPmCostPrice & " - " & strPxcColour & " - " & strPxsSize & " - " & strAliasCode & " - " & strPlQtyOnHand & vbCrLf & ex.ToString(), "Error", MessageBoxButtons.OK, RadMessageIcon.Error, MessageBoxDefaultButton.Button1)
                         End Try
 
                         intCount = intCount - 1
@@ -566,7 +565,7 @@ Partial Public Class ObdeRaMainForm
                 Catch ex As Exception
                     lblStatusInfo.Text = "Ready."
                     Application.DoEvents()
-                    RadMessageBox.Show("Errors where detected in this line:" & Chr(13) + Chr(10) & strDbPmProductCode & " - " & strDbPxcColour & " - " & strDbPmCostPrice & " - " & strDbPxsSize & " - " & strDbPmDescription & " - " & strDbAliasCode & " - " & strDbPlQtyOnHand & Chr(13) + Chr(10) & ex.ToString(), "Error", MessageBoxButtons.OK, RadMessageIcon.Error, MessageBoxDefaultButton.Button1)
+                    RadMessageBox.Show("Errors where detected in this line:" & vbCrLf & strDbPmProductCode & " - " & strDbPxcColour & " - " & strDbPmCostPrice & " - " & strDbPxsSize & " - " & strDbPmDescription & " - " & strDbAliasCode & " - " & strDbPlQtyOnHand & vbCrLf & ex.ToString(), "Error", MessageBoxButtons.OK, RadMessageIcon.Error, MessageBoxDefaultButton.Button1)
                 End Try
                 myStreamReader.Close()
 

@@ -544,8 +544,8 @@ Partial Public Class ObdeRaMainForm
         ' Substring throws ArgumentOutOfRangeException.
         Dim iLength As Integer = csObdeRa.IndexOf(";user") - iStartIndex
         Dim strDBLocation As String = csObdeRa.Substring(iStartIndex, iLength)
-        ' Chr(13) + Chr(10) puts the location on its own line.
-        RadMessageBox.Show("ObdeRa database is located in: " + Chr(13) + Chr(10) + strDBLocation, "Information", MessageBoxButtons.OK, RadMessageIcon.Info, MessageBoxDefaultButton.Button1)
+        ' vbCrLf puts the location on its own line.
+        RadMessageBox.Show("ObdeRa database is located in: " + vbCrLf + strDBLocation, "Information", MessageBoxButtons.OK, RadMessageIcon.Info, MessageBoxDefaultButton.Button1)
 
     End Sub
 

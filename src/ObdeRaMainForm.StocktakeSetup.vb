@@ -275,7 +275,7 @@ Partial Public Class ObdeRaMainForm
                     Exit For
 
                 Else
-                    If IsDBNull(dr("SD_SERVERNAME")) Or dr("SD_SERVERNAME").ToString = Chr(34) Then
+                    If IsDBNull(dr("SD_SERVERNAME")) Or dr("SD_SERVERNAME").ToString = ControlChars.Quote Then
                         RadMessageBox.Show("Server name not found in database. Please check shop database", "Error",
                                    MessageBoxButtons.OK, Telerik.WinControls.RadMessageIcon.Error, Windows.Forms.MessageBoxDefaultButton.Button1)
 

@@ -21,7 +21,7 @@ Partial Public Class ObdeRaMainForm
         Dim myConnection As New FbConnection
         Dim myCommand As New FbCommand
         Dim myFbDataReaderEnd As FbDataReader
-        Dim myConString, strSOH, strPLU, strDesc, strPrice, strAlias_Product As String
+        Dim myConString, strSQL, strSOH, strPLU, strDesc, strPrice, strAlias_Product As String
         Dim strColour As String = "No Colour"
         Dim strSize As String = "No Size"
         Dim myLine As Integer
@@ -64,7 +64,7 @@ Partial Public Class ObdeRaMainForm
                 ' condition, so a product with several aliases gives one row per alias. Each
                 ' non-null value carries the leading space from ' ' || and falls back to '' or 0
                 ' when the join finds nothing.
-                strSOH = "select PM_PRODUCTCODE, PM_DESCRIPTION, PM_CURRENTCOSTPRICE, coalesce(' ' || PA_ALIASCODE, '') as ALIAS_CODE, coalesce(' ' || PL_QTYONHAND, 0) as SOH " & _
+                strSQL = "select PM_PRODUCTCODE, PM_DESCRIPTION, PM_CURRENTCOSTPRICE, coalesce(' ' || PA_ALIASCODE, '') as ALIAS_CODE, coalesce(' ' || PL_QTYONHAND, 0) as SOH " & _
                                                 "from PRODUCTS left outer join PRODUCT_ALIAS on (PA_PRODUCTCODE=PM_PRODUCTCODE) " & _
                                                 "left outer join PRODUCT_LEDGER on (PL_STORE_ID=(select IN_STORE_ID from INSTALL) and PL_PRODUCTCODE=PM_PRODUCTCODE) " & _
                                                 "where (pm_status_id <> 4) and (pm_status_id <> 3) order by 1"
@@ -75,7 +75,7 @@ Partial Public Class ObdeRaMainForm
                 ' and size pair. Alias and stock are matched on subtype1 = colour code and
                 ' subtype2 = size code, with '' standing for a missing colour or size. Rows are
                 ' ordered by code, cost, then colour.
-                strSOH = "select PM_PRODUCTCODE, PM_DESCRIPTION, PM_CURRENTCOSTPRICE, coalesce(' ' || PXC_COLOUR_DESCRIPTION, '') as COLOUR, coalesce(' ' || PXS_SIZE_DESCRIPTION, '') as SIZE, coalesce(' ' || PA_ALIASCODE, '') as ALIAS_CODE, coalesce(' ' || PL_QTYONHAND, 0) as SOH " & _
+                strSQL = "select PM_PRODUCTCODE, PM_DESCRIPTION, PM_CURRENTCOSTPRICE, coalesce(' ' || PXC_COLOUR_DESCRIPTION, '') as COLOUR, coalesce(' ' || PXS_SIZE_DESCRIPTION, '') as SIZE, coalesce(' ' || PA_ALIASCODE, '') as ALIAS_CODE, coalesce(' ' || PL_QTYONHAND, 0) as SOH " & _
                                                 "from PRODUCTS left outer join PRODUCT_COLOUR on (PXC_PRODUCTCODE=PM_PRODUCTCODE) " & _
                                                 "left outer join PRODUCT_SIZE on (PXS_PRODUCTCODE=PM_PRODUCTCODE) " & _
                                                 "left outer join PRODUCT_ALIAS on (PA_PRODUCTCODE=PM_PRODUCTCODE and PA_SUBTYPE1=coalesce(PXC_COLOURCODE, '') and PA_SUBTYPE2=coalesce(PXS_SIZECODE, '')) " & _
@@ -84,7 +84,7 @@ Partial Public Class ObdeRaMainForm
 
             Case "Cre@tivity"
 
-                strSOH = "select PM_PRODUCTCODE, PM_DESCRIPTION, PM_CURRENTCOSTPRICE, coalesce(' ' || PXC_COLOUR_DESCRIPTION, '') as COLOUR, coalesce(' ' || PXS_SIZE_DESCRIPTION, '') as SIZE, coalesce(' ' || PA_ALIASCODE, '') as ALIAS_CODE, coalesce(' ' || PL_QTYONHAND, 0) as SOH " & _
+                strSQL = "select PM_PRODUCTCODE, PM_DESCRIPTION, PM_CURRENTCOSTPRICE, coalesce(' ' || PXC_COLOUR_DESCRIPTION, '') as COLOUR, coalesce(' ' || PXS_SIZE_DESCRIPTION, '') as SIZE, coalesce(' ' || PA_ALIASCODE, '') as ALIAS_CODE, coalesce(' ' || PL_QTYONHAND, 0) as SOH " & _
                                                 "from PRODUCTS left outer join PRODUCT_COLOUR on (PXC_PRODUCTCODE=PM_PRODUCTCODE) " & _
                                                 "left outer join PRODUCT_SIZE on (PXS_PRODUCTCODE=PM_PRODUCTCODE) " & _
                                                 "left outer join PRODUCT_ALIAS on (PA_PRODUCTCODE=PM_PRODUCTCODE and PA_SUBTYPE1=coalesce(PXC_COLOURCODE, '') and PA_SUBTYPE2=coalesce(PXS_SIZECODE, '')) " & _
@@ -103,7 +103,7 @@ Partial Public Class ObdeRaMainForm
         End Select
 
         myCommand.Connection = myConnection
-        myCommand.CommandText = strSOH 'used for counting while-loop times
+        myCommand.CommandText = strSQL 'used for counting while-loop times
 
         ' The query runs once only to count rows, so the progress bar maximum is known before the
         ' real pass. The command is executed again below for the load.
@@ -231,8 +231,7 @@ Partial Public Class ObdeRaMainForm
             ' A whole-number quantity such as " 12.000" becomes " 12": when only zeros follow the
             ' last dot, everything from that dot onward is dropped.
             If strSOH.TrimEnd("0"c).EndsWith(".") Then
-                Dim position = strSOH.LastIndexOf("."c)
-                strSOH = strSOH.Remove(position)
+                strSOH = strSOH.Remove(strSOH.LastIndexOf("."c))
             End If
 
             If IsDBNull(strSOH) Or IsNothing(strSOH) Then
@@ -260,7 +259,7 @@ Partial Public Class ObdeRaMainForm
                 Application.DoEvents()
             Catch ex As Exception
                 ' The error is reported per row and the loop carries on with the next row.
-                RadMessageBox.Show("Errors where detected in this line:" & Chr(13) & Chr(10) & strPLU & " - " & strDesc & " - " & strPrice & " - " & strColour & " - " & strSize & " - " & strAlias_Product & " - " & strSOH & Chr(13) & Chr(10) & ex.ToString, "Error", MessageBoxButtons.OK, RadMessageIcon.Error, MessageBoxDefaultButton.Button1)
+                RadMessageBox.Show("Errors where detected in this line:" & vbCrLf & strPLU & " - " & strDesc & " - " & strPrice & " - " & strColour & " - " & strSize & " - " & strAlias_Product & " - " & strSOH & vbCrLf & ex.ToString, "Error", MessageBoxButtons.OK, RadMessageIcon.Error, MessageBoxDefaultButton.Button1)
             End Try
 
         End While

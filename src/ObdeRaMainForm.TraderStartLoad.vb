@@ -198,7 +198,7 @@ Partial Public Class ObdeRaMainForm
                 ' rows still move the countdown and progress bar, and the alias text is logged.
                 If strAliasSource.Length >= 26 Then
                     intTotal = intTotal - 1
-                    LblStatusInfo.Text = intTotal & " Code skipped incorrect length."
+                    lblStatusInfo.Text = intTotal & " Code skipped incorrect length."
                     prgStatus.Value1 += 1
                     Application.DoEvents()
                     ' The log is appended to. A newline is written first only when the file
@@ -224,9 +224,7 @@ Partial Public Class ObdeRaMainForm
             ' Everything from the last dot is cut when only zeros follow it, so " 12.000" becomes
             ' " 12". The leading space from the query is kept.
             If strSOH.TrimEnd("0"c).EndsWith(".") Then
-                Dim intSearchIndex = strSOH.LastIndexOf("."c)
-
-                strSOH = strSOH.Remove(intSearchIndex)
+                strSOH = strSOH.Remove(strSOH.LastIndexOf("."c))
             End If
 
             If IsDBNull(strSOH) Or IsNothing(strSOH) Then
@@ -240,12 +238,12 @@ Partial Public Class ObdeRaMainForm
                     grdSOHBefore.Rows.Add(strBarcodeSource, strDescriptionSource, strPriceSource, strColourSource, strSizeSource, strAliasSource, strSOH)
                 End If
                 intTotal = intTotal - 1
-                LblStatusInfo.Text = intTotal & " Loading trader database."
+                lblStatusInfo.Text = intTotal & " Loading trader database."
                 prgStatus.Value1 += 1
                 Application.DoEvents()
 
             Catch ex As Exception
-                Telerik.WinControls.RadMessageBox.Show("Errors where detected in this line:" & Chr(13) & Chr(10) & strBarcodeSource & " - " & strDescriptionSource & " - " & strPriceSource & " - " & strColourSource & " - " & strSizeSource & " - " & strAliasSource & " - " & strSOH & Chr(13) & Chr(10) & ex.ToString, "Error", MessageBoxButtons.OK, RadMessageIcon.Error, MessageBoxDefaultButton.Button1)
+                Telerik.WinControls.RadMessageBox.Show("Errors where detected in this line:" & vbCrLf & strBarcodeSource & " - " & strDescriptionSource & " - " & strPriceSource & " - " & strColourSource & " - " & strSizeSource & " - " & strAliasSource & " - " & strSOH & vbCrLf & ex.ToString, "Error", MessageBoxButtons.OK, RadMessageIcon.Error, MessageBoxDefaultButton.Button1)
                 If My.Computer.FileSystem.FileExists(strShopDir & strLogFile) Then
                     My.Computer.FileSystem.WriteAllText(strShopDir & strLogFile, Environment.NewLine & "[ERROR]#TraderStartLoad: " & Date.Now(), True)
                     My.Computer.FileSystem.WriteAllText(strShopDir & strLogFile, Environment.NewLine & ex.ToString, True)
@@ -440,7 +438,7 @@ Partial Public Class ObdeRaMainForm
                 ' space from the query counted.
                 If strAliasSource.Length >= 26 Then
                     intTotal = intTotal - 1
-                    LblStatusInfo.Text = intTotal & " Code skipped incorrect length."
+                    lblStatusInfo.Text = intTotal & " Code skipped incorrect length."
                     prgStatus.Value1 += 1
                     Application.DoEvents()
                     If My.Computer.FileSystem.FileExists(strShopDir & strLogFile) Then
@@ -461,9 +459,7 @@ Partial Public Class ObdeRaMainForm
                 strSOH = myReaderSource.Item(SeventhOrdinal)
             End If
             If strSOH.TrimEnd("0"c).EndsWith(".") Then
-                Dim intSearchIndex = strSOH.LastIndexOf("."c)
-
-                strSOH = strSOH.Remove(intSearchIndex)
+                strSOH = strSOH.Remove(strSOH.LastIndexOf("."c))
             End If
 
             If IsDBNull(strSOH) Or IsNothing(strSOH) Then
@@ -475,12 +471,12 @@ Partial Public Class ObdeRaMainForm
                     grdSOHBefore.Rows.Add(strBarcodeSource, strDescriptionSource, strPriceSource, strColourSource, strSizeSource, strAliasSource, strSOH)
                 End If
                 intTotal = intTotal - 1
-                LblStatusInfo.Text = intTotal & " Loading trader database."
+                lblStatusInfo.Text = intTotal & " Loading trader database."
                 prgStatus.Value1 += 1
                 Application.DoEvents()
 
             Catch ex As Exception
-                Telerik.WinControls.RadMessageBox.Show("Errors where detected in this line:" & Chr(13) & Chr(10) & strBarcodeSource & " - " & strDescriptionSource & " - " & strPriceSource & " - " & strColourSource & " - " & strSizeSource & " - " & strAliasSource & " - " & strSOH & Chr(13) & Chr(10) & ex.ToString, "Error", MessageBoxButtons.OK, RadMessageIcon.Error, MessageBoxDefaultButton.Button1)
+                Telerik.WinControls.RadMessageBox.Show("Errors where detected in this line:" & vbCrLf & strBarcodeSource & " - " & strDescriptionSource & " - " & strPriceSource & " - " & strColourSource & " - " & strSizeSource & " - " & strAliasSource & " - " & strSOH & vbCrLf & ex.ToString, "Error", MessageBoxButtons.OK, RadMessageIcon.Error, MessageBoxDefaultButton.Button1)
             End Try
         End While
 
@@ -491,7 +487,7 @@ Partial Public Class ObdeRaMainForm
 
         connFBSource.Close()
 
-        LblStatusInfo.Text = "Saving start data to database."
+        lblStatusInfo.Text = "Saving start data to database."
         Application.DoEvents()
 
         Me.SOHBEFOREBindingSource.MoveFirst()
