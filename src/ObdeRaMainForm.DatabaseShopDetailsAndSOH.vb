@@ -4,7 +4,6 @@ Imports FirebirdSql.Data.FirebirdClient
 Imports FirebirdSql.Data.Services
 Imports Telerik.WinControls
 Imports Telerik.WinControls.Enumerations
-Imports Telerik.WinControls.RadItem
 Imports Telerik.WinControls.UI
 Imports Telerik.WinControls.UI.Docking
 Imports System.Deployment.Application
@@ -272,7 +271,7 @@ Partial Public Class ObdeRaMainForm
 
                 ' source.Length requires a seekable stream. For example, 500 of 2000 bytes gives
                 ' 25.
-                Dim percentDone As Integer = CInt((CDbl(totalBytes) / CDbl(source.Length)) * 100)
+                Dim percentDone As Integer = CInt((totalBytes / source.Length) * 100)
                 ' Progress is reported only on multiples of 5, and the same percentage can be
                 ' reported several times. ReportProgress throws InvalidOperationException unless
                 ' WorkerReportsProgress is True.

@@ -26,18 +26,18 @@ Partial Public Class ObdeRaMainForm
             ' exception leaves the handler.
             DBConnection.Open()
             Try
-                Dim SQLCMD0 As New FbCommand
-                Dim SQLCMD00 As New FbCommand
-                Dim SQLCMD000 As New FbCommand
-                SQLCMD0.Connection = DBConnection
-                SQLCMD00.Connection = DBConnection
-                SQLCMD000.Connection = DBConnection
-                SQLCMD0.CommandText = "delete from SOH_BEFORE"
-                SQLCMD00.CommandText = "delete from SOH_AFTER"
-                SQLCMD000.CommandText = "delete from SALES"
-                SQLCMD0.ExecuteNonQuery()
-                SQLCMD00.ExecuteNonQuery()
-                SQLCMD000.ExecuteNonQuery()
+                Dim scmdSOHBeforeDelete As New FbCommand
+                Dim scmdSOHAfterDelete As New FbCommand
+                Dim scmdSalesDelete As New FbCommand
+                scmdSOHBeforeDelete.Connection = DBConnection
+                scmdSOHAfterDelete.Connection = DBConnection
+                scmdSalesDelete.Connection = DBConnection
+                scmdSOHBeforeDelete.CommandText = "delete from SOH_BEFORE"
+                scmdSOHAfterDelete.CommandText = "delete from SOH_AFTER"
+                scmdSalesDelete.CommandText = "delete from SALES"
+                scmdSOHBeforeDelete.ExecuteNonQuery()
+                scmdSOHAfterDelete.ExecuteNonQuery()
+                scmdSalesDelete.ExecuteNonQuery()
             Finally
                 DBConnection.Close()
             End Try
@@ -117,18 +117,18 @@ Partial Public Class ObdeRaMainForm
         Dim DBConnection As New FbConnection(csObdera)
         DBConnection.Open()
         Try
-            Dim SQLCMD1 As New FbCommand
-            Dim SQLCMD02 As New FbCommand
-            Dim SQLCMD003 As New FbCommand
-            SQLCMD1.Connection = DBConnection
-            SQLCMD02.Connection = DBConnection
-            SQLCMD003.Connection = DBConnection
-            SQLCMD1.CommandText = "delete from SOH_BEFORE"
-            SQLCMD02.CommandText = "delete from SOH_AFTER"
-            SQLCMD003.CommandText = "delete from SALES"
-            SQLCMD1.ExecuteNonQuery()
-            SQLCMD02.ExecuteNonQuery()
-            SQLCMD003.ExecuteNonQuery()
+            Dim scmdSOHBeforeDelete As New FbCommand
+            Dim scmdSOHAfterDelete As New FbCommand
+            Dim scmdSalesDelete As New FbCommand
+            scmdSOHBeforeDelete.Connection = DBConnection
+            scmdSOHAfterDelete.Connection = DBConnection
+            scmdSalesDelete.Connection = DBConnection
+            scmdSOHBeforeDelete.CommandText = "delete from SOH_BEFORE"
+            scmdSOHAfterDelete.CommandText = "delete from SOH_AFTER"
+            scmdSalesDelete.CommandText = "delete from SALES"
+            scmdSOHBeforeDelete.ExecuteNonQuery()
+            scmdSOHAfterDelete.ExecuteNonQuery()
+            scmdSalesDelete.ExecuteNonQuery()
         Finally
             DBConnection.Close()
         End Try
@@ -397,9 +397,9 @@ Partial Public Class ObdeRaMainForm
         Dim QtyAsInt As Integer = CInt(txtZoneQty.Text)
         Dim MyBinStr As String = "nothing"
         Dim BinQtyAsInt As Integer = CInt(txtBinQty.Text)
-        Dim strLoop As Boolean = False
-        Dim strZoneLoop As String = "Nothing"
-        Dim intCright As Integer = 0
+        Dim blnLoop As Boolean = False
+        Dim strMissingBin As String = "Nothing"
+        Dim intProgress As Integer = 0
         'Stop Check Control
         If blnButBin = True Then
             txtBinQty.Enabled = False
@@ -430,23 +430,23 @@ Partial Public Class ObdeRaMainForm
         ' example, with 10 bins and zones 1–6 and 8–10, bin 7 is reported missing and nothing is
         ' generated.
         For I As Integer = 1 To BinQtyAsInt
-            intCright = intCright + 1
-            prgStatus.Value1 = intCright
+            intProgress = intProgress + 1
+            prgStatus.Value1 = intProgress
             Application.DoEvents()
             For IQ As Integer = 1 To QtyAsInt
                 ' Zones are limited to 1–32, matching the zone text boxes indexed from 1.
                 If QtyAsInt >= 1 And QtyAsInt <= 32 Then
-                    Dim strF As Integer = CInt(myTextBoxF(IQ).Text)
-                    Dim strT As Integer = CInt(myTextBoxT(IQ).Text)
-                    strLoop = False
-                    For IZ As Integer = strF To strT
+                    Dim intFrom As Integer = CInt(myTextBoxF(IQ).Text)
+                    Dim intTo As Integer = CInt(myTextBoxT(IQ).Text)
+                    blnLoop = False
+                    For IZ As Integer = intFrom To intTo
                         If I = IZ Then
-                            strLoop = True
+                            blnLoop = True
                             Exit For
                         End If
                         ' This records the bin being checked, so the error can name the first bin
                         ' not covered by any zone.
-                        strZoneLoop = CStr(I)
+                        strMissingBin = CStr(I)
                     Next
                 Else
                     RadMessageBox.Show("Zone quantity out of bounds. Zone quantity can be from 1 to 32.", "Error", MessageBoxButtons.OK, RadMessageIcon.Error, MessageBoxDefaultButton.Button1)
@@ -457,12 +457,12 @@ Partial Public Class ObdeRaMainForm
                     sqlconnection.Close()
                     Exit Sub
                 End If
-                If strLoop = True Then
+                If blnLoop = True Then
                     Exit For
                 End If
             Next
-            If (strLoop = False) Then
-                RadMessageBox.Show("Bin quantity not in sequence, recheck Zone/Bin assignment." & vbNewLine & "Missing Bin: " & strZoneLoop, "Error", MessageBoxButtons.OK, RadMessageIcon.Error, MessageBoxDefaultButton.Button1)
+            If (blnLoop = False) Then
+                RadMessageBox.Show("Bin quantity not in sequence, recheck Zone/Bin assignment." & vbNewLine & "Missing Bin: " & strMissingBin, "Error", MessageBoxButtons.OK, RadMessageIcon.Error, MessageBoxDefaultButton.Button1)
                 lblStatusInfo.Text = "Ready"
                 prgStatus.Maximum = 100
                 prgStatus.Value1 = 0
@@ -473,19 +473,19 @@ Partial Public Class ObdeRaMainForm
         'Get Zones
         lblStatusInfo.Text = "Generating Bin Numbers"
         prgStatus.Value1 = 0
-        intCright = 0
+        intProgress = 0
         Application.DoEvents()
         Try
             ' Bins are generated per zone, so each bin gets the index of the zone whose range
             ' contains it.
             prgStatus.Maximum = QtyAsInt
             For iZones As Integer = 1 To QtyAsInt
-                intCright = intCright + 1
-                prgStatus.Value1 = intCright
+                intProgress = intProgress + 1
+                prgStatus.Value1 = intProgress
                 Application.DoEvents()
-                Dim strF As Integer = CInt(myTextBoxF(iZones).Text)
-                Dim strT As Integer = CInt(myTextBoxT(iZones).Text)
-                For IBin As Integer = strF To strT
+                Dim intFrom As Integer = CInt(myTextBoxF(iZones).Text)
+                Dim intTo As Integer = CInt(myTextBoxT(iZones).Text)
+                For IBin As Integer = intFrom To intTo
                     ' Bin codes are zero-padded to six digits, for example 7 becomes BIN000007 and
                     ' 1234 becomes BIN001234.
                     If IBin < 10 Then MyBinStr = "BIN00000" & IBin

@@ -41,7 +41,6 @@ Partial Public Class ObdeRaMainForm
         If btnStart.Enabled = False Then
 
             Dim iLoop As Integer
-            Dim iAmount As Integer
             Dim X As Integer
 
             iLoop = 0
@@ -144,8 +143,7 @@ Partial Public Class ObdeRaMainForm
                 prgStatus.Value1 = 0
 
                 iLoop = 0
-                iAmount = grdPreCount.Rows.Count
-                prgStatus.Maximum = iAmount
+                prgStatus.Maximum = grdPreCount.Rows.Count
 
                 lblStatusInfo.Text = "Writing Pre-Count rows."
 
@@ -179,8 +177,7 @@ Partial Public Class ObdeRaMainForm
                 prgStatus.Value1 = 0
 
                 iLoop = 0
-                iAmount = grdSOHBefore.Rows.Count
-                prgStatus.Maximum = iAmount
+                prgStatus.Maximum = grdSOHBefore.Rows.Count
 
                 lblStatusInfo.Text = "Writing SOH Start rows."
 
@@ -206,8 +203,7 @@ Partial Public Class ObdeRaMainForm
                 prgStatus.Value1 = 0
 
                 iLoop = 0
-                iAmount = grdSOHAfter.Rows.Count
-                prgStatus.Maximum = iAmount
+                prgStatus.Maximum = grdSOHAfter.Rows.Count
 
                 lblStatusInfo.Text = "Writing SOH Stop rows."
 
@@ -231,8 +227,7 @@ Partial Public Class ObdeRaMainForm
                 prgStatus.Value1 = 0
 
                 iLoop = 0
-                iAmount = grdSaleReturn.Rows.Count
-                prgStatus.Maximum = iAmount
+                prgStatus.Maximum = grdSaleReturn.Rows.Count
 
                 lblStatusInfo.Text = "Writing Sale/Return rows."
 
@@ -257,8 +252,7 @@ Partial Public Class ObdeRaMainForm
                 prgStatus.Value1 = 0
 
                 iLoop = 0
-                iAmount = grdFinal.Rows.Count
-                prgStatus.Maximum = iAmount
+                prgStatus.Maximum = grdFinal.Rows.Count
 
                 lblStatusInfo.Text = "Writing Final rows."
 
@@ -305,8 +299,7 @@ Partial Public Class ObdeRaMainForm
                 prgStatus.Value1 = 0
 
                 iLoop = 0
-                iAmount = grdPreCount.Rows.Count
-                prgStatus.Maximum = iAmount
+                prgStatus.Maximum = grdPreCount.Rows.Count
 
                 lblStatusInfo.Text = "Writing Pre-Count rows."
 
@@ -331,8 +324,7 @@ Partial Public Class ObdeRaMainForm
                 prgStatus.Value1 = 0
 
                 iLoop = 0
-                iAmount = grdSOHBefore.Rows.Count
-                prgStatus.Maximum = iAmount
+                prgStatus.Maximum = grdSOHBefore.Rows.Count
 
                 lblStatusInfo.Text = "Writing SOH Start rows."
 
@@ -356,8 +348,7 @@ Partial Public Class ObdeRaMainForm
                 prgStatus.Value1 = 0
 
                 iLoop = 0
-                iAmount = grdSOHAfter.Rows.Count
-                prgStatus.Maximum = iAmount
+                prgStatus.Maximum = grdSOHAfter.Rows.Count
 
                 lblStatusInfo.Text = "Writing SOH Stop rows."
 
@@ -381,8 +372,7 @@ Partial Public Class ObdeRaMainForm
                 prgStatus.Value1 = 0
 
                 iLoop = 0
-                iAmount = grdSaleReturn.Rows.Count
-                prgStatus.Maximum = iAmount
+                prgStatus.Maximum = grdSaleReturn.Rows.Count
 
                 lblStatusInfo.Text = "Writing Sale/Return rows."
 
@@ -406,8 +396,7 @@ Partial Public Class ObdeRaMainForm
                 prgStatus.Value1 = 0
 
                 iLoop = 0
-                iAmount = grdFinal.Rows.Count
-                prgStatus.Maximum = iAmount
+                prgStatus.Maximum = grdFinal.Rows.Count
 
                 lblStatusInfo.Text = "Writing Final rows."
 
@@ -498,9 +487,9 @@ Partial Public Class ObdeRaMainForm
         lblStatusInfo.Text = "Loading state."
 
         ' GetData loads the whole SAVESTATE table before searching it.
-        Dim _SaveStateTable As DataTable = SAVESTATETableAdapter.GetData
+        Dim dtSaveState As DataTable = SAVESTATETableAdapter.GetData
 
-        For Each StateRow As DataRow In _SaveStateTable.Rows
+        For Each StateRow As DataRow In dtSaveState.Rows
 
             If StateRow.Item("SS_STCODE").ToString = strSTCode Then
 
@@ -515,7 +504,7 @@ Partial Public Class ObdeRaMainForm
 
                 ' The table is disposed here because Exit Sub skips the Dispose call after the
                 ' loop.
-                _SaveStateTable.Dispose()
+                dtSaveState.Dispose()
                 Exit Sub
 
             End If
@@ -525,7 +514,7 @@ Partial Public Class ObdeRaMainForm
         ' This is reached only when no row matched strSTCode, including when the table is empty.
         RadMessageBox.Show("No saved state found.", "Error", MessageBoxButtons.OK, RadMessageIcon.Error, MessageBoxDefaultButton.Button1)
 
-        _SaveStateTable.Dispose()
+        dtSaveState.Dispose()
         lblStatusInfo.Text = "Ready."
 
     End Sub
@@ -535,15 +524,15 @@ Partial Public Class ObdeRaMainForm
     ''' </summary>
     Private Sub mnuDatabaseLocation_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuDatabaseLocation.Click
 
-        Dim csObdeRa As String = My.Settings.CSObdeRa
+        Dim strConn As String = My.Settings.CSObdeRa
         ' For "initial catalog=X;user id=Y", "catalog=" is found at 8, so the start is 8 + 8 = 16.
         ' ";user" is found at 17, so the length is 1 and the result is "X". Both searches are
         ' case-sensitive. If "catalog=" is missing, IndexOf returns -1 and the start becomes 7.
-        Dim iStartIndex As Integer = (csObdeRa.IndexOf("catalog=") + "catalog=".Length)
+        Dim iStartIndex As Integer = (strConn.IndexOf("catalog=") + "catalog=".Length)
         ' If ";user" is missing or comes before the catalog value, the length is negative and
         ' Substring throws ArgumentOutOfRangeException.
-        Dim iLength As Integer = csObdeRa.IndexOf(";user") - iStartIndex
-        Dim strDBLocation As String = csObdeRa.Substring(iStartIndex, iLength)
+        Dim iLength As Integer = strConn.IndexOf(";user") - iStartIndex
+        Dim strDBLocation As String = strConn.Substring(iStartIndex, iLength)
         ' vbCrLf puts the location on its own line.
         RadMessageBox.Show("ObdeRa database is located in: " + vbCrLf + strDBLocation, "Information", MessageBoxButtons.OK, RadMessageIcon.Info, MessageBoxDefaultButton.Button1)
 

@@ -5,8 +5,7 @@ Partial Public Class ObdeRaMainForm
     Inherits Telerik.WinControls.UI.ShapedForm
 
     Private Sub btnStop_Click(sender As Object, e As EventArgs) Handles btnStop.Click
-        Dim strConnection As String = My.Settings.CSObdeRa
-        Dim conn As New FirebirdSql.Data.FirebirdClient.FbConnection(strConnection)
+        Dim conn As New FirebirdSql.Data.FirebirdClient.FbConnection(My.Settings.CSObdeRa)
         Dim command As New FirebirdSql.Data.FirebirdClient.FbCommand
 
         conn.Open()
@@ -242,12 +241,10 @@ Partial Public Class ObdeRaMainForm
         If cbxShopName.Items.Count <= 1 Then
             Dim dtTable As DataTable
             dtTable = SHOPDETAILSTableAdapter.GetData
-            Dim name As String
             For Each dr As DataRow In dtTable.Rows
                 ' Only shops whose SD_ACTIVE text is "1" are offered.
                 If CStr(dr("SD_ACTIVE")) = "1" Then
-                    name = CStr(dr("SD_NAME"))
-                    cbxShopName.Items.Add(name)
+                    cbxShopName.Items.Add(CStr(dr("SD_NAME")))
                 End If
             Next
             dtTable.Dispose()

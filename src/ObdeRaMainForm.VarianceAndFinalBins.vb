@@ -6,8 +6,6 @@ Imports System.Data
 Imports Telerik.WinControls.Themes
 Imports Telerik.WinControls.UI
 Imports Telerik.WinControls.Data
-Imports Telerik.WinControls.UI.RadPageView
-Imports Telerik.WinControls.UI.RadPopupControlBase
 Imports System.Globalization
 Imports System.Windows.Forms
 Imports FirebirdSql.Data.FirebirdClient
