@@ -222,7 +222,6 @@ Partial Public Class ObdeRaMainForm
             Dim connection As New FbConnection(csObdera)
             Dim cmd As New FbCommand()
             Dim cmd2 As New FbCommand()
-            Dim intLoop As Integer = 0
             Dim dt As DataTable
             Dim dr As DataRow
 
@@ -233,8 +232,7 @@ Partial Public Class ObdeRaMainForm
             intProgress = 0
 
             ' The progress maximum matches the number of final rows walked below.
-            intLoop = grdFinal.Rows.Count
-            prgStatus.Maximum = intLoop
+            prgStatus.Maximum = grdFinal.Rows.Count
 
             lblStatusInfo.Text = "Checking missing bins."
             Application.DoEvents()
@@ -392,8 +390,7 @@ Partial Public Class ObdeRaMainForm
             prgStatus.Value1 = 0
             intProgress = 0
 
-            Dim intCounter As Integer = grdFinal.Rows.Count
-            prgStatus.Maximum = intCounter
+            prgStatus.Maximum = grdFinal.Rows.Count
 
             lblStatusInfo.Text = "Writing export file."
             Application.DoEvents()
@@ -419,8 +416,7 @@ Partial Public Class ObdeRaMainForm
             prgStatus.Value1 = 0
             intProgress = 0
 
-            Dim intCounter As Integer = grdFinal.Rows.Count
-            prgStatus.Maximum = intCounter
+            prgStatus.Maximum = grdFinal.Rows.Count
 
             lblStatusInfo.Text = "Writing export file."
             Application.DoEvents()
@@ -498,8 +494,8 @@ Partial Public Class ObdeRaMainForm
         Dim intQty2 As Integer
         Dim strLine3 As String
         Dim intQty3 As Integer
-        Dim intTotQty As String
-        Dim booIfLine As String = "0"
+        Dim strTotQty As String
+        Dim strIfLine As String = "0"
 
         Try
             rtxtComplistHidden.Text = ""
@@ -526,11 +522,11 @@ Partial Public Class ObdeRaMainForm
                             intQty3 = strSplit2(1)
 
                             If strLine3 = strLine Then
-                                booIfLine = "1"
+                                strIfLine = "1"
                             End If
                         Next ln2
 
-                        If booIfLine = "1" Then
+                        If strIfLine = "1" Then
                             For Each ln3 In rtxtComplistHidden.Lines
 
                                 Dim strSplit3() As String = ln3.Split(","c)
@@ -539,18 +535,18 @@ Partial Public Class ObdeRaMainForm
                                 intQty2 = strSplit3(1)
 
                                 If strLine2 = strLine Then
-                                    intTotQty = intQty2 + intQty
+                                    strTotQty = intQty2 + intQty
                                     ' The existing line for that product is rewritten in place
                                     ' with the running total; only that whole line, not text in
                                     ' other lines that merely contains it.
                                     Dim sumLines() As String = rtxtComplistHidden.Lines
-                                    sumLines(Array.IndexOf(sumLines, ln3)) = strLine2 & "," & intTotQty
+                                    sumLines(Array.IndexOf(sumLines, ln3)) = strLine2 & "," & strTotQty
                                     rtxtComplistHidden.Lines = sumLines
                                 End If
                             Next ln3
                             ' The flag is cleared after each merged line so the next line starts
                             ' as not found.
-                            booIfLine = "0"
+                            strIfLine = "0"
                         Else
                             rtxtComplistHidden.AppendText(Environment.NewLine + ln)
                         End If
@@ -567,8 +563,8 @@ Partial Public Class ObdeRaMainForm
             intQty = 0
             strLine3 = ""
             intQty3 = 0
-            intTotQty = ""
-            booIfLine = "0"
+            strTotQty = ""
+            strIfLine = "0"
         End Try
 
         ' SaveFile replaces the raw export with the summed list, after the raw file is deleted. If

@@ -18,7 +18,7 @@ Partial Public Class ObdeRaMainForm
         Dim SOH_BEFOREdt As DataTable
         Dim ZONESdt As DataTable
         Dim BINSdt As DataTable
-        Dim strBinCode, strDupFirst, strRowState As String
+        Dim strBinCode, strSOHCode, strListBin As String
         Dim iCount, iQty, index, intAlienCount, itemQty, intBinQty, intOverCount, intUnderCount As Integer
         Dim blnFound As Boolean
 
@@ -79,11 +79,11 @@ Partial Public Class ObdeRaMainForm
                         ' gets validated.
                         Select Case cbxShopGroup.Text
                             Case "ART"
-                                strDupFirst = SOH_BEFOREdr("PM_PRODUCTCODE")
+                                strSOHCode = SOH_BEFOREdr("PM_PRODUCTCODE")
                             Case "DMF"
-                                strDupFirst = SOH_BEFOREdr("PA_ALIASCODE")
+                                strSOHCode = SOH_BEFOREdr("PA_ALIASCODE")
                             Case "Cre@tivity"
-                                strDupFirst = SOH_BEFOREdr("PA_ALIASCODE")
+                                strSOHCode = SOH_BEFOREdr("PA_ALIASCODE")
                             Case Else
                                 'alert user of problem
                                 RadMessageBox.Show("Shop group not selected.", "Information", MessageBoxButtons.OK, RadMessageIcon.Info, MessageBoxDefaultButton.Button1)
@@ -106,7 +106,7 @@ Partial Public Class ObdeRaMainForm
                                 Exit Sub
                         End Select
                         'compare SOH_BEFORE(product) with ZONES(alien) table
-                        If Not (grdPreCount.Rows(n).Cells("ZN_PRODUCTCODE").Value.ToString) = Replace(strDupFirst, " ", "") Then
+                        If Not (grdPreCount.Rows(n).Cells("ZN_PRODUCTCODE").Value.ToString) = Replace(strSOHCode, " ", "") Then
 
                         Else
                             ' First match wins: the alien flag is cleared, the row is marked
@@ -274,8 +274,8 @@ Partial Public Class ObdeRaMainForm
                         ' quantity is taken from the last matching row, so all rows of one bin are
                         ' expected to carry the same ZN_BINQTY. For example, rows of 3 and 4 with
                         ' a bin quantity of 8 give 7 against 8, and the bin is marked under.
-                        itemQty = itemQty + CType((grdPreCount.Rows(n).Cells("ZN_PRODUCTQTY").Value), Integer)
-                        intBinQty = CType((grdPreCount.Rows(n).Cells("ZN_BINQTY").Value), Integer)
+                        itemQty = itemQty + CType(grdPreCount.Rows(n).Cells("ZN_PRODUCTQTY").Value, Integer)
+                        intBinQty = CType(grdPreCount.Rows(n).Cells("ZN_BINQTY").Value, Integer)
                         'compare itemQty with intBinQty and set ZN_QTYSTATE to appropriate state
                     End If
                 Next
@@ -344,8 +344,8 @@ Partial Public Class ObdeRaMainForm
                     intOverCount = intOverCount + 1
                     'check combo bin delete for bin code
                     For Each c In cbxBinDel.Items
-                        strRowState = c.Text
-                        If strRowState = CStr(ZONESdr("ZN_BINCODE")) Then
+                        strListBin = c.Text
+                        If strListBin = CStr(ZONESdr("ZN_BINCODE")) Then
                             blnFound = True
                             Exit For
                         End If
@@ -361,8 +361,8 @@ Partial Public Class ObdeRaMainForm
                     intUnderCount = intUnderCount + 1
                     'check combo bin delete for bin code
                     For Each c In cbxBinDel.Items
-                        strRowState = c.Text
-                        If strRowState = CStr(ZONESdr("ZN_BINCODE")) Then
+                        strListBin = c.Text
+                        If strListBin = CStr(ZONESdr("ZN_BINCODE")) Then
                             blnFound = True
                             Exit For
                         End If
@@ -376,8 +376,8 @@ Partial Public Class ObdeRaMainForm
                 ElseIf CStr(ZONESdr("ZN_QTYSTATE")) = "0" Then
                     'delete any differences
                     For Each c In cbxBinDel.Items
-                        strRowState = c.Text
-                        If strRowState = CStr(ZONESdr("ZN_BINCODE")) Then
+                        strListBin = c.Text
+                        If strListBin = CStr(ZONESdr("ZN_BINCODE")) Then
                             Dim idx As Integer = cbxBinDel.Items.IndexOf(CStr(ZONESdr("ZN_BINCODE")))
                             cbxBinDel.Items.RemoveAt(idx)
                             Exit For
@@ -440,12 +440,12 @@ Partial Public Class ObdeRaMainForm
     Private Sub grdPreCount_GroupSummaryEvaluate(ByVal sender As Object, ByVal e As Telerik.WinControls.UI.GroupSummaryEvaluationEventArgs) Handles grdPreCount.GroupSummaryEvaluate
         ' Only the summary item named ZN_BINCODE is handled here.
         If e.SummaryItem.Name = "ZN_BINCODE" Then
-            Dim strPagecode As String
-            Dim discrepancyQty, intRowCount As Integer
+            Dim strBinQty As String
+            Dim intScannedQty, intRowCount As Integer
 
             intRowCount = e.Group.ItemCount
-            discrepancyQty = 0
-            strPagecode = "nothing"
+            intScannedQty = 0
+            strBinQty = "nothing"
             lblStatusInfo.Text = "Updating status."
             Application.DoEvents()
             For Each row As GridViewRowInfo In e.Group
@@ -459,22 +459,22 @@ Partial Public Class ObdeRaMainForm
                     RadMessageBox.Show("The last edited bin quantity was nothing I changed it to 0", "Information", MessageBoxButtons.OK, RadMessageIcon.Info, MessageBoxDefaultButton.Button1)
                 End If
                 If Not IsNothing(row.Cells("ZN_BINQTY").Value.ToString) Then
-                    ' strPagecode holds the bin quantity as text, taken from the last row of the
+                    ' strBinQty holds the bin quantity as text, taken from the last row of the
                     ' group.
-                    strPagecode = row.Cells("ZN_BINQTY").Value.ToString
+                    strBinQty = row.Cells("ZN_BINQTY").Value.ToString
                 Else
                     RadMessageBox.Show("Bin quantity is nothing", "Information", MessageBoxButtons.OK, RadMessageIcon.Info, MessageBoxDefaultButton.Button1)
                 End If
-                discrepancyQty = discrepancyQty + CType(row.Cells("ZN_PRODUCTQTY").Value, Integer)
+                intScannedQty = intScannedQty + CType(row.Cells("ZN_PRODUCTQTY").Value, Integer)
             Next
 
             ' With a bin quantity of 5 and rows of 2 and 4, the total of 6 is over and the cells
             ' get StyleCellPos. A total of 4 would be under and get StyleCellNeg.
-            If CType(strPagecode, Double) < discrepancyQty Then
+            If CType(strBinQty, Double) < intScannedQty Then
                 For Each row As GridViewRowInfo In e.Group
                     StyleCellPos(row.Cells("ZN_PRODUCTQTY"))
                 Next
-            ElseIf CType(strPagecode, Double) > discrepancyQty Then
+            ElseIf CType(strBinQty, Double) > intScannedQty Then
                 For Each row As GridViewRowInfo In e.Group
                     StyleCellNeg(row.Cells("ZN_PRODUCTQTY"))
                 Next
@@ -486,9 +486,9 @@ Partial Public Class ObdeRaMainForm
             ' The caption only switches between "rows" and "row". Two rows of bin B12 read "B12 :
             ' 5 - 6 items where scanned in 2 rows."
             If intRowCount > 1 Then
-                e.FormatString = String.Format("{0} : {1} - {2} items where scanned in {3} rows.", e.Value, strPagecode, discrepancyQty, intRowCount)
+                e.FormatString = String.Format("{0} : {1} - {2} items where scanned in {3} rows.", e.Value, strBinQty, intScannedQty, intRowCount)
             Else
-                e.FormatString = String.Format("{0} : {1} - {2} items where scanned in {3} row.", e.Value, strPagecode, discrepancyQty, intRowCount)
+                e.FormatString = String.Format("{0} : {1} - {2} items where scanned in {3} row.", e.Value, strBinQty, intScannedQty, intRowCount)
             End If
             lblStatusInfo.Text = "Ready."
         End If

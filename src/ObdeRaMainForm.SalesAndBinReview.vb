@@ -103,15 +103,15 @@ Partial Public Class ObdeRaMainForm
         ' when the grid shows rows, and Finally closes the connection even if the delete fails.
         If grdSaleReturn.Rows.Count <> 0 Then
             ' Delete table sales before continuing
-            Dim t1 As New FirebirdSql.Data.FirebirdClient.FbConnection(csObdera)
-            t1.Open()
+            Dim cnDelete As New FirebirdSql.Data.FirebirdClient.FbConnection(csObdera)
+            cnDelete.Open()
             Try
                 Dim cmd As New FirebirdSql.Data.FirebirdClient.FbCommand()
-                cmd.Connection = t1
+                cmd.Connection = cnDelete
                 cmd.CommandText = "delete from SALES"
                 cmd.ExecuteNonQuery()
             Finally
-                t1.Close()
+                cnDelete.Close()
             End Try
         End If
 
@@ -123,17 +123,15 @@ Partial Public Class ObdeRaMainForm
 
         Dim cn As New FirebirdSql.Data.FirebirdClient.FbConnection(csObdera)
         Dim cmdInsert As New FirebirdSql.Data.FirebirdClient.FbCommand()
-        Dim i1 As Integer = 0
-        Dim i2 As Integer = 0
+        Dim intProgress As Integer = 0
 
         lblStatusInfo.Text = "Checking for sales/returns."
         Application.DoEvents()
         prgStatus.Value1 = 0
 
-        i1 = 0
+        intProgress = 0
         ' The progress bar counts before-rows, one step per outer pass.
-        i2 = grdSOHBefore.Rows.Count
-        prgStatus.Maximum = i2
+        prgStatus.Maximum = grdSOHBefore.Rows.Count
 
         cn.Open()
 
@@ -172,8 +170,8 @@ Partial Public Class ObdeRaMainForm
                     End If
                 End If
             Next
-            i1 = i1 + 1
-            prgStatus.Value1 = i1
+            intProgress = intProgress + 1
+            prgStatus.Value1 = intProgress
             Application.DoEvents()
         Next
 
@@ -232,8 +230,7 @@ Partial Public Class ObdeRaMainForm
 
         End If
 
-        Dim i1 As Integer = 0
-        Dim i2 As Integer = 0
+        Dim intProgress As Integer = 0
         Dim strSaleItem As String = "nothing"
         Dim intSaleQty As Integer = 0
         Dim strStatus As String = "nothing"
@@ -244,9 +241,8 @@ Partial Public Class ObdeRaMainForm
         Application.DoEvents()
         prgStatus.Value1 = 0
 
-        i1 = 0
-        i2 = grdSaleReturn.Rows.Count
-        prgStatus.Maximum = i2
+        intProgress = 0
+        prgStatus.Maximum = grdSaleReturn.Rows.Count
 
         ' Search for Sales/Return in grdSaleReturn and incorporate in Final
         For j As Integer = 0 To grdSaleReturn.RowCount - 1
@@ -276,8 +272,8 @@ Partial Public Class ObdeRaMainForm
                     End If
                 End If
             Next
-            i1 = i1 + 1
-            prgStatus.Value1 = i1
+            intProgress = intProgress + 1
+            prgStatus.Value1 = intProgress
             Application.DoEvents()
         Next
 

@@ -18,13 +18,13 @@ Partial Public Class ObdeRaMainForm
     ''' Builds the variance in three stages: stock on hand rows go into VARIANCE, counted quantities
     ''' from FINAL are added onto them, and then the grid works out totals and grouping. The button
     ''' stays disabled while Application.DoEvents runs, so a second click can't start a run on top
-    ''' of this one. Each exit path shown turns it back on.
+    ''' of this one. Each exit path turns it back on.
     ''' </summary>
     Private Sub btnVarLoad_Click(sender As Object, e As EventArgs) Handles btnVarLoad.Click
         Dim objcon As New FbConnection(csObdera)
         Dim objCmd As New FbCommand
-        Dim ountCount As Integer = 0
-        Dim current As Integer
+        Dim intCountDown As Integer = 0
+        Dim intRow As Integer
         ' Only the two literal table names are ever assigned here, because the value is joined
         ' straight into the INSERT text. Trading mode switches it to SOH_AFTER.
         Dim strSOHTable As String = "SOH_BEFORE"
@@ -101,7 +101,7 @@ Partial Public Class ObdeRaMainForm
             prgStatus.Maximum = grdFinal.RowCount
             ' Starting one above the row count makes the first decrement show the full count. It
             ' then counts down to 1 on the last row, so 3 rows show 3, 2, 1.
-            ountCount = grdFinal.RowCount + 1
+            intCountDown = grdFinal.RowCount + 1
             prgStatus.Value1 = 0
             intProgressCounter = 0
 
@@ -130,8 +130,8 @@ Partial Public Class ObdeRaMainForm
                 objCmd.Parameters.AddWithValue("@qty", varqty)
                 objCmd.Parameters.AddWithValue("@product", varproduct)
                 objCmd.ExecuteNonQuery()
-                ountCount = ountCount - 1
-                lblStatusInfo.Text = ountCount & " Retrieving stocktake data."
+                intCountDown = intCountDown - 1
+                lblStatusInfo.Text = intCountDown & " Retrieving stocktake data."
                 intProgressCounter = intProgressCounter + 1
 
                 ' The loop runs over rows fetched from the database, not over the grid. This keeps
@@ -149,7 +149,7 @@ Partial Public Class ObdeRaMainForm
             objcon.Close()
             intProgressCounter = 0
             prgStatus.Value1 = 0
-            ountCount = 0
+            intCountDown = 0
             varfinal.Dispose()
             ' Refilled so the grid picks up the counted quantities just written.
             Me.VARIANCETableAdapter.Fill(Me.DSObdeRa.VARIANCE)
@@ -176,7 +176,7 @@ Partial Public Class ObdeRaMainForm
                 lblStatusInfo.Text = "Retrieving stocktake data."
                 Application.DoEvents()
                 prgStatus.Maximum = grdFinal.RowCount
-                ountCount = grdFinal.RowCount + 1
+                intCountDown = grdFinal.RowCount + 1
                 prgStatus.Value1 = 0
                 intProgressCounter = 0
 
@@ -196,8 +196,8 @@ Partial Public Class ObdeRaMainForm
                     objCmd.Parameters.AddWithValue("@qty", varqty)
                     objCmd.Parameters.AddWithValue("@product", varproduct)
                     objCmd.ExecuteNonQuery()
-                    ountCount = ountCount - 1
-                    lblStatusInfo.Text = ountCount & " Retrieving stocktake data."
+                    intCountDown = intCountDown - 1
+                    lblStatusInfo.Text = intCountDown & " Retrieving stocktake data."
                     intProgressCounter = intProgressCounter + 1
 
                     If intProgressCounter > grdFinal.RowCount Then
@@ -213,7 +213,7 @@ Partial Public Class ObdeRaMainForm
                 objcon.Close()
                 intProgressCounter = 0
                 prgStatus.Value1 = 0
-                ountCount = 0
+                intCountDown = 0
                 varfinal.Dispose()
                 Me.VARIANCETableAdapter.Fill(Me.DSObdeRa.VARIANCE)
 
@@ -235,20 +235,20 @@ Partial Public Class ObdeRaMainForm
             Me.grdVariance.Columns("VR_QTYVAR").Expression = "VR_FN_QTYONHAND - VR_PL_QTYONHAND"
             Me.grdVariance.Columns("VR_COSTVAR").Expression = "VR_PM_CURRENTCOSTPRICE * VR_QTYVAR"
             prgStatus.Maximum = grdVariance.RowCount
-            ountCount = grdVariance.RowCount + 1
+            intCountDown = grdVariance.RowCount + 1
             prgStatus.Value1 = 0
             intProgressCounter = 0
-            Dim current2 As Integer
-            Dim current3 As Integer
+            Dim intQtyVarTot As Integer
+            Dim intCostVarTot As Integer
 
-            For current = 0 To grdVariance.RowCount - 1
-                current2 = current2 + CInt(grdVariance.Rows(current).Cells("VR_QTYVAR").Value)
+            For intRow = 0 To grdVariance.RowCount - 1
+                intQtyVarTot = intQtyVarTot + CInt(grdVariance.Rows(intRow).Cells("VR_QTYVAR").Value)
                 ' CInt rounds each row's cost variance to a whole number before adding, rounding
                 ' to even at .5, so -76.50 becomes -76. This total can therefore differ from the
                 ' grid's summary sum, which keeps the decimals.
-                current3 = current3 + CInt(grdVariance.Rows(current).Cells("VR_COSTVAR").Value)
-                ountCount = ountCount - 1
-                lblStatusInfo.Text = ountCount & " Calculating variance."
+                intCostVarTot = intCostVarTot + CInt(grdVariance.Rows(intRow).Cells("VR_COSTVAR").Value)
+                intCountDown = intCountDown - 1
+                lblStatusInfo.Text = intCountDown & " Calculating variance."
                 intProgressCounter = intProgressCounter + 1
 
                 If intProgressCounter > grdVariance.RowCount Then
@@ -263,9 +263,9 @@ Partial Public Class ObdeRaMainForm
             Next
             intProgressCounter = 0
             prgStatus.Value1 = 0
-            ountCount = 0
-            txtUnitTot.Text = current2
-            txtCostTot.Text = Format(current3, "R ###,###.##")
+            intCountDown = 0
+            txtUnitTot.Text = intQtyVarTot
+            txtCostTot.Text = Format(intCostVarTot, "R ###,###.##")
             ' Validate and EndEdit push pending grid edits into DSObdeRa before Update writes the
             ' VARIANCE changes to the database.
             Validate()
@@ -366,7 +366,7 @@ Partial Public Class ObdeRaMainForm
     ''' </summary>
     Private Sub grdVariance_GroupSummaryEvaluate(ByVal sender As Object, ByVal e As GroupSummaryEvaluationEventArgs) Handles grdVariance.GroupSummaryEvaluate
         If e.SummaryItem.Name = "VR_GROUP" Then
-            Dim count As Integer = (CType(e.Group, Group(Of GridViewRowInfo))).ItemCount
+            Dim count As Integer = e.Group.ItemCount
             e.FormatString = String.Format("{0}: Item Count:{1}", e.Value, count)
             lblStatusInfo.Text = "Ready."
         End If
@@ -395,18 +395,17 @@ Partial Public Class ObdeRaMainForm
     ''' The caption holds the state: "Expand" means the next click expands every group.
     ''' </summary>
     Private Sub btnExpand_Click(sender As Object, e As EventArgs) Handles btnExpand.Click
-        Dim current As Integer
-        Dim current2 As Integer
+        Dim intGroup As Integer
 
         If btnExpand.Text = "Expand" Then
             btnExpand.Text = "Collapse"
-            For current = 0 To grdVariance.Groups.Count - 1
-                grdVariance.Groups(current).Expand()
+            For intGroup = 0 To grdVariance.Groups.Count - 1
+                grdVariance.Groups(intGroup).Expand()
             Next
         Else
             btnExpand.Text = "Expand"
-            For current2 = 0 To grdVariance.Groups.Count - 1
-                grdVariance.Groups(current2).Collapse()
+            For intGroup = 0 To grdVariance.Groups.Count - 1
+                grdVariance.Groups(intGroup).Collapse()
             Next
         End If
     End Sub
@@ -416,8 +415,8 @@ Partial Public Class ObdeRaMainForm
     ''' dropdown.
     ''' </summary>
     Private Sub btnDeleteFin_Click(sender As Object, e As EventArgs) Handles btnDeleteFin.Click
-        Dim current As Integer
-        Dim current3 As String
+        Dim intItem As Integer
+        Dim strBinDel As String
 
         If Not (Me.cbxBinDelFin.Text = "") Then
             If RadMessageBox.Show("Are you sure you want to delete " & Me.cbxBinDelFin.Text & " ?", "Question", MessageBoxButtons.YesNo, RadMessageIcon.Question, MessageBoxDefaultButton.Button1) = DialogResult.Yes Then
@@ -445,14 +444,14 @@ Partial Public Class ObdeRaMainForm
 
                 ' The bin text is kept before the list changes, because removing the selected item
                 ' can change Text.
-                current3 = Me.cbxBinDelFin.Text
+                strBinDel = Me.cbxBinDelFin.Text
 
                 ' Going backwards means RemoveAt never shifts an index that has not been visited
                 ' yet. The refresh adds one entry per FINAL row, so a bin can appear more than
                 ' once.
-                For current = CInt(Me.cbxBinDelFin.Items.Count - 1) To 0 Step -1
-                    If Me.cbxBinDelFin.Items(current).Text = current3 Then
-                        Me.cbxBinDelFin.Items.RemoveAt(current)
+                For intItem = Me.cbxBinDelFin.Items.Count - 1 To 0 Step -1
+                    If Me.cbxBinDelFin.Items(intItem).Text = strBinDel Then
+                        Me.cbxBinDelFin.Items.RemoveAt(intItem)
                     End If
                 Next
 
@@ -468,11 +467,11 @@ Partial Public Class ObdeRaMainForm
     End Sub
 
     Private Sub btnRefreshFin_Click(sender As Object, e As EventArgs) Handles btnRefreshFin.Click
-        Dim current As Integer
+        Dim intItem As Integer
 
         ' Cleared backwards for the same reason as in the delete.
-        For current = CInt(Me.cbxBinDelFin.Items.Count - 1) To 0 Step -1
-            Me.cbxBinDelFin.Items.RemoveAt(current)
+        For intItem = Me.cbxBinDelFin.Items.Count - 1 To 0 Step -1
+            Me.cbxBinDelFin.Items.RemoveAt(intItem)
 
         Next
 
