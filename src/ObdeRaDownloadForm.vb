@@ -180,7 +180,7 @@ Public Class ObdeRaDownloadForm
     Private Sub ObdeRaDownloadForm_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' Moves the main form right by half this form's width when this form closes.
         ObdeRaMainForm.Location = New System.Drawing.Point(ObdeRaMainForm.Location.X + (Me.Width / 2), ObdeRaMainForm.Location.Y)
-        CType(ObdeRaMainForm.btnStatusDownload, Telerik.WinControls.UI.RadButtonItem).Image = My.Resources.arrow_Next_16xLG
+        ObdeRaMainForm.btnStatusDownload.Image = My.Resources.arrow_Next_16xLG
     End Sub
 
     Private Sub rtxtDownload_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -198,7 +198,7 @@ Public Class ObdeRaDownloadForm
         Dim intLineCount As Integer = 0
         Dim boolSetBin As Boolean = False
         Dim boolChkBin As Boolean = False
-        Dim parts_GAS As String
+        Dim strBinNumber As String
         Dim strComma As String = ","
         Dim ZoneComm As New FbCommand
         Dim newPos As Integer = 0
@@ -228,8 +228,7 @@ Public Class ObdeRaDownloadForm
             ObdeRaMainForm.dockMain.AddDocument(ObdeRaMainForm.docPreCount)
         End If
         ObdeRaMainForm.docPreCount.Select()
-        Dim connstr As String = My.Settings.CSObdeRa
-        Dim FinalConn As New FbConnection(connstr)
+        Dim FinalConn As New FbConnection(My.Settings.CSObdeRa)
         FinalConn.Open()
 
         If Not rtxtDownload.Text = "" Then
@@ -256,7 +255,7 @@ Public Class ObdeRaDownloadForm
                 ' An empty line has no comma and is rejected here, which is what keeps line(0)
                 ' below from failing on an empty string.
                 If Not line.Contains(strComma) Or line = "" Then
-                    strTargetR = line.ToString()
+                    strTargetR = line
                     rtxtPosR = Me.rtxtDownload
                     FindRText(1)
 
@@ -271,7 +270,7 @@ Public Class ObdeRaDownloadForm
                 ' Comma, hyphen, full stop and slash are not in this set, so the field separator
                 ' and codes containing "UE-" still pass.
                 If Regex.IsMatch(line, "[`~!@#\$%\^&\*\(\)_\+=\{\}\[\]\\\|:;""'<>\?]") Then
-                    strTargetR = line.ToString()
+                    strTargetR = line
                     rtxtPosR = Me.rtxtDownload
                     FindRText(1)
 
@@ -286,7 +285,7 @@ Public Class ObdeRaDownloadForm
                 ' Any line starting with "B" that is not a BIN header is rejected, including a
                 ' product code that starts with "B".
                 If line(0) = "B" And Not line.Contains("BIN") Then
-                    strTargetR = line.ToString()
+                    strTargetR = line
                     rtxtPosR = Me.rtxtDownload
                     FindRText(1)
 
@@ -309,7 +308,7 @@ Public Class ObdeRaDownloadForm
                     ' True, so it is rejected here. This also keeps the Substring(0, 1) below from
                     ' failing on an empty code.
                     If strQty.Contains(strBin) Then
-                        strTargetR = line.ToString()
+                        strTargetR = line
                         rtxtPosR = Me.rtxtDownload
                         FindRText(1)
 
@@ -327,13 +326,13 @@ Public Class ObdeRaDownloadForm
                     ' characters or fewer starting with "1" (ART), "0" (Cre@tivity) or "D" (DMF)
                     ' is taken as a bin number scanned without its BIN prefix, and the line is
                     ' rejected.
-                    Dim strCode1 As Char = strBin.Substring(0, 1)
+                    Dim chrCode1 As Char = strBin.Substring(0, 1)
 
                     ' Bin checking must be done before anything else.
                     If ObdeRaMainForm.cbxShopGroup.Text = "ART" Then
                         ' Checking bins for ART.
-                        If strBin.Length <= 6 And strCode1 = "1" And Not strBin.Contains("BIN") Then
-                            strTargetR = line.ToString()
+                        If strBin.Length <= 6 And chrCode1 = "1" And Not strBin.Contains("BIN") Then
+                            strTargetR = line
                             rtxtPosR = Me.rtxtDownload
                             FindRText(1)
 
@@ -363,8 +362,8 @@ Public Class ObdeRaDownloadForm
                         End If
                     ElseIf ObdeRaMainForm.cbxShopGroup.Text = "Cre@tivity" Then
                         ' Checking bins for Cre@tivity.
-                        If strBin.Length <= 6 And strCode1 = "0" And Not strBin.Contains("BIN") Then
-                            strTargetR = line.ToString()
+                        If strBin.Length <= 6 And chrCode1 = "0" And Not strBin.Contains("BIN") Then
+                            strTargetR = line
                             rtxtPosR = Me.rtxtDownload
                             FindRText(1)
 
@@ -378,8 +377,8 @@ Public Class ObdeRaDownloadForm
                         ' There are to be no price checking for Cre@tivity here.
                     ElseIf ObdeRaMainForm.cbxShopGroup.Text = "DMF" Then
                         ' Checking bins for DMF.
-                        If strBin.Length <= 6 And strCode1 = "D" And Not strBin.Contains("BIN") Then
-                            strTargetR = line.ToString()
+                        If strBin.Length <= 6 And chrCode1 = "D" And Not strBin.Contains("BIN") Then
+                            strTargetR = line
                             rtxtPosR = Me.rtxtDownload
                             FindRText(1)
 
@@ -415,7 +414,7 @@ Public Class ObdeRaDownloadForm
                     ' "BIN000123" passes, while a doubled scan such as "BIN0000BIN0000" gives
                     ' eight digits and is rejected as too long.
                     If sb.ToString().Length >= 7 Then
-                        strTargetR = line.ToString()
+                        strTargetR = line
                         rtxtPosR = Me.rtxtDownload
                         FindRText(1)
 
@@ -426,7 +425,7 @@ Public Class ObdeRaDownloadForm
                         Me.rtxtDownload.Focus()
                         Exit Sub
                     ElseIf sb.ToString().Length < 6 Then
-                        strTargetR = line.ToString()
+                        strTargetR = line
                         rtxtPosR = Me.rtxtDownload
                         FindRText(1)
 
@@ -439,7 +438,7 @@ Public Class ObdeRaDownloadForm
                     End If
 
                     Dim ConnectB As New FbConnection
-                    Dim GetCmd As New FbCommand
+                    Dim UpdateCmd As New FbCommand
 
                     Dim binDT As DataTable
 
@@ -464,11 +463,11 @@ Public Class ObdeRaDownloadForm
                     For Each binRow As DataRow In binDT.Rows
                         If binRow("BN_BINCODE").ToString() = strBinComp Then
                             If binRow("BN_DONE").ToString = "0" Then
-                                GetCmd.Connection = ConnectB
-                                GetCmd.CommandText = "update BINS set BN_DONE='" + "1" + "' where BN_BINCODE=@BINCODE"
-                                GetCmd.Parameters.Clear()
-                                GetCmd.Parameters.AddWithValue("@BINCODE", strBinComp)
-                                GetCmd.ExecuteNonQuery()
+                                UpdateCmd.Connection = ConnectB
+                                UpdateCmd.CommandText = "update BINS set BN_DONE='" + "1" + "' where BN_BINCODE=@BINCODE"
+                                UpdateCmd.Parameters.Clear()
+                                UpdateCmd.Parameters.AddWithValue("@BINCODE", strBinComp)
+                                UpdateCmd.ExecuteNonQuery()
                             Else
                                 ' Every occurrence of the repeated bin code is coloured red.
                                 ' newPos moves one past each match until it passes the start of
@@ -496,9 +495,9 @@ Public Class ObdeRaDownloadForm
                 End If
 
                 ' Checking for bins existing check.
-                Dim binDT_GAS As DataTable
-                binDT_GAS = ObdeRaMainForm.BINSTableAdapter.GetData()
-                For Each binRow1 As DataRow In binDT_GAS.Rows
+                Dim binCheckDT As DataTable
+                binCheckDT = ObdeRaMainForm.BINSTableAdapter.GetData()
+                For Each binRow1 As DataRow In binCheckDT.Rows
                     ' For a product line, strBinComp still holds the last BIN line's code, so the
                     ' line is checked against that bin and takes its zone code.
                     If CStr(binRow1("BN_BINCODE")) = strBinComp Then
@@ -517,10 +516,10 @@ Public Class ObdeRaDownloadForm
                         Next
                         ' Leading zeros are dropped before comparing with the total bins in
                         ' txtBinQty, so "BIN000123" gives 123.
-                        parts_GAS = CStr(sb1.ToString().TrimStart("0"c))
+                        strBinNumber = sb1.ToString().TrimStart("0"c)
 
-                        If CInt(parts_GAS) > CInt(ObdeRaMainForm.txtBinQty.Text) Then
-                            strTargetR = line.ToString()
+                        If CInt(strBinNumber) > CInt(ObdeRaMainForm.txtBinQty.Text) Then
+                            strTargetR = line
                             rtxtPosR = Me.rtxtDownload
                             FindRText(1)
 
@@ -534,12 +533,12 @@ Public Class ObdeRaDownloadForm
 
                     End If
                 Next
-                binDT_GAS.Dispose()
+                binCheckDT.Dispose()
 
                 ' This is the final check for bin existence. If there is no match, then this code will be used as the
                 ' bin does not exist.
                 If boolChkBin = False Then
-                    strTargetR = line.ToString()
+                    strTargetR = line
                     rtxtPosR = Me.rtxtDownload
                     FindRText(1)
 
@@ -581,7 +580,7 @@ Public Class ObdeRaDownloadForm
                             ZoneComm.ExecuteNonQuery()
                         End If
                     Else
-                        strTargetR = line.ToString()
+                        strTargetR = line
                         rtxtPosR = Me.rtxtDownload
                         FindRText(1)
 

@@ -107,7 +107,7 @@ Partial Public Class ObdeRaMainForm
                                         lblStatusInfo.Text = "Shop database transfer completed."
                                         Application.DoEvents()
                                     Else
-                                        Call RadMessageBox.Show("Integrity database not found on server.", "Error", MessageBoxButtons.OK, Telerik.WinControls.RadMessageIcon.Error, MessageBoxDefaultButton.Button1)
+                                        RadMessageBox.Show("Integrity database not found on server.", "Error", MessageBoxButtons.OK, Telerik.WinControls.RadMessageIcon.Error, MessageBoxDefaultButton.Button1)
                                         Exit Sub
                                     End If
                                 Else
@@ -145,7 +145,7 @@ Partial Public Class ObdeRaMainForm
                                         lblStatusInfo.Text = "Shop database transfer completed."
                                         Application.DoEvents()
                                     Else
-                                        Call RadMessageBox.Show("Integrity database not found on server.", "Error", MessageBoxButtons.OK, Telerik.WinControls.RadMessageIcon.Error, MessageBoxDefaultButton.Button1)
+                                        RadMessageBox.Show("Integrity database not found on server.", "Error", MessageBoxButtons.OK, Telerik.WinControls.RadMessageIcon.Error, MessageBoxDefaultButton.Button1)
                                         Exit Sub
                                     End If
                                 Else
@@ -186,16 +186,16 @@ Partial Public Class ObdeRaMainForm
                 ' grid has rows, on end uploads too. It then refills the dataset table from that
                 ' emptied table.
                 If Me.grdSOHBefore.Rows.Count <> 0 Then
-                    Dim csClear = New FbConnection
-                    csClear.ConnectionString = My.Settings.CSObdeRa
-                    csClear.Open()
+                    Dim cnClear = New FbConnection
+                    cnClear.ConnectionString = My.Settings.CSObdeRa
+                    cnClear.Open()
                     Try
                         Dim cmdClear = New FbCommand
-                        cmdClear.Connection = csClear
+                        cmdClear.Connection = cnClear
                         cmdClear.CommandText = "delete from SOH_BEFORE"
                         cmdClear.ExecuteNonQuery()
                     Finally
-                        csClear.Close()
+                        cnClear.Close()
                     End Try
 
                     Me.SOH_BEFORETableAdapter.Fill(Me.DSObdeRa.SOH_BEFORE)
@@ -246,7 +246,7 @@ Partial Public Class ObdeRaMainForm
 
                 dr = cmd.ExecuteReader
 
-                Dim mFirstLine As Boolean = True
+                Dim blnFirstLine As Boolean = True
                 Do While dr.Read
 
                     strPmProductCode = dr.GetString(0)
@@ -298,12 +298,12 @@ Partial Public Class ObdeRaMainForm
                         ' the first empty line it meets. A failed write is reported, that product
                         ' is left out of the file, and the loop carries on.
                         Try
-                            If mFirstLine = True Then
+                            If blnFirstLine = True Then
                                 My.Computer.FileSystem.WriteAllText(strRemoteFile, strPmProductCode & "|" & strPmDescription & "|" & strPmCostPrice & "|" & strPxcColour & "|" & strPxsSize & "|" & strAliasCode & "|" & strPlQtyOnHand, True)
-                                mFirstLine = False
+                                blnFirstLine = False
                             Else
                                 My.Computer.FileSystem.WriteAllText(strRemoteFile, Environment.NewLine & strPmProductCode & "|" & strPmDescription & "|" & strPmCostPrice & "|" & strPxcColour & "|" & strPxsSize & "|" & strAliasCode & "|" & strPlQtyOnHand, True)
-                                mFirstLine = False
+                                blnFirstLine = False
                             End If
 
                         Catch ex As Exception
@@ -387,7 +387,7 @@ Partial Public Class ObdeRaMainForm
                 request.Method = WebRequestMethods.Ftp.ListDirectory
 
                 Dim reader As New StreamReader(request.GetResponse().GetResponseStream)
-                Dim versions As String = reader.ReadLine
+                Dim strStockFile As String = reader.ReadLine
 
                 lblStatusInfo.Text = "Downloading stock file."
                 Application.DoEvents()
@@ -399,13 +399,13 @@ Partial Public Class ObdeRaMainForm
                     ' folder whose name merely starts the same, such as "Shop2" beside "Shop",
                     ' from passing.
                     Dim downRoot As String = Path.GetFullPath(downDir).TrimEnd(Path.DirectorySeparatorChar) & Path.DirectorySeparatorChar
-                    Dim downPath As String = Path.GetFullPath(Path.Combine(downDir, versions))
+                    Dim downPath As String = Path.GetFullPath(Path.Combine(downDir, strStockFile))
                     If Not downPath.StartsWith(downRoot, StringComparison.OrdinalIgnoreCase) Then
-                        RadMessageBox.Show("Unable to download file " & versions)
+                        RadMessageBox.Show("Unable to download file " & strStockFile)
                         Exit Sub
                     End If
                     client.Credentials = New NetworkCredential(strFTPUser, strFTPPass)
-                    client.DownloadFile("ftp://files.stockhost.example/stocktake/" & cbxShopName.Text & "/" & versions, downDir & "\" & versions)
+                    client.DownloadFile("ftp://files.stockhost.example/stocktake/" & cbxShopName.Text & "/" & strStockFile, downDir & "\" & strStockFile)
                 Catch ex As Exception
                     RadMessageBox.Show("Unable to download file " & ex.ToString)
                     Exit Sub
@@ -417,7 +417,7 @@ Partial Public Class ObdeRaMainForm
                 ' The server copy is deleted before the file is parsed, so a parse failure leaves
                 ' only the local copy in the download folder.
                 Try
-                    Dim serverFile As String = "ftp://files.stockhost.example/stocktake/" & cbxShopName.Text & "/" & versions
+                    Dim serverFile As String = "ftp://files.stockhost.example/stocktake/" & cbxShopName.Text & "/" & strStockFile
                     Dim requestFtp As FtpWebRequest
                     requestFtp = DirectCast(WebRequest.Create(serverFile), FtpWebRequest)
 
@@ -447,7 +447,7 @@ Partial Public Class ObdeRaMainForm
                 Dim strDbAliasCode As String = "Nothing"
                 Dim strDbPlQtyOnHand As String = "Nothing"
                 Dim strDbPmCostPrice As String = "Nothing"
-                Dim myStreamReader As StreamReader = New StreamReader(downDir & "\" & versions)
+                Dim myStreamReader As StreamReader = New StreamReader(downDir & "\" & strStockFile)
                 Dim strStreamInput As String = ""
                 Dim intLineCounter As Integer = 0
 
@@ -460,11 +460,11 @@ Partial Public Class ObdeRaMainForm
                 Me.docSOH.Select()
 
                 Try
-                    If My.Computer.FileSystem.FileExists(downDir & "\" & versions) = True Then
+                    If My.Computer.FileSystem.FileExists(downDir & "\" & strStockFile) = True Then
 
                         ' Upload names end in "start" or "end", and the word "start" anywhere in
                         ' this path picks the before grid.
-                        If (downDir & "\" & versions).Contains("start") Then
+                        If (downDir & "\" & strStockFile).Contains("start") Then
 
                             strStreamInput = myStreamReader.ReadLine
 
@@ -559,7 +559,7 @@ Partial Public Class ObdeRaMainForm
                         End If
 
                     Else
-                        RadMessageBox.Show("No file found in " & downDir & "\" & versions)
+                        RadMessageBox.Show("No file found in " & downDir & "\" & strStockFile)
                     End If
 
                 Catch ex As Exception
