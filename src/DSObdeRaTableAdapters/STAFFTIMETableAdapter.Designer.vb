@@ -368,8 +368,8 @@ Namespace DSObdeRaTableAdapters
                 Me.Adapter.DeleteCommand.Connection.Open
             End If
             Try 
-                Dim ReturnValue As Integer = Me.Adapter.DeleteCommand.ExecuteNonQuery
-                Return ReturnValue
+                Dim returnValue As Integer = Me.Adapter.DeleteCommand.ExecuteNonQuery
+                Return returnValue
             Finally
                 If (previousConnectionState = Global.System.Data.ConnectionState.Closed) Then
                     Me.Adapter.DeleteCommand.Connection.Close
@@ -403,8 +403,8 @@ Namespace DSObdeRaTableAdapters
                 Me.Adapter.InsertCommand.Connection.Open
             End If
             Try 
-                Dim ReturnValue As Integer = Me.Adapter.InsertCommand.ExecuteNonQuery
-                Return ReturnValue
+                Dim returnValue As Integer = Me.Adapter.InsertCommand.ExecuteNonQuery
+                Return returnValue
             Finally
                 If (previousConnectionState = Global.System.Data.ConnectionState.Closed) Then
                     Me.Adapter.InsertCommand.Connection.Close
@@ -457,8 +457,8 @@ Namespace DSObdeRaTableAdapters
                 Me.Adapter.UpdateCommand.Connection.Open
             End If
             Try 
-                Dim ReturnValue As Integer = Me.Adapter.UpdateCommand.ExecuteNonQuery
-                Return ReturnValue
+                Dim returnValue As Integer = Me.Adapter.UpdateCommand.ExecuteNonQuery
+                Return returnValue
             Finally
                 If (previousConnectionState = Global.System.Data.ConnectionState.Closed) Then
                     Me.Adapter.UpdateCommand.Connection.Close

@@ -347,21 +347,21 @@ Namespace DSObdeRaTableAdapters
             If (Original_ST_CODE Is Nothing) Then
                 Throw New Global.System.ArgumentNullException("Original_ST_CODE")
             Else
-                Me.Adapter.DeleteCommand.Parameters(0).Value = CStr(Original_ST_CODE)
+                Me.Adapter.DeleteCommand.Parameters(0).Value = CType(Original_ST_CODE,String)
             End If
             If (Original_ST_SHOPNAME Is Nothing) Then
                 Me.Adapter.DeleteCommand.Parameters(1).Value = CType(1,Object)
                 Me.Adapter.DeleteCommand.Parameters(2).Value = Global.System.DBNull.Value
             Else
                 Me.Adapter.DeleteCommand.Parameters(1).Value = CType(0,Object)
-                Me.Adapter.DeleteCommand.Parameters(2).Value = CStr(Original_ST_SHOPNAME)
+                Me.Adapter.DeleteCommand.Parameters(2).Value = CType(Original_ST_SHOPNAME,String)
             End If
             If (Original_ST_DATE Is Nothing) Then
                 Me.Adapter.DeleteCommand.Parameters(3).Value = CType(1,Object)
                 Me.Adapter.DeleteCommand.Parameters(4).Value = Global.System.DBNull.Value
             Else
                 Me.Adapter.DeleteCommand.Parameters(3).Value = CType(0,Object)
-                Me.Adapter.DeleteCommand.Parameters(4).Value = CStr(Original_ST_DATE)
+                Me.Adapter.DeleteCommand.Parameters(4).Value = CType(Original_ST_DATE,String)
             End If
             Dim previousConnectionState As Global.System.Data.ConnectionState = Me.Adapter.DeleteCommand.Connection.State
             If ((Me.Adapter.DeleteCommand.Connection.State And Global.System.Data.ConnectionState.Open)  _
@@ -386,17 +386,17 @@ Namespace DSObdeRaTableAdapters
             If (ST_CODE Is Nothing) Then
                 Throw New Global.System.ArgumentNullException("ST_CODE")
             Else
-                Me.Adapter.InsertCommand.Parameters(0).Value = CStr(ST_CODE)
+                Me.Adapter.InsertCommand.Parameters(0).Value = CType(ST_CODE,String)
             End If
             If (ST_SHOPNAME Is Nothing) Then
                 Me.Adapter.InsertCommand.Parameters(1).Value = Global.System.DBNull.Value
             Else
-                Me.Adapter.InsertCommand.Parameters(1).Value = CStr(ST_SHOPNAME)
+                Me.Adapter.InsertCommand.Parameters(1).Value = CType(ST_SHOPNAME,String)
             End If
             If (ST_DATE Is Nothing) Then
                 Me.Adapter.InsertCommand.Parameters(2).Value = Global.System.DBNull.Value
             Else
-                Me.Adapter.InsertCommand.Parameters(2).Value = CStr(ST_DATE)
+                Me.Adapter.InsertCommand.Parameters(2).Value = CType(ST_DATE,String)
             End If
             Dim previousConnectionState As Global.System.Data.ConnectionState = Me.Adapter.InsertCommand.Connection.State
             If ((Me.Adapter.InsertCommand.Connection.State And Global.System.Data.ConnectionState.Open)  _
@@ -421,36 +421,36 @@ Namespace DSObdeRaTableAdapters
             If (ST_CODE Is Nothing) Then
                 Throw New Global.System.ArgumentNullException("ST_CODE")
             Else
-                Me.Adapter.UpdateCommand.Parameters(0).Value = CStr(ST_CODE)
+                Me.Adapter.UpdateCommand.Parameters(0).Value = CType(ST_CODE,String)
             End If
             If (ST_SHOPNAME Is Nothing) Then
                 Me.Adapter.UpdateCommand.Parameters(1).Value = Global.System.DBNull.Value
             Else
-                Me.Adapter.UpdateCommand.Parameters(1).Value = CStr(ST_SHOPNAME)
+                Me.Adapter.UpdateCommand.Parameters(1).Value = CType(ST_SHOPNAME,String)
             End If
             If (ST_DATE Is Nothing) Then
                 Me.Adapter.UpdateCommand.Parameters(2).Value = Global.System.DBNull.Value
             Else
-                Me.Adapter.UpdateCommand.Parameters(2).Value = CStr(ST_DATE)
+                Me.Adapter.UpdateCommand.Parameters(2).Value = CType(ST_DATE,String)
             End If
             If (Original_ST_CODE Is Nothing) Then
                 Throw New Global.System.ArgumentNullException("Original_ST_CODE")
             Else
-                Me.Adapter.UpdateCommand.Parameters(3).Value = CStr(Original_ST_CODE)
+                Me.Adapter.UpdateCommand.Parameters(3).Value = CType(Original_ST_CODE,String)
             End If
             If (Original_ST_SHOPNAME Is Nothing) Then
                 Me.Adapter.UpdateCommand.Parameters(4).Value = CType(1,Object)
                 Me.Adapter.UpdateCommand.Parameters(5).Value = Global.System.DBNull.Value
             Else
                 Me.Adapter.UpdateCommand.Parameters(4).Value = CType(0,Object)
-                Me.Adapter.UpdateCommand.Parameters(5).Value = CStr(Original_ST_SHOPNAME)
+                Me.Adapter.UpdateCommand.Parameters(5).Value = CType(Original_ST_SHOPNAME,String)
             End If
             If (Original_ST_DATE Is Nothing) Then
                 Me.Adapter.UpdateCommand.Parameters(6).Value = CType(1,Object)
                 Me.Adapter.UpdateCommand.Parameters(7).Value = Global.System.DBNull.Value
             Else
                 Me.Adapter.UpdateCommand.Parameters(6).Value = CType(0,Object)
-                Me.Adapter.UpdateCommand.Parameters(7).Value = CStr(Original_ST_DATE)
+                Me.Adapter.UpdateCommand.Parameters(7).Value = CType(Original_ST_DATE,String)
             End If
             Dim previousConnectionState As Global.System.Data.ConnectionState = Me.Adapter.UpdateCommand.Connection.State
             If ((Me.Adapter.UpdateCommand.Connection.State And Global.System.Data.ConnectionState.Open)  _
