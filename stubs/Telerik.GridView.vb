@@ -501,10 +501,13 @@ Namespace Telerik.WinControls.UI
             AddHandler view.CellClick, AddressOf OnCellClick
             AddHandler view.CellBeginEdit, Sub(s, e) e.Cancel = lines(e.RowIndex).Row Is Nothing
             AddHandler view.CurrentCellChanged, AddressOf OnCurrentCellChanged
-            ' Mono's grid refuses empty text for a number; Telerik's stores a null, as here.
+            ' Mono's grid refuses empty text for a number; Telerik's stores a null, as here, and ends
+            ' the edit first, so that the empty text is not stored again when the current cell moves.
             AddHandler view.DataError, Sub(s, e)
                                            e.Cancel = True
-                                           If Convert.ToString(view(e.ColumnIndex, e.RowIndex).EditedFormattedValue) = "" Then OnCellValuePushed(view, New DataGridViewCellValueEventArgs(e.ColumnIndex, e.RowIndex))
+                                           If Convert.ToString(view(e.ColumnIndex, e.RowIndex).EditedFormattedValue) <> "" Then Return
+                                           view.CancelEdit()
+                                           OnCellValuePushed(view, New DataGridViewCellValueEventArgs(e.ColumnIndex, e.RowIndex))
                                        End Sub
             AddHandler view.Leave, Sub(s, e) CommitNewRow()
             AddHandler timer.Tick, Sub(s, e)
