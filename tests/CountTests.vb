@@ -194,11 +194,11 @@ Public Class CountTests
         Pump()
         Assert.AreEqual({"4", "5", "1"}, Column(Main.grdPreCount, "ZN_BINQTY"))
         Ui.Answer("No")
-        Type(Main.grdPreCount, Main.grdPreCount.Controls.OfType(Of DataGridView)().Single().RowCount - 1, "ZN_BINQTY", "")
+        Dim view As DataGridView = Main.grdPreCount.Controls.OfType(Of DataGridView)().Single()
+        Type(Main.grdPreCount, view.RowCount - 1, "ZN_BINQTY", "")
         StringAssert.Contains("The last edited bin quantity was nothing I changed it to 0", Press(Main.btnValidate))
         Assert.AreEqual({"4", "5", "0"}, Column(Main.grdPreCount, "ZN_BINQTY"))
         ' On the validated grid, grouped by bin, an emptied quantity asks twice, is set to 0 once and stays 0.
-        Dim view As DataGridView = Main.grdPreCount.Controls.OfType(Of DataGridView)().Single()
         Messages.Clear()
         Ui.Answer("No", "No")
         Type(Main.grdPreCount, Enumerable.Range(0, view.RowCount).First(Function(i) CStr(view("ZN_PRODUCTCODE", i).Value) = "6001002000018"), "ZN_BINQTY", "")
